@@ -58,9 +58,9 @@ Partial Class BASIC_AC
         Me.AC_DescriptionTextBox = New System.Windows.Forms.TextBox()
         Me.AC_Liturgy_GospelTextBox = New System.Windows.Forms.TextBox()
         Me.AC_Gospel_TextTextBox = New System.Windows.Forms.TextBox()
-        Me.Typiconc_CTRenrivoDataSet = New PrineTec.typiconc_CTRenrivoDataSet()
+        Me.Typiconc_CTRenrivoDataSet = New PrineTec.typiconc_QualeNorDataSet()
         Me.AfterCrossBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.AfterCrossTableAdapter1 = New PrineTec.typiconc_CTRenrivoDataSetTableAdapters.AfterCrossTableAdapter()
+        Me.AfterCrossTableAdapter1 = New PrineTec.typiconc_QualeNorDataSetTableAdapters.AfterCrossTableAdapter()
         AC_IndexLabel = New System.Windows.Forms.Label()
         AC_ReferenceLabel = New System.Windows.Forms.Label()
         AC_FeastLabel = New System.Windows.Forms.Label()
@@ -447,7 +447,7 @@ Partial Class BASIC_AC
     Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
     Friend WithEvents AC_Gospel_TextTextBox As TextBox
-    Friend WithEvents Typiconc_CTRenrivoDataSet As typiconc_CTRenrivoDataSet
+    Friend WithEvents Typiconc_CTRenrivoDataSet As typiconc_QualeNorDataSet
     Friend WithEvents AfterCrossBindingSource1 As BindingSource
-    Friend WithEvents AfterCrossTableAdapter1 As typiconc_CTRenrivoDataSetTableAdapters.AfterCrossTableAdapter
+    Friend WithEvents AfterCrossTableAdapter1 As typiconc_QualeNorDataSetTableAdapters.AfterCrossTableAdapter
 End Class

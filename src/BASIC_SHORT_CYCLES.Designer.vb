@@ -77,9 +77,9 @@ Partial Class BASIC_SHORT_CYCLES
         Dim DD_Post_CommunionLabel As System.Windows.Forms.Label
         Dim DD_ApolysisLabel As System.Windows.Forms.Label
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(BASIC_SHORT_CYCLES))
-        Me.Typiconc_CTRenrivoDataSet = New PrineTec.typiconc_CTRenrivoDataSet()
+        Me.Typiconc_CTRenrivoDataSet = New PrineTec.typiconc_QualeNorDataSet()
         Me.OCTOECHOSBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.OCTOECHOSTableAdapter = New PrineTec.typiconc_CTRenrivoDataSetTableAdapters.OCTOECHOSTableAdapter()
+        Me.OCTOECHOSTableAdapter = New PrineTec.typiconc_QualeNorDataSetTableAdapters.OCTOECHOSTableAdapter()
         Me.SaveOCTOECHOS = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
@@ -106,13 +106,13 @@ Partial Class BASIC_SHORT_CYCLES
         Me.OCTO_AntiphonsTEXTTextBox = New System.Windows.Forms.TextBox()
         Me.OCTO_AntiphonsPRAYERTextBox = New System.Windows.Forms.TextBox()
         Me.EothenaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.EothenaTableAdapter = New PrineTec.typiconc_CTRenrivoDataSetTableAdapters.EothenaTableAdapter()
+        Me.EothenaTableAdapter = New PrineTec.typiconc_QualeNorDataSetTableAdapters.EothenaTableAdapter()
         Me.EO_IndexTextBox = New System.Windows.Forms.TextBox()
         Me.EO_ReferenceTextBox = New System.Windows.Forms.TextBox()
         Me.EO_Orthros_GospelTextBox = New System.Windows.Forms.TextBox()
         Me.EO_Orthros_Gospel_TextTextBox = New System.Windows.Forms.TextBox()
         Me.DailyBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DailyTableAdapter = New PrineTec.typiconc_CTRenrivoDataSetTableAdapters.DailyTableAdapter()
+        Me.DailyTableAdapter = New PrineTec.typiconc_QualeNorDataSetTableAdapters.DailyTableAdapter()
         Me.D_IndexTextBox = New System.Windows.Forms.TextBox()
         Me.D_ReferenceTextBox = New System.Windows.Forms.TextBox()
         Me.D_Antiphons_PrayerTextBox = New System.Windows.Forms.TextBox()
@@ -133,7 +133,7 @@ Partial Class BASIC_SHORT_CYCLES
         Me.D_Post_CommunionTextBox = New System.Windows.Forms.TextBox()
         Me.D_ApolysisTextBox = New System.Windows.Forms.TextBox()
         Me.DetailedDailyBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DetailedDailyTableAdapter = New PrineTec.typiconc_CTRenrivoDataSetTableAdapters.DetailedDailyTableAdapter()
+        Me.DetailedDailyTableAdapter = New PrineTec.typiconc_QualeNorDataSetTableAdapters.DetailedDailyTableAdapter()
         Me.DD_IndexTextBox = New System.Windows.Forms.TextBox()
         Me.DD_Antiphons_PrayerTextBox = New System.Windows.Forms.TextBox()
         Me.DD_AntiphonsTextBox = New System.Windows.Forms.TextBox()
@@ -1677,9 +1677,9 @@ Partial Class BASIC_SHORT_CYCLES
 
     End Sub
 
-    Friend WithEvents Typiconc_CTRenrivoDataSet As PrineTec.typiconc_CTRenrivoDataSet
+    Friend WithEvents Typiconc_CTRenrivoDataSet As PrineTec.typiconc_QualeNorDataSet
     Friend WithEvents OCTOECHOSBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents OCTOECHOSTableAdapter As PrineTec.typiconc_CTRenrivoDataSetTableAdapters.OCTOECHOSTableAdapter
+    Friend WithEvents OCTOECHOSTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.OCTOECHOSTableAdapter
     Friend WithEvents SaveOCTOECHOS As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
@@ -1693,7 +1693,7 @@ Partial Class BASIC_SHORT_CYCLES
     Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents OCTOECHOSSave As System.Windows.Forms.ToolStripButton
-    Friend WithEvents EothenaTableAdapter As PrineTec.typiconc_CTRenrivoDataSetTableAdapters.EothenaTableAdapter
+    Friend WithEvents EothenaTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.EothenaTableAdapter
     Friend WithEvents OCTO_IndexTextBox As System.Windows.Forms.TextBox
     Friend WithEvents OCTO_TroparionTextBox As System.Windows.Forms.TextBox
     Friend WithEvents OCTO_HypacoiTextBox As System.Windows.Forms.TextBox
@@ -1711,9 +1711,9 @@ Partial Class BASIC_SHORT_CYCLES
     Friend WithEvents EO_ReferenceTextBox As System.Windows.Forms.TextBox
     Friend WithEvents EO_Orthros_GospelTextBox As System.Windows.Forms.TextBox
     Friend WithEvents EO_Orthros_Gospel_TextTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents DailyTableAdapter As PrineTec.typiconc_CTRenrivoDataSetTableAdapters.DailyTableAdapter
+    Friend WithEvents DailyTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.DailyTableAdapter
     Friend WithEvents DailyBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DetailedDailyTableAdapter As PrineTec.typiconc_CTRenrivoDataSetTableAdapters.DetailedDailyTableAdapter
+    Friend WithEvents DetailedDailyTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.DetailedDailyTableAdapter
     Friend WithEvents D_IndexTextBox As System.Windows.Forms.TextBox
     Friend WithEvents D_ReferenceTextBox As System.Windows.Forms.TextBox
     Friend WithEvents D_Antiphons_PrayerTextBox As System.Windows.Forms.TextBox

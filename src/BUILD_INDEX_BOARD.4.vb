@@ -1,7 +1,7 @@
 Partial Public Class BUILD_INDEX_BOARD
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Typiconc_CTRenrivoDataSet As typiconc_CTRenrivoDataSet
+    Friend WithEvents Typiconc_CTRenrivoDataSet As typiconc_QualeNorDataSet
 
     ''' <summary>
     ''' Replaces one value in the chosen field on every grid row, then saves.

@@ -8,7 +8,7 @@ Imports System.Threading
 Partial Public Class HEAD_FORM
     Inherits System.Windows.Forms.Form
 
-    Private Sub HeadForm_Load(sender As Object, e As EventArgs)
+    Private Sub HeadForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'AND ONLY AFTER I CHECK IF THEY HAVE THE RIGHT SOFTWARE VERSION
 

@@ -14,7 +14,7 @@ Partial Class HEAD_FORM
     Friend WithEvents DialedCoordinator As TextBox
     Friend WithEvents USERSLOG As Button
     Friend WithEvents LOGUsersBindingSource As BindingSource
-    Friend WithEvents LOGUsersTableAdapter As typiconc_CTCouturierDataSetTableAdapters.LOGUsersTableAdapter
+    Friend WithEvents LOGUsersTableAdapter As typiconc_QualeNorDataSetTableAdapters.LOGUsersTableAdapter
     Friend WithEvents OpenFileDialog1 As OpenFileDialog
     Friend WithEvents UPLOAD_TODAY_TYPICON As Button
     Friend WithEvents Timer2 As Timer

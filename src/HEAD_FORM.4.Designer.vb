@@ -40,7 +40,7 @@ Partial Class HEAD_FORM
     Friend WithEvents M_Troparion3TextBox As System.Windows.Forms.TextBox
     Friend WithEvents M_Troparion2TextBox As System.Windows.Forms.TextBox
     Friend WithEvents M_Troparion1TextBox As System.Windows.Forms.TextBox
-    Friend WithEvents TvReadingsTableAdapter1 As PrineTec.typiconc_CTRenrivoDataSetTableAdapters.TvReadingsTableAdapter
+    Friend WithEvents TvReadingsTableAdapter1 As PrineTec.typiconc_QualeNorDataSetTableAdapters.TvReadingsTableAdapter
     Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
     Friend WithEvents M_IsozikonTextBox As System.Windows.Forms.TextBox
     Friend WithEvents M_AntiphonsTextBox As System.Windows.Forms.TextBox

@@ -17,13 +17,13 @@ Partial Public Class HEAD_FORM
     ''' raise change notifications on whatever thread fills them. Filling one inside a
     ''' BackgroundWorker's DoWork therefore updates bound controls off the UI thread.
     ''' </summary>
-    Friend WithEvents Nordedor_QualeNorDataSet As nordedor_QualeNorDataSet
+    Friend WithEvents Nordedor_QualeNorDataSet As typiconc_QualeNorDataSet
     Friend WithEvents LOGPlatformTextBox As TextBox
     Friend WithEvents GoFast_Abstinence As TextBox
     Friend WithEvents GoPetitions As TextBox
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
     Friend WithEvents CalculatedTableBindingSource As BindingSource
-    Friend WithEvents CalculatedTableTableAdapter As nordedor_QualeNorDataSetTableAdapters.CalculatedTableTableAdapter
+    Friend WithEvents CalculatedTableTableAdapter As typiconc_QualeNorDataSetTableAdapters.CalculatedTableTableAdapter
     Friend WithEvents CALidTextBox As TextBox
     Friend WithEvents MenaionQTextBox As TextBox
     Friend WithEvents TriodionQTextBox As TextBox
@@ -57,7 +57,7 @@ Partial Public Class HEAD_FORM
     Friend WithEvents IsozikonIndex As TextBox
     Friend WithEvents SaveCHECKERBOARD As Button
     Friend WithEvents TRISAGIONtextBindingSource As BindingSource
-    Friend WithEvents TRISAGIONtextTableAdapter As nordedor_QualeNorDataSetTableAdapters.TRISAGIONtextTableAdapter
+    Friend WithEvents TRISAGIONtextTableAdapter As typiconc_QualeNorDataSetTableAdapters.TRISAGIONtextTableAdapter
     Friend WithEvents IndexTextBox As TextBox
     Friend WithEvents TrisagionINDEXTextBox As TextBox
     Friend WithEvents TrisagionTXTTextBox As TextBox

@@ -2,44 +2,44 @@ Partial Class HEAD_FORM
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents CheckerBoardBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents CheckerBoardTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.CheckerBoardTableAdapter
+    Friend WithEvents CheckerBoardTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.CheckerBoardTableAdapter
     Friend WithEvents MenaionBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents MenaionTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.MenaionTableAdapter
+    Friend WithEvents MenaionTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.MenaionTableAdapter
     Friend WithEvents DetailedMenaionBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DetailedMenaionTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.DetailedMenaionTableAdapter
+    Friend WithEvents DetailedMenaionTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.DetailedMenaionTableAdapter
     Friend WithEvents MvReadingsBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents MvReadingsTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.MvReadingsTableAdapter
+    Friend WithEvents MvReadingsTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.MvReadingsTableAdapter
     Friend WithEvents WorkMenaionBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents WorkMenaionTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.WorkMenaionTableAdapter
+    Friend WithEvents WorkMenaionTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.WorkMenaionTableAdapter
     Friend WithEvents TriodionBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TriodionTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.TriodionTableAdapter
+    Friend WithEvents TriodionTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.TriodionTableAdapter
     Friend WithEvents DetailedTriodionBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DetailedTriodionTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.DetailedTriodionTableAdapter
+    Friend WithEvents DetailedTriodionTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.DetailedTriodionTableAdapter
     Friend WithEvents TvReadingsBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TvReadingsTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.TvReadingsTableAdapter
+    Friend WithEvents TvReadingsTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.TvReadingsTableAdapter
     Friend WithEvents SSnReadingsBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents SSnReadingsTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.SSnReadingsTableAdapter
+    Friend WithEvents SSnReadingsTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.SSnReadingsTableAdapter
     Friend WithEvents SpecialSunBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents SpecialSunTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.SpecialSunTableAdapter
+    Friend WithEvents SpecialSunTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.SpecialSunTableAdapter
     Friend WithEvents DetailedSSunBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DetailedSSunTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.DetailedSSunTableAdapter
+    Friend WithEvents DetailedSSunTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.DetailedSSunTableAdapter
     Friend WithEvents SpecialSaturdayBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents SpecialSaturdayTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.SpecialSaturdayTableAdapter
+    Friend WithEvents SpecialSaturdayTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.SpecialSaturdayTableAdapter
     Friend WithEvents DetailedSSatBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DetailedSSatTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.DetailedSSatTableAdapter
+    Friend WithEvents DetailedSSatTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.DetailedSSatTableAdapter
     Friend WithEvents SStReadingsBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents SStReadingsTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.SStReadingsTableAdapter
+    Friend WithEvents SStReadingsTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.SStReadingsTableAdapter
     Friend WithEvents EothenaBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents EothenaTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.EothenaTableAdapter
+    Friend WithEvents EothenaTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.EothenaTableAdapter
     Friend WithEvents DailyBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DailyTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.DailyTableAdapter
+    Friend WithEvents DailyTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.DailyTableAdapter
     Friend WithEvents DetailedDailyBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DetailedDailyTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.DetailedDailyTableAdapter
+    Friend WithEvents DetailedDailyTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.DetailedDailyTableAdapter
     Friend WithEvents OCTOECHOSBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents OCTOECHOSTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.OCTOECHOSTableAdapter
-    Friend WithEvents TableAdapterManager As PrineTec.typiconc_CTCouturierDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents OCTOECHOSTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.OCTOECHOSTableAdapter
+    Friend WithEvents TableAdapterManager As PrineTec.typiconc_QualeNorDataSetTableAdapters.TableAdapterManager
     Friend WithEvents SimilarCodeTankBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents SimilarCodeTankTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.SimilarCodeTankTableAdapter
+    Friend WithEvents SimilarCodeTankTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.SimilarCodeTankTableAdapter
     Friend WithEvents TRIODIONFeastComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents Menaion_BackgroundWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents Triodion_BackgroundWorker As System.ComponentModel.BackgroundWorker

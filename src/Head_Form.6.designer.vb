@@ -41,8 +41,8 @@ Partial Class HEAD_FORM
     Friend WithEvents SSnReading7TextBox As System.Windows.Forms.TextBox
     Friend WithEvents SSnReading8TextBox As System.Windows.Forms.TextBox
     Friend WithEvents SSnReading9TextBox As System.Windows.Forms.TextBox
-    Friend WithEvents TvReadingsTableAdapter2 As typiconc_CTRenrivoDataSetTableAdapters.TvReadingsTableAdapter
-    Friend WithEvents MvReadingsTableAdapter1 As typiconc_CTRenrivoDataSetTableAdapters.MvReadingsTableAdapter
+    Friend WithEvents TvReadingsTableAdapter2 As typiconc_QualeNorDataSetTableAdapters.TvReadingsTableAdapter
+    Friend WithEvents MvReadingsTableAdapter1 As typiconc_QualeNorDataSetTableAdapters.MvReadingsTableAdapter
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents Panel7 As System.Windows.Forms.Panel

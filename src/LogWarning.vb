@@ -23,7 +23,7 @@ Public Class LOGWarning
     Private Sub LOGYesButton_Click(sender As Object, e As EventArgs) Handles LOGYesButton.Click
 
         ' Only Yes sets the flag; No closes and leaves it as it was.
-        HEAD_FORM.ACCEPTCOOKIES = True
+        HEAD_FORM.AcceptKEEPINGYourDATA = True
         Me.Close()
 
     End Sub

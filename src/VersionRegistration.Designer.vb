@@ -23,10 +23,10 @@ Partial Class VersionRegistration
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.Typiconc_CTCouturierDataSet = New PrineTec.typiconc_CTCouturierDataSet()
+        Me.Typiconc_CTCouturierDataSet = New PrineTec.typiconc_QualeNorDataSet()
         Me.DetailedSSatBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DetailedSSatTableAdapter = New PrineTec.typiconc_CTCouturierDataSetTableAdapters.DetailedSSatTableAdapter()
-        Me.TableAdapterManager = New PrineTec.typiconc_CTCouturierDataSetTableAdapters.TableAdapterManager()
+        Me.DetailedSSatTableAdapter = New PrineTec.typiconc_QualeNorDataSetTableAdapters.DetailedSSatTableAdapter()
+        Me.TableAdapterManager = New PrineTec.typiconc_QualeNorDataSetTableAdapters.TableAdapterManager()
         Me.DSt_Field1TextBox = New System.Windows.Forms.TextBox()
         Dim DSt_Field1Label As System.Windows.Forms.Label = New System.Windows.Forms.Label()
         CType(Me.Typiconc_CTCouturierDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -79,7 +79,7 @@ Partial Class VersionRegistration
         Me.TableAdapterManager.SStReadingsTableAdapter = Nothing
         Me.TableAdapterManager.TriodionTableAdapter = Nothing
         Me.TableAdapterManager.tvReadingsTableAdapter = Nothing
-        Me.TableAdapterManager.UpdateOrder = PrineTec.typiconc_CTCouturierDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UpdateOrder = PrineTec.typiconc_QualeNorDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         Me.TableAdapterManager.WorkMenaionTableAdapter = Nothing
         '
         'DSt_Field1TextBox
@@ -106,9 +106,9 @@ Partial Class VersionRegistration
 
     End Sub
 
-    Friend WithEvents Typiconc_CTCouturierDataSet As PrineTec.typiconc_CTCouturierDataSet
+    Friend WithEvents Typiconc_CTCouturierDataSet As PrineTec.typiconc_QualeNorDataSet
     Friend WithEvents DetailedSSatBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DetailedSSatTableAdapter As PrineTec.typiconc_CTCouturierDataSetTableAdapters.DetailedSSatTableAdapter
-    Friend WithEvents TableAdapterManager As PrineTec.typiconc_CTCouturierDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents DetailedSSatTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.DetailedSSatTableAdapter
+    Friend WithEvents TableAdapterManager As PrineTec.typiconc_QualeNorDataSetTableAdapters.TableAdapterManager
     Friend WithEvents DSt_Field1TextBox As System.Windows.Forms.TextBox
 End Class

@@ -1,0 +1,9 @@
+#!/usr/bin/env bash
+# Starts PrineTec: its MariaDB first (with the schema) when it is not running, then the program.
+set -e
+cd "$(dirname "$0")"
+./install.sh
+db/server.sh prinetec
+[ -f src/bin/Debug/net48/PrineTec.exe ] || dotnet build src -nologo -v quiet
+cd src/bin/Debug/net48
+LANG=en_US.UTF-8 MONO_IOMAP=all exec mono PrineTec.exe
