@@ -58,7 +58,7 @@ Partial Public Class HEAD_FORM
 
                                     NEWlogENTRY()
                                     ' Proceed with action
-                                    System.Diagnostics.Process.Start(Directory.GetCurrentDirectory & "\AUTOinstall.exe")
+                                    System.Diagnostics.Process.Start(Path.Combine(Directory.GetCurrentDirectory, "AUTOinstall.exe"))
 
                                 Else
 

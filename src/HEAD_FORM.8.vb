@@ -77,19 +77,42 @@ Partial Public Class HEAD_FORM
         CheckerBoardBindingSource.Filter = "[cbMenaionQ] = " & CalendarIndex & " And [cbTriodionQ] = " & TriodionIndex
         CalculatedTableBindingSource.Filter = "[MenaionQ] = " & CalendarIndex & " And [TriodionQ] = " & TriodionIndex &
             " And [AfterCrossQ] = " & AfterCrossFeastIndex & " And [DayQ] = " & DayofWeekIndex
-        CLEAR_EMPTY_BOXES(Me)
     End Sub
 
     ''' <summary>
-    ''' Empties each box whose binding source has no row for the day (Mono's bindings go on showing
-    ''' the last row they had).
+    ''' Empties the boxes of a binding source left with no row (Mono's bindings go on showing the
+    ''' last row they had).
     ''' </summary>
-    Private Sub CLEAR_EMPTY_BOXES(Parent As Control)
+    Private Sub BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles _
+        AfterCrossBindingSource.ListChanged,
+        CalculatedTableBindingSource.ListChanged,
+        CheckerBoardBindingSource.ListChanged,
+        DailyBindingSource.ListChanged,
+        DetailedDailyBindingSource.ListChanged,
+        DetailedMenaionBindingSource.ListChanged,
+        DetailedSSatBindingSource.ListChanged,
+        DetailedSSunBindingSource.ListChanged,
+        DetailedTriodionBindingSource.ListChanged,
+        EothenaBindingSource.ListChanged,
+        MenaionBindingSource.ListChanged,
+        MvReadingsBindingSource.ListChanged,
+        OCTOECHOSBindingSource.ListChanged,
+        SimilarCodeTankBindingSource.ListChanged,
+        SpecialSaturdayBindingSource.ListChanged,
+        SpecialSunBindingSource.ListChanged,
+        SSnReadingsBindingSource.ListChanged,
+        SStReadingsBindingSource.ListChanged,
+        TRISAGIONtextBindingSource.ListChanged,
+        TriodionBindingSource.ListChanged,
+        TvReadingsBindingSource.ListChanged,
+        WorkMenaionBindingSource.ListChanged
+        If CType(sender, BindingSource).Count = 0 Then CLEAR_BOXES(Me, sender)
+    End Sub
+
+    Private Sub CLEAR_BOXES(Parent As Control, Source As Object)
         For Each Box As Control In Parent.Controls
-            For Each BoxBinding As Binding In Box.DataBindings
-                If CType(BoxBinding.DataSource, BindingSource).Count = 0 Then Box.Text = ""
-            Next
-            CLEAR_EMPTY_BOXES(Box)
+            If Box.DataBindings.Cast(Of Binding).Any(Function(BoxBinding) BoxBinding.DataSource Is Source) Then Box.Text = ""
+            CLEAR_BOXES(Box, Source)
         Next
     End Sub
 
@@ -183,6 +206,42 @@ Partial Public Class HEAD_FORM
             Case 4
                 FeastSetting4Class(xlSheet, r)
         End Select
+    End Sub
+
+    Private Sub BUILD_INDEX_Click(sender As Object, e As EventArgs) Handles BUILD_INDEX.Click
+        BUILD_INDEX_BOARD.ShowDialog()
+        BUILD_INDEX_BOARD.Dispose()
+    End Sub
+
+    Private Sub SaveCHECKERBOARD_Click(sender As Object, e As EventArgs) Handles SaveCHECKERBOARD.Click
+        Me.Validate()
+        Me.CheckerBoardBindingSource.EndEdit()
+        Me.CheckerBoardTableAdapter.Update(Me.Typiconc_QualeNorDataSet.CheckerBoard)
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the shown day's calculated values in its CalculatedTable row, adding the row when the
+    ''' day has none.
+    ''' </summary>
+    Private Sub UPLOAD_TODAY_TYPICON_Click(sender As Object, e As EventArgs) Handles UPLOAD_TODAY_TYPICON.Click
+        If CalculatedTableBindingSource.Count = 0 Then
+            CalculatedTableBindingSource.AddNew()
+            MenaionQTextBox.Text = CStr(CalendarIndex)
+            TriodionQTextBox.Text = CStr(TriodionIndex)
+            AfterCrossQTextBox.Text = CStr(AfterCrossFeastIndex)
+            DayQTextBox.Text = CStr(DayofWeekIndex)
+        End If
+        LiturgyCALTextBox.Text = GOLiturgy.Text
+        IsozikonCALTextBox.Text = GOIsozikon.Text
+        HirmosCalTextBox.Text = GOHirmos.Text
+        ApolysisCALTextBox.Text = GOApolysis.Text
+        KondakionCALTextBox.Text = GOKondakion.Text
+        TrisagionQTextBox.Text = GOTrisagion.Text
+        AscetismCALTextBox.Text = GoFast_Abstinence.Text
+
+        Me.Validate()
+        Me.CalculatedTableBindingSource.EndEdit()
+        Me.CalculatedTableTableAdapter.Update(Me.Typiconc_QualeNorDataSet.CalculatedTable)
     End Sub
 
 End Class

@@ -11,7 +11,7 @@ Public Class LIST_TRIODION
         ' CheckerBoard_Id must hold a number; empty or non-numeric text makes an invalid filter
         ' expression.
         Me.SimilarCodeTankBindingSource.Filter = "[SimilarCode] = " & HEAD_FORM.CheckerBoard_Id.Text
-        Me.SimilarCodeTankBindingSource.Sort = "[SimilarCode] asc"
+        Me.SimilarCodeTankBindingSource.Sort = "SimilarCode asc"
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage

@@ -233,6 +233,10 @@ Namespace typiconc_QualeNorDataSetTableAdapters
         ''' parameter and find a row by its key.
         ''' </summary>
         Public Function Update(dataTable As DataTable) As Integer
+            ' Under Mono a binding source's EndEdit leaves the edit of a bound row open; close it.
+            For Each row As DataRow In dataTable.Rows
+                If row.HasVersion(DataRowVersion.Proposed) Then row.EndEdit()
+            Next
             Using adapter = NewDataAdapter(), builder As New MySqlCommandBuilder(adapter)
                 builder.ConflictOption = ConflictOption.OverwriteChanges
                 Dim key = dataTable.Columns.Cast(Of DataColumn).FirstOrDefault(Function(c) c.AutoIncrement)
