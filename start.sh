@@ -4,6 +4,7 @@ set -e
 cd "$(dirname "$0")"
 ./install.sh
 db/server.sh prinetec
+./printer.sh
 dotnet build src -nologo -v quiet
 # The installer stand-in goes where the program starts it from: its working directory.
 dotnet build stubs/AUTOinstall -nologo -v quiet -o src/bin/Debug/net48

@@ -247,6 +247,7 @@ Partial Class BASIC_AC
         '
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Info
+        Me.AfterCrossDataGridView.AllowUserToAddRows = False
         Me.AfterCrossDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.AfterCrossDataGridView.AutoGenerateColumns = False
         Me.AfterCrossDataGridView.BackgroundColor = System.Drawing.SystemColors.Control
@@ -305,7 +306,7 @@ Partial Class BASIC_AC
         '
         'AC_IndexTextBox
         '
-        Me.AC_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Index", True))
+        Me.AC_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Index", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.AC_IndexTextBox.Location = New System.Drawing.Point(406, 420)
         Me.AC_IndexTextBox.Name = "AC_IndexTextBox"
         Me.AC_IndexTextBox.Size = New System.Drawing.Size(41, 22)
@@ -314,7 +315,7 @@ Partial Class BASIC_AC
         '
         'AC_ReferenceTextBox
         '
-        Me.AC_ReferenceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Reference", True))
+        Me.AC_ReferenceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Reference", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.AC_ReferenceTextBox.Location = New System.Drawing.Point(406, 448)
         Me.AC_ReferenceTextBox.Name = "AC_ReferenceTextBox"
         Me.AC_ReferenceTextBox.Size = New System.Drawing.Size(41, 22)
@@ -323,7 +324,7 @@ Partial Class BASIC_AC
         '
         'AC_FeastTextBox
         '
-        Me.AC_FeastTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Feast", True))
+        Me.AC_FeastTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Feast", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.AC_FeastTextBox.Location = New System.Drawing.Point(406, 476)
         Me.AC_FeastTextBox.Name = "AC_FeastTextBox"
         Me.AC_FeastTextBox.Size = New System.Drawing.Size(641, 22)
@@ -331,7 +332,7 @@ Partial Class BASIC_AC
         '
         'AC_ClassTextBox
         '
-        Me.AC_ClassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Class", True))
+        Me.AC_ClassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.AC_ClassTextBox.Location = New System.Drawing.Point(406, 504)
         Me.AC_ClassTextBox.Name = "AC_ClassTextBox"
         Me.AC_ClassTextBox.Size = New System.Drawing.Size(41, 22)
@@ -340,7 +341,7 @@ Partial Class BASIC_AC
         '
         'AC_Short_NameTextBox
         '
-        Me.AC_Short_NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Short Name", True))
+        Me.AC_Short_NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Short Name", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.AC_Short_NameTextBox.Location = New System.Drawing.Point(406, 532)
         Me.AC_Short_NameTextBox.Name = "AC_Short_NameTextBox"
         Me.AC_Short_NameTextBox.Size = New System.Drawing.Size(641, 22)
@@ -348,7 +349,7 @@ Partial Class BASIC_AC
         '
         'AC_DescriptionTextBox
         '
-        Me.AC_DescriptionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Description", True))
+        Me.AC_DescriptionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Description", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.AC_DescriptionTextBox.Location = New System.Drawing.Point(406, 560)
         Me.AC_DescriptionTextBox.Name = "AC_DescriptionTextBox"
         Me.AC_DescriptionTextBox.Size = New System.Drawing.Size(641, 22)
@@ -356,7 +357,7 @@ Partial Class BASIC_AC
         '
         'AC_Liturgy_GospelTextBox
         '
-        Me.AC_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Liturgy Gospel", True))
+        Me.AC_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Liturgy Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.AC_Liturgy_GospelTextBox.Location = New System.Drawing.Point(406, 588)
         Me.AC_Liturgy_GospelTextBox.Name = "AC_Liturgy_GospelTextBox"
         Me.AC_Liturgy_GospelTextBox.Size = New System.Drawing.Size(298, 22)
@@ -364,7 +365,7 @@ Partial Class BASIC_AC
         '
         'AC_Gospel_TextTextBox
         '
-        Me.AC_Gospel_TextTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Gospel_Text", True))
+        Me.AC_Gospel_TextTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AfterCrossBindingSource1, "AC-Gospel_Text", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.AC_Gospel_TextTextBox.Location = New System.Drawing.Point(406, 616)
         Me.AC_Gospel_TextTextBox.Name = "AC_Gospel_TextTextBox"
         Me.AC_Gospel_TextTextBox.Size = New System.Drawing.Size(641, 22)

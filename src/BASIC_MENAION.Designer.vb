@@ -834,7 +834,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox1
         '
-        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Index", True))
+        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Index", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox1.Location = New System.Drawing.Point(890, 39)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(50, 22)
@@ -843,7 +843,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox2
         '
-        Me.TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Special Blessings", True))
+        Me.TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Special Blessings", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox2.Location = New System.Drawing.Point(890, 482)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(194, 22)
@@ -851,7 +851,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox3
         '
-        Me.TextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WorkMenaionBindingSource, "Id", True))
+        Me.TextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WorkMenaionBindingSource, "Id", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox3.Location = New System.Drawing.Point(890, 717)
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(50, 22)
@@ -865,7 +865,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox4
         '
-        Me.TextBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Apolysis", True))
+        Me.TextBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Apolysis", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox4.Location = New System.Drawing.Point(890, 460)
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(194, 22)
@@ -873,7 +873,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox5
         '
-        Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WorkMenaionBindingSource, "Cellength", True))
+        Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WorkMenaionBindingSource, "Cellength", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox5.Location = New System.Drawing.Point(890, 739)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(50, 22)
@@ -882,7 +882,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox6
         '
-        Me.TextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Post Communion", True))
+        Me.TextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Post Communion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox6.Location = New System.Drawing.Point(890, 438)
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New System.Drawing.Size(194, 22)
@@ -890,7 +890,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox7
         '
-        Me.TextBox7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WorkMenaionBindingSource, "Middle", True))
+        Me.TextBox7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WorkMenaionBindingSource, "Middle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox7.Location = New System.Drawing.Point(890, 761)
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(194, 22)
@@ -898,7 +898,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox8
         '
-        Me.TextBox8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Kinonikon", True))
+        Me.TextBox8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Kinonikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox8.Location = New System.Drawing.Point(890, 416)
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(194, 22)
@@ -906,7 +906,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox9
         '
-        Me.TextBox9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WorkMenaionBindingSource, "Bottom", True))
+        Me.TextBox9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WorkMenaionBindingSource, "Bottom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox9.Location = New System.Drawing.Point(890, 783)
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.Size = New System.Drawing.Size(194, 22)
@@ -914,7 +914,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox10
         '
-        Me.TextBox10.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Hirmos", True))
+        Me.TextBox10.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Hirmos", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox10.Location = New System.Drawing.Point(890, 394)
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.Size = New System.Drawing.Size(194, 22)
@@ -922,7 +922,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox11
         '
-        Me.TextBox11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WorkMenaionBindingSource, "ClassFeast", True))
+        Me.TextBox11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WorkMenaionBindingSource, "ClassFeast", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox11.Location = New System.Drawing.Point(890, 805)
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.Size = New System.Drawing.Size(50, 22)
@@ -931,7 +931,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox12
         '
-        Me.TextBox12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Liturgy Gospel", True))
+        Me.TextBox12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Liturgy Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox12.Location = New System.Drawing.Point(890, 372)
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.Size = New System.Drawing.Size(194, 22)
@@ -939,7 +939,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox13
         '
-        Me.TextBox13.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvIndex", True))
+        Me.TextBox13.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvIndex", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox13.Location = New System.Drawing.Point(890, 511)
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.Size = New System.Drawing.Size(50, 22)
@@ -953,7 +953,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox14
         '
-        Me.TextBox14.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Liturgy Epistle", True))
+        Me.TextBox14.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Liturgy Epistle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox14.Location = New System.Drawing.Point(890, 350)
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New System.Drawing.Size(194, 22)
@@ -961,7 +961,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox15
         '
-        Me.TextBox15.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading1", True))
+        Me.TextBox15.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox15.Location = New System.Drawing.Point(890, 533)
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.Size = New System.Drawing.Size(194, 22)
@@ -969,7 +969,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox16
         '
-        Me.TextBox16.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Trisagion", True))
+        Me.TextBox16.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Trisagion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox16.Location = New System.Drawing.Point(890, 328)
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New System.Drawing.Size(194, 22)
@@ -977,7 +977,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox17
         '
-        Me.TextBox17.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading2", True))
+        Me.TextBox17.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox17.Location = New System.Drawing.Point(890, 555)
         Me.TextBox17.Name = "TextBox17"
         Me.TextBox17.Size = New System.Drawing.Size(194, 22)
@@ -985,7 +985,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox18
         '
-        Me.TextBox18.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Kondakion2", True))
+        Me.TextBox18.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Kondakion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox18.Location = New System.Drawing.Point(890, 306)
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.Size = New System.Drawing.Size(194, 22)
@@ -993,7 +993,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox19
         '
-        Me.TextBox19.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading3", True))
+        Me.TextBox19.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox19.Location = New System.Drawing.Point(890, 577)
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.Size = New System.Drawing.Size(194, 22)
@@ -1001,7 +1001,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox20
         '
-        Me.TextBox20.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Kondakion1", True))
+        Me.TextBox20.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Kondakion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox20.Location = New System.Drawing.Point(890, 284)
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New System.Drawing.Size(194, 22)
@@ -1009,7 +1009,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox21
         '
-        Me.TextBox21.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading4", True))
+        Me.TextBox21.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox21.Location = New System.Drawing.Point(890, 599)
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.Size = New System.Drawing.Size(194, 22)
@@ -1017,7 +1017,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox22
         '
-        Me.TextBox22.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Troparion3", True))
+        Me.TextBox22.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Troparion3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox22.Location = New System.Drawing.Point(890, 262)
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(194, 22)
@@ -1025,7 +1025,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox23
         '
-        Me.TextBox23.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading5", True))
+        Me.TextBox23.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox23.Location = New System.Drawing.Point(890, 621)
         Me.TextBox23.Name = "TextBox23"
         Me.TextBox23.Size = New System.Drawing.Size(194, 22)
@@ -1033,7 +1033,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox24
         '
-        Me.TextBox24.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Troparion2", True))
+        Me.TextBox24.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Troparion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox24.Location = New System.Drawing.Point(890, 240)
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox24.Size = New System.Drawing.Size(194, 22)
@@ -1041,7 +1041,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox25
         '
-        Me.TextBox25.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading6", True))
+        Me.TextBox25.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox25.Location = New System.Drawing.Point(890, 643)
         Me.TextBox25.Name = "TextBox25"
         Me.TextBox25.Size = New System.Drawing.Size(194, 22)
@@ -1049,7 +1049,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox26
         '
-        Me.TextBox26.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Troparion1", True))
+        Me.TextBox26.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Troparion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox26.Location = New System.Drawing.Point(890, 218)
         Me.TextBox26.Name = "TextBox26"
         Me.TextBox26.Size = New System.Drawing.Size(194, 22)
@@ -1057,7 +1057,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox27
         '
-        Me.TextBox27.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading7", True))
+        Me.TextBox27.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading7", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox27.Location = New System.Drawing.Point(890, 665)
         Me.TextBox27.Name = "TextBox27"
         Me.TextBox27.Size = New System.Drawing.Size(194, 22)
@@ -1065,7 +1065,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox28
         '
-        Me.TextBox28.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Isozikon", True))
+        Me.TextBox28.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Isozikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox28.Location = New System.Drawing.Point(890, 196)
         Me.TextBox28.Name = "TextBox28"
         Me.TextBox28.Size = New System.Drawing.Size(194, 22)
@@ -1073,7 +1073,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox29
         '
-        Me.TextBox29.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading8", True))
+        Me.TextBox29.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MvReadingsBindingSource, "mvReading8", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox29.Location = New System.Drawing.Point(890, 687)
         Me.TextBox29.Name = "TextBox29"
         Me.TextBox29.Size = New System.Drawing.Size(194, 22)
@@ -1081,7 +1081,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox30
         '
-        Me.TextBox30.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Antiphons", True))
+        Me.TextBox30.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Antiphons", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox30.Location = New System.Drawing.Point(890, 174)
         Me.TextBox30.Name = "TextBox30"
         Me.TextBox30.Size = New System.Drawing.Size(194, 22)
@@ -1089,7 +1089,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox31
         '
-        Me.TextBox31.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Liturgy Type", True))
+        Me.TextBox31.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Liturgy Type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox31.Location = New System.Drawing.Point(890, 152)
         Me.TextBox31.Name = "TextBox31"
         Me.TextBox31.Size = New System.Drawing.Size(194, 22)
@@ -1097,7 +1097,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox32
         '
-        Me.TextBox32.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Orthros Gospel", True))
+        Me.TextBox32.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Orthros Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox32.Location = New System.Drawing.Point(890, 130)
         Me.TextBox32.Name = "TextBox32"
         Me.TextBox32.Size = New System.Drawing.Size(194, 22)
@@ -1105,7 +1105,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox33
         '
-        Me.TextBox33.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Reference", True))
+        Me.TextBox33.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Reference", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox33.Location = New System.Drawing.Point(890, 64)
         Me.TextBox33.Name = "TextBox33"
         Me.TextBox33.Size = New System.Drawing.Size(50, 22)
@@ -1114,7 +1114,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox34
         '
-        Me.TextBox34.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Class", True))
+        Me.TextBox34.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox34.Location = New System.Drawing.Point(890, 108)
         Me.TextBox34.Name = "TextBox34"
         Me.TextBox34.Size = New System.Drawing.Size(50, 22)
@@ -1123,7 +1123,7 @@ Partial Class BASIC_MENAION
         '
         'TextBox35
         '
-        Me.TextBox35.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Feast", True))
+        Me.TextBox35.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MenaionBindingSource, "M-Feast", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextBox35.Location = New System.Drawing.Point(890, 86)
         Me.TextBox35.Name = "TextBox35"
         Me.TextBox35.Size = New System.Drawing.Size(619, 22)
@@ -1196,7 +1196,7 @@ Partial Class BASIC_MENAION
         '
         'DM_IndexTextBox
         '
-        Me.DM_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Index", True))
+        Me.DM_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Index", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_IndexTextBox.Location = New System.Drawing.Point(1240, 39)
         Me.DM_IndexTextBox.Name = "DM_IndexTextBox"
         Me.DM_IndexTextBox.Size = New System.Drawing.Size(50, 22)
@@ -1210,7 +1210,7 @@ Partial Class BASIC_MENAION
         '
         'DM_AntiphonsTextBox
         '
-        Me.DM_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Antiphons", True))
+        Me.DM_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Antiphons", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_AntiphonsTextBox.Location = New System.Drawing.Point(1240, 174)
         Me.DM_AntiphonsTextBox.Name = "DM_AntiphonsTextBox"
         Me.DM_AntiphonsTextBox.Size = New System.Drawing.Size(269, 22)
@@ -1218,7 +1218,7 @@ Partial Class BASIC_MENAION
         '
         'DM_IsozikonTextBox
         '
-        Me.DM_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Isozikon", True))
+        Me.DM_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Isozikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_IsozikonTextBox.Location = New System.Drawing.Point(1240, 196)
         Me.DM_IsozikonTextBox.Name = "DM_IsozikonTextBox"
         Me.DM_IsozikonTextBox.Size = New System.Drawing.Size(269, 22)
@@ -1226,7 +1226,7 @@ Partial Class BASIC_MENAION
         '
         'DM_Troparion1TextBox
         '
-        Me.DM_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Troparion1", True))
+        Me.DM_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Troparion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_Troparion1TextBox.Location = New System.Drawing.Point(1240, 218)
         Me.DM_Troparion1TextBox.Name = "DM_Troparion1TextBox"
         Me.DM_Troparion1TextBox.Size = New System.Drawing.Size(269, 22)
@@ -1234,7 +1234,7 @@ Partial Class BASIC_MENAION
         '
         'DM_Troparion2TextBox
         '
-        Me.DM_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Troparion2", True))
+        Me.DM_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Troparion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_Troparion2TextBox.Location = New System.Drawing.Point(1240, 240)
         Me.DM_Troparion2TextBox.Name = "DM_Troparion2TextBox"
         Me.DM_Troparion2TextBox.Size = New System.Drawing.Size(269, 22)
@@ -1242,7 +1242,7 @@ Partial Class BASIC_MENAION
         '
         'DM_Troparion3TextBox
         '
-        Me.DM_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Troparion3", True))
+        Me.DM_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Troparion3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_Troparion3TextBox.Location = New System.Drawing.Point(1240, 262)
         Me.DM_Troparion3TextBox.Name = "DM_Troparion3TextBox"
         Me.DM_Troparion3TextBox.Size = New System.Drawing.Size(269, 22)
@@ -1250,7 +1250,7 @@ Partial Class BASIC_MENAION
         '
         'DM_Kondakion1TextBox
         '
-        Me.DM_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Kondakion1", True))
+        Me.DM_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Kondakion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_Kondakion1TextBox.Location = New System.Drawing.Point(1240, 284)
         Me.DM_Kondakion1TextBox.Name = "DM_Kondakion1TextBox"
         Me.DM_Kondakion1TextBox.Size = New System.Drawing.Size(269, 22)
@@ -1258,7 +1258,7 @@ Partial Class BASIC_MENAION
         '
         'DM_Kondakion2TextBox
         '
-        Me.DM_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Kondakion2", True))
+        Me.DM_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Kondakion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_Kondakion2TextBox.Location = New System.Drawing.Point(1240, 306)
         Me.DM_Kondakion2TextBox.Name = "DM_Kondakion2TextBox"
         Me.DM_Kondakion2TextBox.Size = New System.Drawing.Size(269, 22)
@@ -1266,7 +1266,7 @@ Partial Class BASIC_MENAION
         '
         'DM_TrisagionTextBox
         '
-        Me.DM_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Trisagion", True))
+        Me.DM_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Trisagion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_TrisagionTextBox.Location = New System.Drawing.Point(1240, 328)
         Me.DM_TrisagionTextBox.Name = "DM_TrisagionTextBox"
         Me.DM_TrisagionTextBox.Size = New System.Drawing.Size(269, 22)
@@ -1274,7 +1274,7 @@ Partial Class BASIC_MENAION
         '
         'DM_Liturgy_EpistleTextBox
         '
-        Me.DM_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Liturgy Epistle", True))
+        Me.DM_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Liturgy Epistle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_Liturgy_EpistleTextBox.Location = New System.Drawing.Point(1240, 350)
         Me.DM_Liturgy_EpistleTextBox.Name = "DM_Liturgy_EpistleTextBox"
         Me.DM_Liturgy_EpistleTextBox.Size = New System.Drawing.Size(269, 22)
@@ -1282,7 +1282,7 @@ Partial Class BASIC_MENAION
         '
         'DM_Liturgy_GospelTextBox
         '
-        Me.DM_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Liturgy Gospel", True))
+        Me.DM_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Liturgy Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_Liturgy_GospelTextBox.Location = New System.Drawing.Point(1240, 372)
         Me.DM_Liturgy_GospelTextBox.Name = "DM_Liturgy_GospelTextBox"
         Me.DM_Liturgy_GospelTextBox.Size = New System.Drawing.Size(269, 22)
@@ -1290,7 +1290,7 @@ Partial Class BASIC_MENAION
         '
         'DM_HirmosTextBox
         '
-        Me.DM_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Hirmos", True))
+        Me.DM_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Hirmos", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_HirmosTextBox.Location = New System.Drawing.Point(1240, 394)
         Me.DM_HirmosTextBox.Name = "DM_HirmosTextBox"
         Me.DM_HirmosTextBox.Size = New System.Drawing.Size(269, 22)
@@ -1298,7 +1298,7 @@ Partial Class BASIC_MENAION
         '
         'DM_KinonikonTextBox
         '
-        Me.DM_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Kinonikon", True))
+        Me.DM_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Kinonikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_KinonikonTextBox.Location = New System.Drawing.Point(1240, 416)
         Me.DM_KinonikonTextBox.Name = "DM_KinonikonTextBox"
         Me.DM_KinonikonTextBox.Size = New System.Drawing.Size(269, 22)
@@ -1306,7 +1306,7 @@ Partial Class BASIC_MENAION
         '
         'DM_ApolysisTextBox
         '
-        Me.DM_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Apolysis", True))
+        Me.DM_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Apolysis", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_ApolysisTextBox.Location = New System.Drawing.Point(1240, 460)
         Me.DM_ApolysisTextBox.Name = "DM_ApolysisTextBox"
         Me.DM_ApolysisTextBox.Size = New System.Drawing.Size(269, 22)
@@ -1314,7 +1314,7 @@ Partial Class BASIC_MENAION
         '
         'DM_Field1TextBox
         '
-        Me.DM_Field1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Field1", True))
+        Me.DM_Field1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Field1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_Field1TextBox.Location = New System.Drawing.Point(1240, 130)
         Me.DM_Field1TextBox.Name = "DM_Field1TextBox"
         Me.DM_Field1TextBox.Size = New System.Drawing.Size(141, 22)
@@ -1322,7 +1322,7 @@ Partial Class BASIC_MENAION
         '
         'DM_Field2TextBox
         '
-        Me.DM_Field2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Field2", True))
+        Me.DM_Field2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Field2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_Field2TextBox.Location = New System.Drawing.Point(1240, 152)
         Me.DM_Field2TextBox.Name = "DM_Field2TextBox"
         Me.DM_Field2TextBox.Size = New System.Drawing.Size(200, 22)
@@ -1330,7 +1330,7 @@ Partial Class BASIC_MENAION
         '
         'DM_Field3TextBox
         '
-        Me.DM_Field3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Field3", True))
+        Me.DM_Field3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedMenaionBindingSource, "dM-Field3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DM_Field3TextBox.Location = New System.Drawing.Point(1240, 515)
         Me.DM_Field3TextBox.Name = "DM_Field3TextBox"
         Me.DM_Field3TextBox.Size = New System.Drawing.Size(185, 22)

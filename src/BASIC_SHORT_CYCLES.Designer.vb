@@ -853,7 +853,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'OCTO_IndexTextBox
         '
-        Me.OCTO_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Index", True))
+        Me.OCTO_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Index", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OCTO_IndexTextBox.Location = New System.Drawing.Point(1165, 101)
         Me.OCTO_IndexTextBox.Name = "OCTO_IndexTextBox"
         Me.OCTO_IndexTextBox.Size = New System.Drawing.Size(55, 22)
@@ -861,7 +861,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'OCTO_TroparionTextBox
         '
-        Me.OCTO_TroparionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Troparion", True))
+        Me.OCTO_TroparionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Troparion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OCTO_TroparionTextBox.Location = New System.Drawing.Point(1165, 129)
         Me.OCTO_TroparionTextBox.Name = "OCTO_TroparionTextBox"
         Me.OCTO_TroparionTextBox.Size = New System.Drawing.Size(411, 22)
@@ -869,7 +869,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'OCTO_HypacoiTextBox
         '
-        Me.OCTO_HypacoiTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Hypacoi", True))
+        Me.OCTO_HypacoiTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Hypacoi", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OCTO_HypacoiTextBox.Location = New System.Drawing.Point(1165, 157)
         Me.OCTO_HypacoiTextBox.Name = "OCTO_HypacoiTextBox"
         Me.OCTO_HypacoiTextBox.Size = New System.Drawing.Size(411, 22)
@@ -877,7 +877,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'OCTO_TheotokionTextBox
         '
-        Me.OCTO_TheotokionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Theotokion", True))
+        Me.OCTO_TheotokionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Theotokion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OCTO_TheotokionTextBox.Location = New System.Drawing.Point(1165, 185)
         Me.OCTO_TheotokionTextBox.Name = "OCTO_TheotokionTextBox"
         Me.OCTO_TheotokionTextBox.Size = New System.Drawing.Size(411, 22)
@@ -885,7 +885,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'OCTO_KondakionTextBox
         '
-        Me.OCTO_KondakionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Kondakion", True))
+        Me.OCTO_KondakionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Kondakion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OCTO_KondakionTextBox.Location = New System.Drawing.Point(1165, 213)
         Me.OCTO_KondakionTextBox.Name = "OCTO_KondakionTextBox"
         Me.OCTO_KondakionTextBox.Size = New System.Drawing.Size(411, 22)
@@ -893,7 +893,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'OCTO_ProkimenonTextBox
         '
-        Me.OCTO_ProkimenonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Prokimenon", True))
+        Me.OCTO_ProkimenonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Prokimenon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OCTO_ProkimenonTextBox.Location = New System.Drawing.Point(1165, 241)
         Me.OCTO_ProkimenonTextBox.Name = "OCTO_ProkimenonTextBox"
         Me.OCTO_ProkimenonTextBox.Size = New System.Drawing.Size(411, 22)
@@ -901,7 +901,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'OCTO_AlleluiaTextBox
         '
-        Me.OCTO_AlleluiaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Alleluia", True))
+        Me.OCTO_AlleluiaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Alleluia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OCTO_AlleluiaTextBox.Location = New System.Drawing.Point(1165, 269)
         Me.OCTO_AlleluiaTextBox.Name = "OCTO_AlleluiaTextBox"
         Me.OCTO_AlleluiaTextBox.Size = New System.Drawing.Size(411, 22)
@@ -909,7 +909,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'OCTO_KinonikonTextBox
         '
-        Me.OCTO_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Kinonikon", True))
+        Me.OCTO_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Kinonikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OCTO_KinonikonTextBox.Location = New System.Drawing.Point(1165, 297)
         Me.OCTO_KinonikonTextBox.Name = "OCTO_KinonikonTextBox"
         Me.OCTO_KinonikonTextBox.Size = New System.Drawing.Size(411, 22)
@@ -917,7 +917,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'OCTO_ApolysisTextBox
         '
-        Me.OCTO_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Apolysis", True))
+        Me.OCTO_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-Apolysis", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OCTO_ApolysisTextBox.Location = New System.Drawing.Point(1165, 325)
         Me.OCTO_ApolysisTextBox.Name = "OCTO_ApolysisTextBox"
         Me.OCTO_ApolysisTextBox.Size = New System.Drawing.Size(411, 22)
@@ -925,7 +925,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'OCTO_TroparionTextTextBox
         '
-        Me.OCTO_TroparionTextTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-TroparionText", True))
+        Me.OCTO_TroparionTextTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-TroparionText", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OCTO_TroparionTextTextBox.Location = New System.Drawing.Point(1165, 353)
         Me.OCTO_TroparionTextTextBox.Name = "OCTO_TroparionTextTextBox"
         Me.OCTO_TroparionTextTextBox.Size = New System.Drawing.Size(411, 22)
@@ -933,7 +933,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'OCTO_AntiphonsTEXTTextBox
         '
-        Me.OCTO_AntiphonsTEXTTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-AntiphonsTEXT", True))
+        Me.OCTO_AntiphonsTEXTTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-AntiphonsTEXT", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OCTO_AntiphonsTEXTTextBox.Location = New System.Drawing.Point(1165, 381)
         Me.OCTO_AntiphonsTEXTTextBox.Name = "OCTO_AntiphonsTEXTTextBox"
         Me.OCTO_AntiphonsTEXTTextBox.Size = New System.Drawing.Size(411, 22)
@@ -941,7 +941,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'OCTO_AntiphonsPRAYERTextBox
         '
-        Me.OCTO_AntiphonsPRAYERTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-AntiphonsPRAYER", True))
+        Me.OCTO_AntiphonsPRAYERTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OCTOECHOSBindingSource, "OCTO-AntiphonsPRAYER", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OCTO_AntiphonsPRAYERTextBox.Location = New System.Drawing.Point(1165, 409)
         Me.OCTO_AntiphonsPRAYERTextBox.Name = "OCTO_AntiphonsPRAYERTextBox"
         Me.OCTO_AntiphonsPRAYERTextBox.Size = New System.Drawing.Size(411, 22)
@@ -958,7 +958,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'EO_IndexTextBox
         '
-        Me.EO_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EothenaBindingSource, "EO-Index", True))
+        Me.EO_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EothenaBindingSource, "EO-Index", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.EO_IndexTextBox.Location = New System.Drawing.Point(1165, 585)
         Me.EO_IndexTextBox.Name = "EO_IndexTextBox"
         Me.EO_IndexTextBox.Size = New System.Drawing.Size(55, 22)
@@ -966,7 +966,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'EO_ReferenceTextBox
         '
-        Me.EO_ReferenceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EothenaBindingSource, "EO-Reference", True))
+        Me.EO_ReferenceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EothenaBindingSource, "EO-Reference", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.EO_ReferenceTextBox.Location = New System.Drawing.Point(1165, 613)
         Me.EO_ReferenceTextBox.Name = "EO_ReferenceTextBox"
         Me.EO_ReferenceTextBox.Size = New System.Drawing.Size(55, 22)
@@ -974,7 +974,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'EO_Orthros_GospelTextBox
         '
-        Me.EO_Orthros_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EothenaBindingSource, "EO-Orthros Gospel", True))
+        Me.EO_Orthros_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EothenaBindingSource, "EO-Orthros Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.EO_Orthros_GospelTextBox.Location = New System.Drawing.Point(1165, 641)
         Me.EO_Orthros_GospelTextBox.Name = "EO_Orthros_GospelTextBox"
         Me.EO_Orthros_GospelTextBox.Size = New System.Drawing.Size(411, 22)
@@ -982,7 +982,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'EO_Orthros_Gospel_TextTextBox
         '
-        Me.EO_Orthros_Gospel_TextTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EothenaBindingSource, "EO-Orthros Gospel Text", True))
+        Me.EO_Orthros_Gospel_TextTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EothenaBindingSource, "EO-Orthros Gospel Text", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.EO_Orthros_Gospel_TextTextBox.Location = New System.Drawing.Point(1165, 669)
         Me.EO_Orthros_Gospel_TextTextBox.Name = "EO_Orthros_Gospel_TextTextBox"
         Me.EO_Orthros_Gospel_TextTextBox.Size = New System.Drawing.Size(411, 22)
@@ -999,7 +999,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_IndexTextBox
         '
-        Me.D_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Index", True))
+        Me.D_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Index", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_IndexTextBox.Location = New System.Drawing.Point(160, 65)
         Me.D_IndexTextBox.Name = "D_IndexTextBox"
         Me.D_IndexTextBox.Size = New System.Drawing.Size(55, 22)
@@ -1007,7 +1007,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_ReferenceTextBox
         '
-        Me.D_ReferenceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Reference", True))
+        Me.D_ReferenceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Reference", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_ReferenceTextBox.Location = New System.Drawing.Point(160, 93)
         Me.D_ReferenceTextBox.Name = "D_ReferenceTextBox"
         Me.D_ReferenceTextBox.Size = New System.Drawing.Size(55, 22)
@@ -1015,7 +1015,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_Antiphons_PrayerTextBox
         '
-        Me.D_Antiphons_PrayerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Antiphons Prayer", True))
+        Me.D_Antiphons_PrayerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Antiphons Prayer", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_Antiphons_PrayerTextBox.Location = New System.Drawing.Point(160, 121)
         Me.D_Antiphons_PrayerTextBox.Name = "D_Antiphons_PrayerTextBox"
         Me.D_Antiphons_PrayerTextBox.Size = New System.Drawing.Size(234, 22)
@@ -1023,7 +1023,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_AntiphonsTextBox
         '
-        Me.D_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Antiphons", True))
+        Me.D_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Antiphons", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_AntiphonsTextBox.Location = New System.Drawing.Point(160, 149)
         Me.D_AntiphonsTextBox.Name = "D_AntiphonsTextBox"
         Me.D_AntiphonsTextBox.Size = New System.Drawing.Size(234, 22)
@@ -1031,7 +1031,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_IsozikonTextBox
         '
-        Me.D_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Isozikon", True))
+        Me.D_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Isozikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_IsozikonTextBox.Location = New System.Drawing.Point(160, 177)
         Me.D_IsozikonTextBox.Name = "D_IsozikonTextBox"
         Me.D_IsozikonTextBox.Size = New System.Drawing.Size(234, 22)
@@ -1039,7 +1039,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_Troparion1TextBox
         '
-        Me.D_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Troparion1", True))
+        Me.D_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Troparion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_Troparion1TextBox.Location = New System.Drawing.Point(160, 205)
         Me.D_Troparion1TextBox.Name = "D_Troparion1TextBox"
         Me.D_Troparion1TextBox.Size = New System.Drawing.Size(234, 22)
@@ -1047,7 +1047,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_Troparion2TextBox
         '
-        Me.D_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Troparion2", True))
+        Me.D_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Troparion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_Troparion2TextBox.Location = New System.Drawing.Point(160, 233)
         Me.D_Troparion2TextBox.Name = "D_Troparion2TextBox"
         Me.D_Troparion2TextBox.Size = New System.Drawing.Size(234, 22)
@@ -1055,7 +1055,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_TheotokionTextBox
         '
-        Me.D_TheotokionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Theotokion", True))
+        Me.D_TheotokionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Theotokion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_TheotokionTextBox.Location = New System.Drawing.Point(160, 261)
         Me.D_TheotokionTextBox.Name = "D_TheotokionTextBox"
         Me.D_TheotokionTextBox.Size = New System.Drawing.Size(234, 22)
@@ -1063,7 +1063,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_Kondakion1TextBox
         '
-        Me.D_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Kondakion1", True))
+        Me.D_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Kondakion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_Kondakion1TextBox.Location = New System.Drawing.Point(160, 289)
         Me.D_Kondakion1TextBox.Name = "D_Kondakion1TextBox"
         Me.D_Kondakion1TextBox.Size = New System.Drawing.Size(234, 22)
@@ -1071,7 +1071,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_Kondakion2TextBox
         '
-        Me.D_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Kondakion2", True))
+        Me.D_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Kondakion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_Kondakion2TextBox.Location = New System.Drawing.Point(160, 317)
         Me.D_Kondakion2TextBox.Name = "D_Kondakion2TextBox"
         Me.D_Kondakion2TextBox.Size = New System.Drawing.Size(234, 22)
@@ -1079,7 +1079,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_TrisagionTextBox
         '
-        Me.D_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Trisagion", True))
+        Me.D_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Trisagion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_TrisagionTextBox.Location = New System.Drawing.Point(160, 345)
         Me.D_TrisagionTextBox.Name = "D_TrisagionTextBox"
         Me.D_TrisagionTextBox.Size = New System.Drawing.Size(234, 22)
@@ -1087,7 +1087,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_ProkimenonTextBox
         '
-        Me.D_ProkimenonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Prokimenon", True))
+        Me.D_ProkimenonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Prokimenon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_ProkimenonTextBox.Location = New System.Drawing.Point(160, 373)
         Me.D_ProkimenonTextBox.Name = "D_ProkimenonTextBox"
         Me.D_ProkimenonTextBox.Size = New System.Drawing.Size(234, 22)
@@ -1095,7 +1095,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_Liturgy_EpistleTextBox
         '
-        Me.D_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Liturgy Epistle", True))
+        Me.D_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Liturgy Epistle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_Liturgy_EpistleTextBox.Location = New System.Drawing.Point(160, 401)
         Me.D_Liturgy_EpistleTextBox.Name = "D_Liturgy_EpistleTextBox"
         Me.D_Liturgy_EpistleTextBox.Size = New System.Drawing.Size(234, 22)
@@ -1103,7 +1103,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_AlleluiaTextBox
         '
-        Me.D_AlleluiaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Alleluia", True))
+        Me.D_AlleluiaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Alleluia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_AlleluiaTextBox.Location = New System.Drawing.Point(160, 429)
         Me.D_AlleluiaTextBox.Name = "D_AlleluiaTextBox"
         Me.D_AlleluiaTextBox.Size = New System.Drawing.Size(234, 22)
@@ -1111,7 +1111,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_Liturgy_GospelTextBox
         '
-        Me.D_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Liturgy Gospel", True))
+        Me.D_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Liturgy Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_Liturgy_GospelTextBox.Location = New System.Drawing.Point(160, 457)
         Me.D_Liturgy_GospelTextBox.Name = "D_Liturgy_GospelTextBox"
         Me.D_Liturgy_GospelTextBox.Size = New System.Drawing.Size(234, 22)
@@ -1119,7 +1119,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_HirmosTextBox
         '
-        Me.D_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Hirmos", True))
+        Me.D_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Hirmos", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_HirmosTextBox.Location = New System.Drawing.Point(160, 485)
         Me.D_HirmosTextBox.Name = "D_HirmosTextBox"
         Me.D_HirmosTextBox.Size = New System.Drawing.Size(234, 22)
@@ -1127,7 +1127,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_KinonikonTextBox
         '
-        Me.D_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Kinonikon", True))
+        Me.D_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Kinonikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_KinonikonTextBox.Location = New System.Drawing.Point(160, 513)
         Me.D_KinonikonTextBox.Name = "D_KinonikonTextBox"
         Me.D_KinonikonTextBox.Size = New System.Drawing.Size(234, 22)
@@ -1135,7 +1135,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_Post_CommunionTextBox
         '
-        Me.D_Post_CommunionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Post Communion", True))
+        Me.D_Post_CommunionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Post Communion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_Post_CommunionTextBox.Location = New System.Drawing.Point(160, 541)
         Me.D_Post_CommunionTextBox.Name = "D_Post_CommunionTextBox"
         Me.D_Post_CommunionTextBox.Size = New System.Drawing.Size(234, 22)
@@ -1143,7 +1143,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'D_ApolysisTextBox
         '
-        Me.D_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Apolysis", True))
+        Me.D_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DailyBindingSource, "D-Apolysis", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.D_ApolysisTextBox.Location = New System.Drawing.Point(160, 569)
         Me.D_ApolysisTextBox.Name = "D_ApolysisTextBox"
         Me.D_ApolysisTextBox.Size = New System.Drawing.Size(234, 22)
@@ -1160,7 +1160,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_IndexTextBox
         '
-        Me.DD_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Index", True))
+        Me.DD_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Index", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_IndexTextBox.Location = New System.Drawing.Point(547, 65)
         Me.DD_IndexTextBox.Name = "DD_IndexTextBox"
         Me.DD_IndexTextBox.Size = New System.Drawing.Size(55, 22)
@@ -1168,7 +1168,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_Antiphons_PrayerTextBox
         '
-        Me.DD_Antiphons_PrayerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Antiphons Prayer", True))
+        Me.DD_Antiphons_PrayerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Antiphons Prayer", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_Antiphons_PrayerTextBox.Location = New System.Drawing.Point(547, 121)
         Me.DD_Antiphons_PrayerTextBox.Name = "DD_Antiphons_PrayerTextBox"
         Me.DD_Antiphons_PrayerTextBox.Size = New System.Drawing.Size(411, 22)
@@ -1176,7 +1176,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_AntiphonsTextBox
         '
-        Me.DD_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Antiphons", True))
+        Me.DD_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Antiphons", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_AntiphonsTextBox.Location = New System.Drawing.Point(547, 149)
         Me.DD_AntiphonsTextBox.Name = "DD_AntiphonsTextBox"
         Me.DD_AntiphonsTextBox.Size = New System.Drawing.Size(411, 22)
@@ -1184,7 +1184,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_IsozikonTextBox
         '
-        Me.DD_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Isozikon", True))
+        Me.DD_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Isozikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_IsozikonTextBox.Location = New System.Drawing.Point(547, 177)
         Me.DD_IsozikonTextBox.Name = "DD_IsozikonTextBox"
         Me.DD_IsozikonTextBox.Size = New System.Drawing.Size(411, 22)
@@ -1192,7 +1192,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_Troparion1TextBox
         '
-        Me.DD_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Troparion1", True))
+        Me.DD_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Troparion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_Troparion1TextBox.Location = New System.Drawing.Point(547, 205)
         Me.DD_Troparion1TextBox.Name = "DD_Troparion1TextBox"
         Me.DD_Troparion1TextBox.Size = New System.Drawing.Size(411, 22)
@@ -1200,7 +1200,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_Troparion2TextBox
         '
-        Me.DD_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Troparion2", True))
+        Me.DD_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Troparion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_Troparion2TextBox.Location = New System.Drawing.Point(547, 233)
         Me.DD_Troparion2TextBox.Name = "DD_Troparion2TextBox"
         Me.DD_Troparion2TextBox.Size = New System.Drawing.Size(411, 22)
@@ -1208,7 +1208,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_TheotokionTextBox
         '
-        Me.DD_TheotokionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Theotokion", True))
+        Me.DD_TheotokionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Theotokion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_TheotokionTextBox.Location = New System.Drawing.Point(547, 261)
         Me.DD_TheotokionTextBox.Name = "DD_TheotokionTextBox"
         Me.DD_TheotokionTextBox.Size = New System.Drawing.Size(411, 22)
@@ -1216,7 +1216,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_Kondakion1TextBox
         '
-        Me.DD_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Kondakion1", True))
+        Me.DD_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Kondakion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_Kondakion1TextBox.Location = New System.Drawing.Point(547, 289)
         Me.DD_Kondakion1TextBox.Name = "DD_Kondakion1TextBox"
         Me.DD_Kondakion1TextBox.Size = New System.Drawing.Size(411, 22)
@@ -1224,7 +1224,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_Kondakion2TextBox
         '
-        Me.DD_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Kondakion2", True))
+        Me.DD_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Kondakion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_Kondakion2TextBox.Location = New System.Drawing.Point(547, 317)
         Me.DD_Kondakion2TextBox.Name = "DD_Kondakion2TextBox"
         Me.DD_Kondakion2TextBox.Size = New System.Drawing.Size(411, 22)
@@ -1232,7 +1232,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_TrisagionTextBox
         '
-        Me.DD_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Trisagion", True))
+        Me.DD_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Trisagion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_TrisagionTextBox.Location = New System.Drawing.Point(547, 345)
         Me.DD_TrisagionTextBox.Name = "DD_TrisagionTextBox"
         Me.DD_TrisagionTextBox.Size = New System.Drawing.Size(411, 22)
@@ -1240,7 +1240,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_ProkimenonTextBox
         '
-        Me.DD_ProkimenonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Prokimenon", True))
+        Me.DD_ProkimenonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Prokimenon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_ProkimenonTextBox.Location = New System.Drawing.Point(547, 373)
         Me.DD_ProkimenonTextBox.Name = "DD_ProkimenonTextBox"
         Me.DD_ProkimenonTextBox.Size = New System.Drawing.Size(411, 22)
@@ -1248,7 +1248,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_Liturgy_EpistleTextBox
         '
-        Me.DD_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Liturgy Epistle", True))
+        Me.DD_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Liturgy Epistle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_Liturgy_EpistleTextBox.Location = New System.Drawing.Point(547, 401)
         Me.DD_Liturgy_EpistleTextBox.Name = "DD_Liturgy_EpistleTextBox"
         Me.DD_Liturgy_EpistleTextBox.Size = New System.Drawing.Size(411, 22)
@@ -1256,7 +1256,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_AlleluiaTextBox
         '
-        Me.DD_AlleluiaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Alleluia", True))
+        Me.DD_AlleluiaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Alleluia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_AlleluiaTextBox.Location = New System.Drawing.Point(547, 429)
         Me.DD_AlleluiaTextBox.Name = "DD_AlleluiaTextBox"
         Me.DD_AlleluiaTextBox.Size = New System.Drawing.Size(411, 22)
@@ -1264,7 +1264,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_Liturgy_GospelTextBox
         '
-        Me.DD_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Liturgy Gospel", True))
+        Me.DD_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Liturgy Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_Liturgy_GospelTextBox.Location = New System.Drawing.Point(547, 457)
         Me.DD_Liturgy_GospelTextBox.Name = "DD_Liturgy_GospelTextBox"
         Me.DD_Liturgy_GospelTextBox.Size = New System.Drawing.Size(411, 22)
@@ -1272,7 +1272,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_HirmosTextBox
         '
-        Me.DD_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Hirmos", True))
+        Me.DD_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Hirmos", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_HirmosTextBox.Location = New System.Drawing.Point(547, 485)
         Me.DD_HirmosTextBox.Name = "DD_HirmosTextBox"
         Me.DD_HirmosTextBox.Size = New System.Drawing.Size(411, 22)
@@ -1280,7 +1280,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_KinonikonTextBox
         '
-        Me.DD_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Kinonikon", True))
+        Me.DD_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Kinonikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_KinonikonTextBox.Location = New System.Drawing.Point(547, 513)
         Me.DD_KinonikonTextBox.Name = "DD_KinonikonTextBox"
         Me.DD_KinonikonTextBox.Size = New System.Drawing.Size(411, 22)
@@ -1288,7 +1288,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_Post_CommunionTextBox
         '
-        Me.DD_Post_CommunionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Post Communion", True))
+        Me.DD_Post_CommunionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Post Communion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_Post_CommunionTextBox.Location = New System.Drawing.Point(547, 541)
         Me.DD_Post_CommunionTextBox.Name = "DD_Post_CommunionTextBox"
         Me.DD_Post_CommunionTextBox.Size = New System.Drawing.Size(411, 22)
@@ -1296,7 +1296,7 @@ Partial Class BASIC_SHORT_CYCLES
         '
         'DD_ApolysisTextBox
         '
-        Me.DD_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Apolysis", True))
+        Me.DD_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedDailyBindingSource, "dD-Apolysis", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DD_ApolysisTextBox.Location = New System.Drawing.Point(547, 569)
         Me.DD_ApolysisTextBox.Name = "DD_ApolysisTextBox"
         Me.DD_ApolysisTextBox.Size = New System.Drawing.Size(411, 22)

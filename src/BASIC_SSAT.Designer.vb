@@ -770,7 +770,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_IndexTextBox
         '
-        Me.SSAT_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Index", True))
+        Me.SSAT_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Index", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_IndexTextBox.Location = New System.Drawing.Point(208, 252)
         Me.SSAT_IndexTextBox.Name = "SSAT_IndexTextBox"
         Me.SSAT_IndexTextBox.Size = New System.Drawing.Size(50, 22)
@@ -779,7 +779,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_ReferenceTextBox
         '
-        Me.SSAT_ReferenceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Reference", True))
+        Me.SSAT_ReferenceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Reference", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_ReferenceTextBox.Location = New System.Drawing.Point(208, 274)
         Me.SSAT_ReferenceTextBox.Name = "SSAT_ReferenceTextBox"
         Me.SSAT_ReferenceTextBox.Size = New System.Drawing.Size(50, 22)
@@ -788,7 +788,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_FeastTextBox
         '
-        Me.SSAT_FeastTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Feast", True))
+        Me.SSAT_FeastTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Feast", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_FeastTextBox.Location = New System.Drawing.Point(208, 296)
         Me.SSAT_FeastTextBox.Name = "SSAT_FeastTextBox"
         Me.SSAT_FeastTextBox.Size = New System.Drawing.Size(635, 22)
@@ -796,7 +796,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_ClassTextBox
         '
-        Me.SSAT_ClassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Class", True))
+        Me.SSAT_ClassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_ClassTextBox.Location = New System.Drawing.Point(208, 318)
         Me.SSAT_ClassTextBox.Name = "SSAT_ClassTextBox"
         Me.SSAT_ClassTextBox.Size = New System.Drawing.Size(50, 22)
@@ -805,7 +805,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_Orthros_GospelTextBox
         '
-        Me.SSAT_Orthros_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Orthros Gospel", True))
+        Me.SSAT_Orthros_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Orthros Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_Orthros_GospelTextBox.Location = New System.Drawing.Point(208, 340)
         Me.SSAT_Orthros_GospelTextBox.Name = "SSAT_Orthros_GospelTextBox"
         Me.SSAT_Orthros_GospelTextBox.Size = New System.Drawing.Size(50, 22)
@@ -814,7 +814,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_Liturgy_TypeTextBox
         '
-        Me.SSAT_Liturgy_TypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Liturgy Type", True))
+        Me.SSAT_Liturgy_TypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Liturgy Type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_Liturgy_TypeTextBox.Location = New System.Drawing.Point(208, 362)
         Me.SSAT_Liturgy_TypeTextBox.Name = "SSAT_Liturgy_TypeTextBox"
         Me.SSAT_Liturgy_TypeTextBox.Size = New System.Drawing.Size(171, 22)
@@ -822,7 +822,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_AntiphonsTextBox
         '
-        Me.SSAT_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Antiphons", True))
+        Me.SSAT_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Antiphons", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_AntiphonsTextBox.Location = New System.Drawing.Point(208, 384)
         Me.SSAT_AntiphonsTextBox.Name = "SSAT_AntiphonsTextBox"
         Me.SSAT_AntiphonsTextBox.Size = New System.Drawing.Size(171, 22)
@@ -830,7 +830,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_IsozikonTextBox
         '
-        Me.SSAT_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Isozikon", True))
+        Me.SSAT_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Isozikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_IsozikonTextBox.Location = New System.Drawing.Point(208, 406)
         Me.SSAT_IsozikonTextBox.Name = "SSAT_IsozikonTextBox"
         Me.SSAT_IsozikonTextBox.Size = New System.Drawing.Size(171, 22)
@@ -838,7 +838,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_Troparion1TextBox
         '
-        Me.SSAT_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Troparion1", True))
+        Me.SSAT_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Troparion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_Troparion1TextBox.Location = New System.Drawing.Point(208, 428)
         Me.SSAT_Troparion1TextBox.Name = "SSAT_Troparion1TextBox"
         Me.SSAT_Troparion1TextBox.Size = New System.Drawing.Size(171, 22)
@@ -846,7 +846,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_Troparion2TextBox
         '
-        Me.SSAT_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Troparion2", True))
+        Me.SSAT_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Troparion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_Troparion2TextBox.Location = New System.Drawing.Point(208, 450)
         Me.SSAT_Troparion2TextBox.Name = "SSAT_Troparion2TextBox"
         Me.SSAT_Troparion2TextBox.Size = New System.Drawing.Size(171, 22)
@@ -854,7 +854,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_Troparion3TextBox
         '
-        Me.SSAT_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Troparion3", True))
+        Me.SSAT_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Troparion3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_Troparion3TextBox.Location = New System.Drawing.Point(208, 472)
         Me.SSAT_Troparion3TextBox.Name = "SSAT_Troparion3TextBox"
         Me.SSAT_Troparion3TextBox.Size = New System.Drawing.Size(171, 22)
@@ -862,7 +862,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_Kondakion1TextBox
         '
-        Me.SSAT_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Kondakion1", True))
+        Me.SSAT_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Kondakion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_Kondakion1TextBox.Location = New System.Drawing.Point(208, 494)
         Me.SSAT_Kondakion1TextBox.Name = "SSAT_Kondakion1TextBox"
         Me.SSAT_Kondakion1TextBox.Size = New System.Drawing.Size(171, 22)
@@ -870,7 +870,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_Kondakion2TextBox
         '
-        Me.SSAT_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Kondakion2", True))
+        Me.SSAT_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Kondakion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_Kondakion2TextBox.Location = New System.Drawing.Point(208, 516)
         Me.SSAT_Kondakion2TextBox.Name = "SSAT_Kondakion2TextBox"
         Me.SSAT_Kondakion2TextBox.Size = New System.Drawing.Size(171, 22)
@@ -878,7 +878,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_TrisagionTextBox
         '
-        Me.SSAT_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Trisagion", True))
+        Me.SSAT_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Trisagion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_TrisagionTextBox.Location = New System.Drawing.Point(208, 538)
         Me.SSAT_TrisagionTextBox.Name = "SSAT_TrisagionTextBox"
         Me.SSAT_TrisagionTextBox.Size = New System.Drawing.Size(171, 22)
@@ -886,7 +886,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_Liturgy_EpistleTextBox
         '
-        Me.SSAT_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Liturgy Epistle", True))
+        Me.SSAT_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Liturgy Epistle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_Liturgy_EpistleTextBox.Location = New System.Drawing.Point(208, 560)
         Me.SSAT_Liturgy_EpistleTextBox.Name = "SSAT_Liturgy_EpistleTextBox"
         Me.SSAT_Liturgy_EpistleTextBox.Size = New System.Drawing.Size(171, 22)
@@ -894,7 +894,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_Liturgy_GospelTextBox
         '
-        Me.SSAT_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Liturgy Gospel", True))
+        Me.SSAT_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Liturgy Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_Liturgy_GospelTextBox.Location = New System.Drawing.Point(208, 582)
         Me.SSAT_Liturgy_GospelTextBox.Name = "SSAT_Liturgy_GospelTextBox"
         Me.SSAT_Liturgy_GospelTextBox.Size = New System.Drawing.Size(171, 22)
@@ -902,7 +902,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_HirmosTextBox
         '
-        Me.SSAT_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Hirmos", True))
+        Me.SSAT_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Hirmos", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_HirmosTextBox.Location = New System.Drawing.Point(208, 604)
         Me.SSAT_HirmosTextBox.Name = "SSAT_HirmosTextBox"
         Me.SSAT_HirmosTextBox.Size = New System.Drawing.Size(171, 22)
@@ -910,7 +910,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_KinonikonTextBox
         '
-        Me.SSAT_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Kinonikon", True))
+        Me.SSAT_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Kinonikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_KinonikonTextBox.Location = New System.Drawing.Point(208, 626)
         Me.SSAT_KinonikonTextBox.Name = "SSAT_KinonikonTextBox"
         Me.SSAT_KinonikonTextBox.Size = New System.Drawing.Size(171, 22)
@@ -918,7 +918,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_Post_CommunionTextBox
         '
-        Me.SSAT_Post_CommunionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Post Communion", True))
+        Me.SSAT_Post_CommunionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Post Communion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_Post_CommunionTextBox.Location = New System.Drawing.Point(208, 648)
         Me.SSAT_Post_CommunionTextBox.Name = "SSAT_Post_CommunionTextBox"
         Me.SSAT_Post_CommunionTextBox.Size = New System.Drawing.Size(171, 22)
@@ -926,7 +926,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_ApolysisTextBox
         '
-        Me.SSAT_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Apolysis", True))
+        Me.SSAT_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Apolysis", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_ApolysisTextBox.Location = New System.Drawing.Point(208, 670)
         Me.SSAT_ApolysisTextBox.Name = "SSAT_ApolysisTextBox"
         Me.SSAT_ApolysisTextBox.Size = New System.Drawing.Size(171, 22)
@@ -934,7 +934,7 @@ Partial Class BASIC_SSAT
         '
         'SSAT_Special_BlessingsTextBox
         '
-        Me.SSAT_Special_BlessingsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Special Blessings", True))
+        Me.SSAT_Special_BlessingsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSaturdayBindingSource, "SSAT-Special Blessings", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSAT_Special_BlessingsTextBox.Location = New System.Drawing.Point(208, 692)
         Me.SSAT_Special_BlessingsTextBox.Name = "SSAT_Special_BlessingsTextBox"
         Me.SSAT_Special_BlessingsTextBox.Size = New System.Drawing.Size(171, 22)
@@ -942,7 +942,7 @@ Partial Class BASIC_SSAT
         '
         'SStIndexTextBox
         '
-        Me.SStIndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStIndex", True))
+        Me.SStIndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStIndex", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SStIndexTextBox.Location = New System.Drawing.Point(903, 43)
         Me.SStIndexTextBox.Name = "SStIndexTextBox"
         Me.SStIndexTextBox.Size = New System.Drawing.Size(49, 22)
@@ -951,7 +951,7 @@ Partial Class BASIC_SSAT
         '
         'SStReading1TextBox
         '
-        Me.SStReading1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading1", True))
+        Me.SStReading1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SStReading1TextBox.Location = New System.Drawing.Point(903, 65)
         Me.SStReading1TextBox.Name = "SStReading1TextBox"
         Me.SStReading1TextBox.Size = New System.Drawing.Size(400, 22)
@@ -959,7 +959,7 @@ Partial Class BASIC_SSAT
         '
         'SStReading2TextBox
         '
-        Me.SStReading2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading2", True))
+        Me.SStReading2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SStReading2TextBox.Location = New System.Drawing.Point(903, 87)
         Me.SStReading2TextBox.Name = "SStReading2TextBox"
         Me.SStReading2TextBox.Size = New System.Drawing.Size(400, 22)
@@ -967,7 +967,7 @@ Partial Class BASIC_SSAT
         '
         'SStReading3TextBox
         '
-        Me.SStReading3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading3", True))
+        Me.SStReading3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SStReading3TextBox.Location = New System.Drawing.Point(903, 109)
         Me.SStReading3TextBox.Name = "SStReading3TextBox"
         Me.SStReading3TextBox.Size = New System.Drawing.Size(400, 22)
@@ -975,7 +975,7 @@ Partial Class BASIC_SSAT
         '
         'SStReading4TextBox
         '
-        Me.SStReading4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading4", True))
+        Me.SStReading4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SStReading4TextBox.Location = New System.Drawing.Point(903, 131)
         Me.SStReading4TextBox.Name = "SStReading4TextBox"
         Me.SStReading4TextBox.Size = New System.Drawing.Size(400, 22)
@@ -983,7 +983,7 @@ Partial Class BASIC_SSAT
         '
         'SStReading5TextBox
         '
-        Me.SStReading5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading5", True))
+        Me.SStReading5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SStReading5TextBox.Location = New System.Drawing.Point(903, 153)
         Me.SStReading5TextBox.Name = "SStReading5TextBox"
         Me.SStReading5TextBox.Size = New System.Drawing.Size(400, 22)
@@ -991,7 +991,7 @@ Partial Class BASIC_SSAT
         '
         'SStReading6TextBox
         '
-        Me.SStReading6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading6", True))
+        Me.SStReading6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SStReading6TextBox.Location = New System.Drawing.Point(903, 175)
         Me.SStReading6TextBox.Name = "SStReading6TextBox"
         Me.SStReading6TextBox.Size = New System.Drawing.Size(400, 22)
@@ -999,7 +999,7 @@ Partial Class BASIC_SSAT
         '
         'SStReading7TextBox
         '
-        Me.SStReading7TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading7", True))
+        Me.SStReading7TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading7", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SStReading7TextBox.Location = New System.Drawing.Point(903, 197)
         Me.SStReading7TextBox.Name = "SStReading7TextBox"
         Me.SStReading7TextBox.Size = New System.Drawing.Size(400, 22)
@@ -1007,7 +1007,7 @@ Partial Class BASIC_SSAT
         '
         'SStReading8TextBox
         '
-        Me.SStReading8TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading8", True))
+        Me.SStReading8TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading8", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SStReading8TextBox.Location = New System.Drawing.Point(903, 219)
         Me.SStReading8TextBox.Name = "SStReading8TextBox"
         Me.SStReading8TextBox.Size = New System.Drawing.Size(400, 22)
@@ -1015,7 +1015,7 @@ Partial Class BASIC_SSAT
         '
         'SStReading9TextBox
         '
-        Me.SStReading9TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading9", True))
+        Me.SStReading9TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SStReadingsBindingSource, "SStReading9", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SStReading9TextBox.Location = New System.Drawing.Point(903, 241)
         Me.SStReading9TextBox.Name = "SStReading9TextBox"
         Me.SStReading9TextBox.Size = New System.Drawing.Size(400, 22)
@@ -1023,7 +1023,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_IndexTextBox
         '
-        Me.DSt_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Index", True))
+        Me.DSt_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Index", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_IndexTextBox.Location = New System.Drawing.Point(597, 252)
         Me.DSt_IndexTextBox.Name = "DSt_IndexTextBox"
         Me.DSt_IndexTextBox.Size = New System.Drawing.Size(50, 22)
@@ -1032,7 +1032,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_AntiphonsTextBox
         '
-        Me.DSt_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Antiphons", True))
+        Me.DSt_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Antiphons", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_AntiphonsTextBox.Location = New System.Drawing.Point(597, 384)
         Me.DSt_AntiphonsTextBox.Name = "DSt_AntiphonsTextBox"
         Me.DSt_AntiphonsTextBox.Size = New System.Drawing.Size(706, 22)
@@ -1040,7 +1040,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_IsozikonTextBox
         '
-        Me.DSt_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Isozikon", True))
+        Me.DSt_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Isozikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_IsozikonTextBox.Location = New System.Drawing.Point(597, 406)
         Me.DSt_IsozikonTextBox.Name = "DSt_IsozikonTextBox"
         Me.DSt_IsozikonTextBox.Size = New System.Drawing.Size(706, 22)
@@ -1048,7 +1048,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_Troparion1TextBox
         '
-        Me.DSt_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Troparion1", True))
+        Me.DSt_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Troparion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_Troparion1TextBox.Location = New System.Drawing.Point(597, 428)
         Me.DSt_Troparion1TextBox.Name = "DSt_Troparion1TextBox"
         Me.DSt_Troparion1TextBox.Size = New System.Drawing.Size(706, 22)
@@ -1056,7 +1056,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_Troparion2TextBox
         '
-        Me.DSt_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Troparion2", True))
+        Me.DSt_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Troparion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_Troparion2TextBox.Location = New System.Drawing.Point(597, 450)
         Me.DSt_Troparion2TextBox.Name = "DSt_Troparion2TextBox"
         Me.DSt_Troparion2TextBox.Size = New System.Drawing.Size(706, 22)
@@ -1064,7 +1064,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_Troparion3TextBox
         '
-        Me.DSt_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Troparion3", True))
+        Me.DSt_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Troparion3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_Troparion3TextBox.Location = New System.Drawing.Point(597, 472)
         Me.DSt_Troparion3TextBox.Name = "DSt_Troparion3TextBox"
         Me.DSt_Troparion3TextBox.Size = New System.Drawing.Size(706, 22)
@@ -1072,7 +1072,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_Kondakion1TextBox
         '
-        Me.DSt_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Kondakion1", True))
+        Me.DSt_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Kondakion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_Kondakion1TextBox.Location = New System.Drawing.Point(597, 494)
         Me.DSt_Kondakion1TextBox.Name = "DSt_Kondakion1TextBox"
         Me.DSt_Kondakion1TextBox.Size = New System.Drawing.Size(706, 22)
@@ -1080,7 +1080,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_Kondakion2TextBox
         '
-        Me.DSt_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Kondakion2", True))
+        Me.DSt_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Kondakion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_Kondakion2TextBox.Location = New System.Drawing.Point(597, 516)
         Me.DSt_Kondakion2TextBox.Name = "DSt_Kondakion2TextBox"
         Me.DSt_Kondakion2TextBox.Size = New System.Drawing.Size(706, 22)
@@ -1088,7 +1088,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_TrisagionTextBox
         '
-        Me.DSt_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Trisagion", True))
+        Me.DSt_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Trisagion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_TrisagionTextBox.Location = New System.Drawing.Point(597, 538)
         Me.DSt_TrisagionTextBox.Name = "DSt_TrisagionTextBox"
         Me.DSt_TrisagionTextBox.Size = New System.Drawing.Size(706, 22)
@@ -1096,7 +1096,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_Liturgy_EpistleTextBox
         '
-        Me.DSt_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Liturgy Epistle", True))
+        Me.DSt_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Liturgy Epistle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_Liturgy_EpistleTextBox.Location = New System.Drawing.Point(597, 560)
         Me.DSt_Liturgy_EpistleTextBox.Name = "DSt_Liturgy_EpistleTextBox"
         Me.DSt_Liturgy_EpistleTextBox.Size = New System.Drawing.Size(706, 22)
@@ -1104,7 +1104,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_Liturgy_GospelTextBox
         '
-        Me.DSt_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Liturgy Gospel", True))
+        Me.DSt_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Liturgy Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_Liturgy_GospelTextBox.Location = New System.Drawing.Point(597, 582)
         Me.DSt_Liturgy_GospelTextBox.Name = "DSt_Liturgy_GospelTextBox"
         Me.DSt_Liturgy_GospelTextBox.Size = New System.Drawing.Size(706, 22)
@@ -1112,7 +1112,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_HirmosTextBox
         '
-        Me.DSt_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Hirmos", True))
+        Me.DSt_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Hirmos", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_HirmosTextBox.Location = New System.Drawing.Point(597, 604)
         Me.DSt_HirmosTextBox.Name = "DSt_HirmosTextBox"
         Me.DSt_HirmosTextBox.Size = New System.Drawing.Size(706, 22)
@@ -1120,7 +1120,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_KinonikonTextBox
         '
-        Me.DSt_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Kinonikon", True))
+        Me.DSt_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Kinonikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_KinonikonTextBox.Location = New System.Drawing.Point(597, 626)
         Me.DSt_KinonikonTextBox.Name = "DSt_KinonikonTextBox"
         Me.DSt_KinonikonTextBox.Size = New System.Drawing.Size(706, 22)
@@ -1128,7 +1128,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_ApolysisTextBox
         '
-        Me.DSt_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Apolysis", True))
+        Me.DSt_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Apolysis", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_ApolysisTextBox.Location = New System.Drawing.Point(597, 670)
         Me.DSt_ApolysisTextBox.Name = "DSt_ApolysisTextBox"
         Me.DSt_ApolysisTextBox.Size = New System.Drawing.Size(706, 22)
@@ -1136,7 +1136,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_Field1TextBox
         '
-        Me.DSt_Field1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Field1", True))
+        Me.DSt_Field1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Field1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_Field1TextBox.Location = New System.Drawing.Point(952, 296)
         Me.DSt_Field1TextBox.Name = "DSt_Field1TextBox"
         Me.DSt_Field1TextBox.Size = New System.Drawing.Size(351, 22)
@@ -1144,7 +1144,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_Field2TextBox
         '
-        Me.DSt_Field2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Field2", True))
+        Me.DSt_Field2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Field2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_Field2TextBox.Location = New System.Drawing.Point(952, 318)
         Me.DSt_Field2TextBox.Name = "DSt_Field2TextBox"
         Me.DSt_Field2TextBox.Size = New System.Drawing.Size(351, 22)
@@ -1152,7 +1152,7 @@ Partial Class BASIC_SSAT
         '
         'DSt_Field3TextBox
         '
-        Me.DSt_Field3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Field3", True))
+        Me.DSt_Field3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Field3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_Field3TextBox.Location = New System.Drawing.Point(952, 340)
         Me.DSt_Field3TextBox.Name = "DSt_Field3TextBox"
         Me.DSt_Field3TextBox.Size = New System.Drawing.Size(351, 22)

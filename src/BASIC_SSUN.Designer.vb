@@ -805,7 +805,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_IndexTextBox
         '
-        Me.SSUN_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Index", True))
+        Me.SSUN_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Index", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_IndexTextBox.Location = New System.Drawing.Point(209, 243)
         Me.SSUN_IndexTextBox.Name = "SSUN_IndexTextBox"
         Me.SSUN_IndexTextBox.Size = New System.Drawing.Size(50, 22)
@@ -814,7 +814,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_ReferenceTextBox
         '
-        Me.SSUN_ReferenceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Reference", True))
+        Me.SSUN_ReferenceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Reference", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_ReferenceTextBox.Location = New System.Drawing.Point(209, 265)
         Me.SSUN_ReferenceTextBox.Name = "SSUN_ReferenceTextBox"
         Me.SSUN_ReferenceTextBox.Size = New System.Drawing.Size(50, 22)
@@ -823,7 +823,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_FeastTextBox
         '
-        Me.SSUN_FeastTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Feast", True))
+        Me.SSUN_FeastTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Feast", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_FeastTextBox.Location = New System.Drawing.Point(209, 287)
         Me.SSUN_FeastTextBox.Name = "SSUN_FeastTextBox"
         Me.SSUN_FeastTextBox.Size = New System.Drawing.Size(615, 22)
@@ -831,7 +831,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_ClassTextBox
         '
-        Me.SSUN_ClassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Class", True))
+        Me.SSUN_ClassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_ClassTextBox.Location = New System.Drawing.Point(209, 309)
         Me.SSUN_ClassTextBox.Name = "SSUN_ClassTextBox"
         Me.SSUN_ClassTextBox.Size = New System.Drawing.Size(50, 22)
@@ -840,7 +840,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_Orthros_GospelTextBox
         '
-        Me.SSUN_Orthros_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Orthros Gospel", True))
+        Me.SSUN_Orthros_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Orthros Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_Orthros_GospelTextBox.Location = New System.Drawing.Point(209, 331)
         Me.SSUN_Orthros_GospelTextBox.Name = "SSUN_Orthros_GospelTextBox"
         Me.SSUN_Orthros_GospelTextBox.Size = New System.Drawing.Size(158, 22)
@@ -849,7 +849,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_Liturgy_TypeTextBox
         '
-        Me.SSUN_Liturgy_TypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Liturgy Type", True))
+        Me.SSUN_Liturgy_TypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Liturgy Type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_Liturgy_TypeTextBox.Location = New System.Drawing.Point(209, 353)
         Me.SSUN_Liturgy_TypeTextBox.Name = "SSUN_Liturgy_TypeTextBox"
         Me.SSUN_Liturgy_TypeTextBox.Size = New System.Drawing.Size(50, 22)
@@ -858,7 +858,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_AntiphonsTextBox
         '
-        Me.SSUN_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Antiphons", True))
+        Me.SSUN_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Antiphons", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_AntiphonsTextBox.Location = New System.Drawing.Point(209, 375)
         Me.SSUN_AntiphonsTextBox.Name = "SSUN_AntiphonsTextBox"
         Me.SSUN_AntiphonsTextBox.Size = New System.Drawing.Size(158, 22)
@@ -866,7 +866,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_IsozikonTextBox
         '
-        Me.SSUN_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Isozikon", True))
+        Me.SSUN_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Isozikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_IsozikonTextBox.Location = New System.Drawing.Point(209, 397)
         Me.SSUN_IsozikonTextBox.Name = "SSUN_IsozikonTextBox"
         Me.SSUN_IsozikonTextBox.Size = New System.Drawing.Size(158, 22)
@@ -874,7 +874,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_Troparion1TextBox
         '
-        Me.SSUN_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Troparion1", True))
+        Me.SSUN_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Troparion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_Troparion1TextBox.Location = New System.Drawing.Point(209, 419)
         Me.SSUN_Troparion1TextBox.Name = "SSUN_Troparion1TextBox"
         Me.SSUN_Troparion1TextBox.Size = New System.Drawing.Size(158, 22)
@@ -882,7 +882,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_Troparion2TextBox
         '
-        Me.SSUN_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Troparion2", True))
+        Me.SSUN_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Troparion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_Troparion2TextBox.Location = New System.Drawing.Point(209, 441)
         Me.SSUN_Troparion2TextBox.Name = "SSUN_Troparion2TextBox"
         Me.SSUN_Troparion2TextBox.Size = New System.Drawing.Size(158, 22)
@@ -890,7 +890,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_Troparion3TextBox
         '
-        Me.SSUN_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Troparion3", True))
+        Me.SSUN_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Troparion3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_Troparion3TextBox.Location = New System.Drawing.Point(209, 463)
         Me.SSUN_Troparion3TextBox.Name = "SSUN_Troparion3TextBox"
         Me.SSUN_Troparion3TextBox.Size = New System.Drawing.Size(158, 22)
@@ -898,7 +898,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_Kondakion1TextBox
         '
-        Me.SSUN_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Kondakion1", True))
+        Me.SSUN_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Kondakion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_Kondakion1TextBox.Location = New System.Drawing.Point(209, 485)
         Me.SSUN_Kondakion1TextBox.Name = "SSUN_Kondakion1TextBox"
         Me.SSUN_Kondakion1TextBox.Size = New System.Drawing.Size(158, 22)
@@ -906,7 +906,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_Kondakion2TextBox
         '
-        Me.SSUN_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Kondakion2", True))
+        Me.SSUN_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Kondakion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_Kondakion2TextBox.Location = New System.Drawing.Point(209, 507)
         Me.SSUN_Kondakion2TextBox.Name = "SSUN_Kondakion2TextBox"
         Me.SSUN_Kondakion2TextBox.Size = New System.Drawing.Size(158, 22)
@@ -914,7 +914,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_TrisagionTextBox
         '
-        Me.SSUN_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Trisagion", True))
+        Me.SSUN_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Trisagion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_TrisagionTextBox.Location = New System.Drawing.Point(209, 529)
         Me.SSUN_TrisagionTextBox.Name = "SSUN_TrisagionTextBox"
         Me.SSUN_TrisagionTextBox.Size = New System.Drawing.Size(158, 22)
@@ -922,7 +922,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_Liturgy_EpistleTextBox
         '
-        Me.SSUN_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Liturgy Epistle", True))
+        Me.SSUN_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Liturgy Epistle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_Liturgy_EpistleTextBox.Location = New System.Drawing.Point(209, 551)
         Me.SSUN_Liturgy_EpistleTextBox.Name = "SSUN_Liturgy_EpistleTextBox"
         Me.SSUN_Liturgy_EpistleTextBox.Size = New System.Drawing.Size(158, 22)
@@ -930,7 +930,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_Liturgy_GospelTextBox
         '
-        Me.SSUN_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Liturgy Gospel", True))
+        Me.SSUN_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Liturgy Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_Liturgy_GospelTextBox.Location = New System.Drawing.Point(209, 573)
         Me.SSUN_Liturgy_GospelTextBox.Name = "SSUN_Liturgy_GospelTextBox"
         Me.SSUN_Liturgy_GospelTextBox.Size = New System.Drawing.Size(158, 22)
@@ -938,7 +938,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_HirmosTextBox
         '
-        Me.SSUN_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Hirmos", True))
+        Me.SSUN_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Hirmos", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_HirmosTextBox.Location = New System.Drawing.Point(209, 595)
         Me.SSUN_HirmosTextBox.Name = "SSUN_HirmosTextBox"
         Me.SSUN_HirmosTextBox.Size = New System.Drawing.Size(158, 22)
@@ -946,7 +946,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_KinonikonTextBox
         '
-        Me.SSUN_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Kinonikon", True))
+        Me.SSUN_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Kinonikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_KinonikonTextBox.Location = New System.Drawing.Point(209, 617)
         Me.SSUN_KinonikonTextBox.Name = "SSUN_KinonikonTextBox"
         Me.SSUN_KinonikonTextBox.Size = New System.Drawing.Size(158, 22)
@@ -954,7 +954,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_Post_CommunionTextBox
         '
-        Me.SSUN_Post_CommunionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Post Communion", True))
+        Me.SSUN_Post_CommunionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Post Communion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_Post_CommunionTextBox.Location = New System.Drawing.Point(209, 639)
         Me.SSUN_Post_CommunionTextBox.Name = "SSUN_Post_CommunionTextBox"
         Me.SSUN_Post_CommunionTextBox.Size = New System.Drawing.Size(158, 22)
@@ -962,7 +962,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_ApolysisTextBox
         '
-        Me.SSUN_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Apolysis", True))
+        Me.SSUN_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Apolysis", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_ApolysisTextBox.Location = New System.Drawing.Point(209, 661)
         Me.SSUN_ApolysisTextBox.Name = "SSUN_ApolysisTextBox"
         Me.SSUN_ApolysisTextBox.Size = New System.Drawing.Size(158, 22)
@@ -970,7 +970,7 @@ Partial Class BASIC_SSUN
         '
         'SSUN_Special_BlessingsTextBox
         '
-        Me.SSUN_Special_BlessingsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Special Blessings", True))
+        Me.SSUN_Special_BlessingsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SpecialSunBindingSource, "SSUN-Special Blessings", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSUN_Special_BlessingsTextBox.Location = New System.Drawing.Point(209, 683)
         Me.SSUN_Special_BlessingsTextBox.Name = "SSUN_Special_BlessingsTextBox"
         Me.SSUN_Special_BlessingsTextBox.Size = New System.Drawing.Size(158, 22)
@@ -978,7 +978,7 @@ Partial Class BASIC_SSUN
         '
         'SSnIndexTextBox
         '
-        Me.SSnIndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnIndex", True))
+        Me.SSnIndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnIndex", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSnIndexTextBox.Location = New System.Drawing.Point(874, 43)
         Me.SSnIndexTextBox.Name = "SSnIndexTextBox"
         Me.SSnIndexTextBox.Size = New System.Drawing.Size(409, 22)
@@ -991,7 +991,7 @@ Partial Class BASIC_SSUN
         '
         'SSnReading1TextBox
         '
-        Me.SSnReading1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading1", True))
+        Me.SSnReading1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSnReading1TextBox.Location = New System.Drawing.Point(874, 65)
         Me.SSnReading1TextBox.Name = "SSnReading1TextBox"
         Me.SSnReading1TextBox.Size = New System.Drawing.Size(409, 22)
@@ -999,7 +999,7 @@ Partial Class BASIC_SSUN
         '
         'SSnReading2TextBox
         '
-        Me.SSnReading2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading2", True))
+        Me.SSnReading2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSnReading2TextBox.Location = New System.Drawing.Point(874, 87)
         Me.SSnReading2TextBox.Name = "SSnReading2TextBox"
         Me.SSnReading2TextBox.Size = New System.Drawing.Size(409, 22)
@@ -1007,7 +1007,7 @@ Partial Class BASIC_SSUN
         '
         'SSnReading3TextBox
         '
-        Me.SSnReading3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading3", True))
+        Me.SSnReading3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSnReading3TextBox.Location = New System.Drawing.Point(874, 109)
         Me.SSnReading3TextBox.Name = "SSnReading3TextBox"
         Me.SSnReading3TextBox.Size = New System.Drawing.Size(409, 22)
@@ -1015,7 +1015,7 @@ Partial Class BASIC_SSUN
         '
         'SSnReading4TextBox
         '
-        Me.SSnReading4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading4", True))
+        Me.SSnReading4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSnReading4TextBox.Location = New System.Drawing.Point(874, 131)
         Me.SSnReading4TextBox.Name = "SSnReading4TextBox"
         Me.SSnReading4TextBox.Size = New System.Drawing.Size(409, 22)
@@ -1023,7 +1023,7 @@ Partial Class BASIC_SSUN
         '
         'SSnReading5TextBox
         '
-        Me.SSnReading5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading5", True))
+        Me.SSnReading5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSnReading5TextBox.Location = New System.Drawing.Point(874, 153)
         Me.SSnReading5TextBox.Name = "SSnReading5TextBox"
         Me.SSnReading5TextBox.Size = New System.Drawing.Size(409, 22)
@@ -1031,7 +1031,7 @@ Partial Class BASIC_SSUN
         '
         'SSnReading6TextBox
         '
-        Me.SSnReading6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading6", True))
+        Me.SSnReading6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSnReading6TextBox.Location = New System.Drawing.Point(874, 175)
         Me.SSnReading6TextBox.Name = "SSnReading6TextBox"
         Me.SSnReading6TextBox.Size = New System.Drawing.Size(409, 22)
@@ -1039,7 +1039,7 @@ Partial Class BASIC_SSUN
         '
         'SSnReading7TextBox
         '
-        Me.SSnReading7TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading7", True))
+        Me.SSnReading7TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading7", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSnReading7TextBox.Location = New System.Drawing.Point(874, 197)
         Me.SSnReading7TextBox.Name = "SSnReading7TextBox"
         Me.SSnReading7TextBox.Size = New System.Drawing.Size(409, 22)
@@ -1047,7 +1047,7 @@ Partial Class BASIC_SSUN
         '
         'SSnReading8TextBox
         '
-        Me.SSnReading8TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading8", True))
+        Me.SSnReading8TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading8", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSnReading8TextBox.Location = New System.Drawing.Point(874, 219)
         Me.SSnReading8TextBox.Name = "SSnReading8TextBox"
         Me.SSnReading8TextBox.Size = New System.Drawing.Size(409, 22)
@@ -1055,7 +1055,7 @@ Partial Class BASIC_SSUN
         '
         'SSnReading9TextBox
         '
-        Me.SSnReading9TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading9", True))
+        Me.SSnReading9TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SSnReadingsBindingSource, "SSnReading9", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SSnReading9TextBox.Location = New System.Drawing.Point(874, 241)
         Me.SSnReading9TextBox.Name = "SSnReading9TextBox"
         Me.SSnReading9TextBox.Size = New System.Drawing.Size(409, 22)
@@ -1104,7 +1104,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_IndexTextBox
         '
-        Me.DSS_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Index", True))
+        Me.DSS_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Index", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_IndexTextBox.Location = New System.Drawing.Point(575, 243)
         Me.DSS_IndexTextBox.Name = "DSS_IndexTextBox"
         Me.DSS_IndexTextBox.Size = New System.Drawing.Size(54, 22)
@@ -1113,7 +1113,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_AntiphonsTextBox
         '
-        Me.DSS_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Antiphons", True))
+        Me.DSS_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Antiphons", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_AntiphonsTextBox.Location = New System.Drawing.Point(575, 375)
         Me.DSS_AntiphonsTextBox.Name = "DSS_AntiphonsTextBox"
         Me.DSS_AntiphonsTextBox.Size = New System.Drawing.Size(437, 22)
@@ -1121,7 +1121,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_IsozikonTextBox
         '
-        Me.DSS_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Isozikon", True))
+        Me.DSS_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Isozikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_IsozikonTextBox.Location = New System.Drawing.Point(575, 397)
         Me.DSS_IsozikonTextBox.Name = "DSS_IsozikonTextBox"
         Me.DSS_IsozikonTextBox.Size = New System.Drawing.Size(437, 22)
@@ -1129,7 +1129,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_Troparion1TextBox
         '
-        Me.DSS_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Troparion1", True))
+        Me.DSS_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Troparion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_Troparion1TextBox.Location = New System.Drawing.Point(575, 419)
         Me.DSS_Troparion1TextBox.Name = "DSS_Troparion1TextBox"
         Me.DSS_Troparion1TextBox.Size = New System.Drawing.Size(437, 22)
@@ -1137,7 +1137,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_Troparion2TextBox
         '
-        Me.DSS_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Troparion2", True))
+        Me.DSS_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Troparion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_Troparion2TextBox.Location = New System.Drawing.Point(575, 441)
         Me.DSS_Troparion2TextBox.Name = "DSS_Troparion2TextBox"
         Me.DSS_Troparion2TextBox.Size = New System.Drawing.Size(437, 22)
@@ -1145,7 +1145,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_Troparion3TextBox
         '
-        Me.DSS_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Troparion3", True))
+        Me.DSS_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Troparion3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_Troparion3TextBox.Location = New System.Drawing.Point(575, 463)
         Me.DSS_Troparion3TextBox.Name = "DSS_Troparion3TextBox"
         Me.DSS_Troparion3TextBox.Size = New System.Drawing.Size(437, 22)
@@ -1153,7 +1153,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_Kondakion1TextBox
         '
-        Me.DSS_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Kondakion1", True))
+        Me.DSS_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Kondakion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_Kondakion1TextBox.Location = New System.Drawing.Point(575, 485)
         Me.DSS_Kondakion1TextBox.Name = "DSS_Kondakion1TextBox"
         Me.DSS_Kondakion1TextBox.Size = New System.Drawing.Size(437, 22)
@@ -1161,7 +1161,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_Kondakion2TextBox
         '
-        Me.DSS_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Kondakion2", True))
+        Me.DSS_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Kondakion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_Kondakion2TextBox.Location = New System.Drawing.Point(575, 507)
         Me.DSS_Kondakion2TextBox.Name = "DSS_Kondakion2TextBox"
         Me.DSS_Kondakion2TextBox.Size = New System.Drawing.Size(437, 22)
@@ -1169,7 +1169,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_TrisagionTextBox
         '
-        Me.DSS_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Trisagion", True))
+        Me.DSS_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Trisagion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_TrisagionTextBox.Location = New System.Drawing.Point(575, 529)
         Me.DSS_TrisagionTextBox.Name = "DSS_TrisagionTextBox"
         Me.DSS_TrisagionTextBox.Size = New System.Drawing.Size(437, 22)
@@ -1177,7 +1177,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_Liturgy_EpistleTextBox
         '
-        Me.DSS_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Liturgy Epistle", True))
+        Me.DSS_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Liturgy Epistle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_Liturgy_EpistleTextBox.Location = New System.Drawing.Point(575, 551)
         Me.DSS_Liturgy_EpistleTextBox.Name = "DSS_Liturgy_EpistleTextBox"
         Me.DSS_Liturgy_EpistleTextBox.Size = New System.Drawing.Size(437, 22)
@@ -1185,7 +1185,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_Liturgy_GospelTextBox
         '
-        Me.DSS_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Liturgy Gospel", True))
+        Me.DSS_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Liturgy Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_Liturgy_GospelTextBox.Location = New System.Drawing.Point(575, 573)
         Me.DSS_Liturgy_GospelTextBox.Name = "DSS_Liturgy_GospelTextBox"
         Me.DSS_Liturgy_GospelTextBox.Size = New System.Drawing.Size(437, 22)
@@ -1193,7 +1193,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_HirmosTextBox
         '
-        Me.DSS_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Hirmos", True))
+        Me.DSS_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Hirmos", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_HirmosTextBox.Location = New System.Drawing.Point(575, 595)
         Me.DSS_HirmosTextBox.Name = "DSS_HirmosTextBox"
         Me.DSS_HirmosTextBox.Size = New System.Drawing.Size(437, 22)
@@ -1201,7 +1201,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_KinonikonTextBox
         '
-        Me.DSS_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Kinonikon", True))
+        Me.DSS_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Kinonikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_KinonikonTextBox.Location = New System.Drawing.Point(575, 617)
         Me.DSS_KinonikonTextBox.Name = "DSS_KinonikonTextBox"
         Me.DSS_KinonikonTextBox.Size = New System.Drawing.Size(437, 22)
@@ -1209,7 +1209,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_ApolysisTextBox
         '
-        Me.DSS_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Apolysis", True))
+        Me.DSS_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Apolysis", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_ApolysisTextBox.Location = New System.Drawing.Point(575, 661)
         Me.DSS_ApolysisTextBox.Name = "DSS_ApolysisTextBox"
         Me.DSS_ApolysisTextBox.Size = New System.Drawing.Size(437, 22)
@@ -1217,7 +1217,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_Field1TextBox
         '
-        Me.DSS_Field1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Field1", True))
+        Me.DSS_Field1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Field1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_Field1TextBox.Location = New System.Drawing.Point(1142, 460)
         Me.DSS_Field1TextBox.Name = "DSS_Field1TextBox"
         Me.DSS_Field1TextBox.Size = New System.Drawing.Size(141, 22)
@@ -1225,7 +1225,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_Field2TextBox
         '
-        Me.DSS_Field2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Field2", True))
+        Me.DSS_Field2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Field2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_Field2TextBox.Location = New System.Drawing.Point(1142, 482)
         Me.DSS_Field2TextBox.Name = "DSS_Field2TextBox"
         Me.DSS_Field2TextBox.Size = New System.Drawing.Size(141, 22)
@@ -1233,7 +1233,7 @@ Partial Class BASIC_SSUN
         '
         'DSS_Field3TextBox
         '
-        Me.DSS_Field3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Field3", True))
+        Me.DSS_Field3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSunBindingSource, "dSS-Field3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSS_Field3TextBox.Location = New System.Drawing.Point(1142, 506)
         Me.DSS_Field3TextBox.Name = "DSS_Field3TextBox"
         Me.DSS_Field3TextBox.Size = New System.Drawing.Size(141, 22)

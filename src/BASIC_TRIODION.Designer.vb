@@ -743,7 +743,7 @@ Partial Class BASIC_TRIODION
         '
         'TvIndexTextBox
         '
-        Me.TvIndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvIndex", True))
+        Me.TvIndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvIndex", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TvIndexTextBox.Location = New System.Drawing.Point(881, 561)
         Me.TvIndexTextBox.Name = "TvIndexTextBox"
         Me.TvIndexTextBox.Size = New System.Drawing.Size(50, 22)
@@ -757,7 +757,7 @@ Partial Class BASIC_TRIODION
         '
         'TvReading1TextBox
         '
-        Me.TvReading1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading1", True))
+        Me.TvReading1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TvReading1TextBox.Location = New System.Drawing.Point(881, 583)
         Me.TvReading1TextBox.Name = "TvReading1TextBox"
         Me.TvReading1TextBox.Size = New System.Drawing.Size(159, 22)
@@ -765,7 +765,7 @@ Partial Class BASIC_TRIODION
         '
         'TvReading2TextBox
         '
-        Me.TvReading2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading2", True))
+        Me.TvReading2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TvReading2TextBox.Location = New System.Drawing.Point(881, 605)
         Me.TvReading2TextBox.Name = "TvReading2TextBox"
         Me.TvReading2TextBox.Size = New System.Drawing.Size(159, 22)
@@ -773,7 +773,7 @@ Partial Class BASIC_TRIODION
         '
         'TvReading3TextBox
         '
-        Me.TvReading3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading3", True))
+        Me.TvReading3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TvReading3TextBox.Location = New System.Drawing.Point(881, 627)
         Me.TvReading3TextBox.Name = "TvReading3TextBox"
         Me.TvReading3TextBox.Size = New System.Drawing.Size(159, 22)
@@ -781,7 +781,7 @@ Partial Class BASIC_TRIODION
         '
         'TvReading4TextBox
         '
-        Me.TvReading4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading4", True))
+        Me.TvReading4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TvReading4TextBox.Location = New System.Drawing.Point(881, 649)
         Me.TvReading4TextBox.Name = "TvReading4TextBox"
         Me.TvReading4TextBox.Size = New System.Drawing.Size(159, 22)
@@ -789,7 +789,7 @@ Partial Class BASIC_TRIODION
         '
         'TvReading5TextBox
         '
-        Me.TvReading5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading5", True))
+        Me.TvReading5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TvReading5TextBox.Location = New System.Drawing.Point(881, 671)
         Me.TvReading5TextBox.Name = "TvReading5TextBox"
         Me.TvReading5TextBox.Size = New System.Drawing.Size(159, 22)
@@ -797,7 +797,7 @@ Partial Class BASIC_TRIODION
         '
         'TvReading6TextBox
         '
-        Me.TvReading6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading6", True))
+        Me.TvReading6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TvReading6TextBox.Location = New System.Drawing.Point(881, 693)
         Me.TvReading6TextBox.Name = "TvReading6TextBox"
         Me.TvReading6TextBox.Size = New System.Drawing.Size(159, 22)
@@ -805,7 +805,7 @@ Partial Class BASIC_TRIODION
         '
         'TvReading7TextBox
         '
-        Me.TvReading7TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading7", True))
+        Me.TvReading7TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading7", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TvReading7TextBox.Location = New System.Drawing.Point(881, 715)
         Me.TvReading7TextBox.Name = "TvReading7TextBox"
         Me.TvReading7TextBox.Size = New System.Drawing.Size(159, 22)
@@ -813,7 +813,7 @@ Partial Class BASIC_TRIODION
         '
         'TvReading8TextBox
         '
-        Me.TvReading8TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading8", True))
+        Me.TvReading8TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading8", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TvReading8TextBox.Location = New System.Drawing.Point(881, 737)
         Me.TvReading8TextBox.Name = "TvReading8TextBox"
         Me.TvReading8TextBox.Size = New System.Drawing.Size(159, 22)
@@ -821,7 +821,7 @@ Partial Class BASIC_TRIODION
         '
         'TvReading9TextBox
         '
-        Me.TvReading9TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading9", True))
+        Me.TvReading9TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TvReadingsBindingSource, "tvReading9", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TvReading9TextBox.Location = New System.Drawing.Point(881, 759)
         Me.TvReading9TextBox.Name = "TvReading9TextBox"
         Me.TvReading9TextBox.Size = New System.Drawing.Size(159, 22)
@@ -829,7 +829,7 @@ Partial Class BASIC_TRIODION
         '
         'T_IndexTextBox
         '
-        Me.T_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Index", True))
+        Me.T_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Index", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_IndexTextBox.Location = New System.Drawing.Point(881, 49)
         Me.T_IndexTextBox.Name = "T_IndexTextBox"
         Me.T_IndexTextBox.Size = New System.Drawing.Size(50, 22)
@@ -838,7 +838,7 @@ Partial Class BASIC_TRIODION
         '
         'T_ReferenceTextBox
         '
-        Me.T_ReferenceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Reference", True))
+        Me.T_ReferenceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Reference", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_ReferenceTextBox.Location = New System.Drawing.Point(881, 71)
         Me.T_ReferenceTextBox.Name = "T_ReferenceTextBox"
         Me.T_ReferenceTextBox.Size = New System.Drawing.Size(50, 22)
@@ -847,7 +847,7 @@ Partial Class BASIC_TRIODION
         '
         'T_FeastTextBox
         '
-        Me.T_FeastTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Feast", True))
+        Me.T_FeastTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Feast", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_FeastTextBox.Location = New System.Drawing.Point(881, 93)
         Me.T_FeastTextBox.Name = "T_FeastTextBox"
         Me.T_FeastTextBox.Size = New System.Drawing.Size(159, 22)
@@ -855,7 +855,7 @@ Partial Class BASIC_TRIODION
         '
         'T_ClassTextBox
         '
-        Me.T_ClassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Class", True))
+        Me.T_ClassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_ClassTextBox.Location = New System.Drawing.Point(881, 115)
         Me.T_ClassTextBox.Name = "T_ClassTextBox"
         Me.T_ClassTextBox.Size = New System.Drawing.Size(50, 22)
@@ -864,7 +864,7 @@ Partial Class BASIC_TRIODION
         '
         'T_Orthros_GospelTextBox
         '
-        Me.T_Orthros_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Orthros Gospel", True))
+        Me.T_Orthros_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Orthros Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_Orthros_GospelTextBox.Location = New System.Drawing.Point(881, 137)
         Me.T_Orthros_GospelTextBox.Name = "T_Orthros_GospelTextBox"
         Me.T_Orthros_GospelTextBox.Size = New System.Drawing.Size(159, 22)
@@ -872,7 +872,7 @@ Partial Class BASIC_TRIODION
         '
         'T_Liturgy_TypeTextBox
         '
-        Me.T_Liturgy_TypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Liturgy Type", True))
+        Me.T_Liturgy_TypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Liturgy Type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_Liturgy_TypeTextBox.Location = New System.Drawing.Point(881, 159)
         Me.T_Liturgy_TypeTextBox.Name = "T_Liturgy_TypeTextBox"
         Me.T_Liturgy_TypeTextBox.Size = New System.Drawing.Size(159, 22)
@@ -880,7 +880,7 @@ Partial Class BASIC_TRIODION
         '
         'T_AntiphonsTextBox
         '
-        Me.T_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Antiphons", True))
+        Me.T_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Antiphons", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_AntiphonsTextBox.Location = New System.Drawing.Point(881, 181)
         Me.T_AntiphonsTextBox.Name = "T_AntiphonsTextBox"
         Me.T_AntiphonsTextBox.Size = New System.Drawing.Size(159, 22)
@@ -888,7 +888,7 @@ Partial Class BASIC_TRIODION
         '
         'T_IsozikonTextBox
         '
-        Me.T_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Isozikon", True))
+        Me.T_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Isozikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_IsozikonTextBox.Location = New System.Drawing.Point(881, 227)
         Me.T_IsozikonTextBox.Name = "T_IsozikonTextBox"
         Me.T_IsozikonTextBox.Size = New System.Drawing.Size(159, 22)
@@ -896,7 +896,7 @@ Partial Class BASIC_TRIODION
         '
         'T_Troparion1TextBox
         '
-        Me.T_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Troparion1", True))
+        Me.T_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Troparion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_Troparion1TextBox.Location = New System.Drawing.Point(881, 253)
         Me.T_Troparion1TextBox.Name = "T_Troparion1TextBox"
         Me.T_Troparion1TextBox.Size = New System.Drawing.Size(159, 22)
@@ -904,7 +904,7 @@ Partial Class BASIC_TRIODION
         '
         'T_Troparion2TextBox
         '
-        Me.T_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Troparion2", True))
+        Me.T_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Troparion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_Troparion2TextBox.Location = New System.Drawing.Point(881, 275)
         Me.T_Troparion2TextBox.Name = "T_Troparion2TextBox"
         Me.T_Troparion2TextBox.Size = New System.Drawing.Size(159, 22)
@@ -912,7 +912,7 @@ Partial Class BASIC_TRIODION
         '
         'T_Troparion3TextBox
         '
-        Me.T_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Troparion3", True))
+        Me.T_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Troparion3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_Troparion3TextBox.Location = New System.Drawing.Point(881, 297)
         Me.T_Troparion3TextBox.Name = "T_Troparion3TextBox"
         Me.T_Troparion3TextBox.Size = New System.Drawing.Size(159, 22)
@@ -920,7 +920,7 @@ Partial Class BASIC_TRIODION
         '
         'T_Kondakion1TextBox
         '
-        Me.T_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Kondakion1", True))
+        Me.T_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Kondakion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_Kondakion1TextBox.Location = New System.Drawing.Point(881, 319)
         Me.T_Kondakion1TextBox.Name = "T_Kondakion1TextBox"
         Me.T_Kondakion1TextBox.Size = New System.Drawing.Size(159, 22)
@@ -928,7 +928,7 @@ Partial Class BASIC_TRIODION
         '
         'T_Kondakion2TextBox
         '
-        Me.T_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Kondakion2", True))
+        Me.T_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Kondakion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_Kondakion2TextBox.Location = New System.Drawing.Point(881, 341)
         Me.T_Kondakion2TextBox.Name = "T_Kondakion2TextBox"
         Me.T_Kondakion2TextBox.Size = New System.Drawing.Size(159, 22)
@@ -936,7 +936,7 @@ Partial Class BASIC_TRIODION
         '
         'T_TrisagionTextBox
         '
-        Me.T_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Trisagion", True))
+        Me.T_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Trisagion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_TrisagionTextBox.Location = New System.Drawing.Point(881, 363)
         Me.T_TrisagionTextBox.Name = "T_TrisagionTextBox"
         Me.T_TrisagionTextBox.Size = New System.Drawing.Size(159, 22)
@@ -944,7 +944,7 @@ Partial Class BASIC_TRIODION
         '
         'T_Liturgy_EpistleTextBox
         '
-        Me.T_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Liturgy Epistle", True))
+        Me.T_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Liturgy Epistle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_Liturgy_EpistleTextBox.Location = New System.Drawing.Point(881, 385)
         Me.T_Liturgy_EpistleTextBox.Name = "T_Liturgy_EpistleTextBox"
         Me.T_Liturgy_EpistleTextBox.Size = New System.Drawing.Size(198, 22)
@@ -952,7 +952,7 @@ Partial Class BASIC_TRIODION
         '
         'T_Liturgy_GospelTextBox
         '
-        Me.T_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Liturgy Gospel", True))
+        Me.T_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Liturgy Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_Liturgy_GospelTextBox.Location = New System.Drawing.Point(881, 407)
         Me.T_Liturgy_GospelTextBox.Name = "T_Liturgy_GospelTextBox"
         Me.T_Liturgy_GospelTextBox.Size = New System.Drawing.Size(198, 22)
@@ -960,7 +960,7 @@ Partial Class BASIC_TRIODION
         '
         'T_HirmosTextBox
         '
-        Me.T_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Hirmos", True))
+        Me.T_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Hirmos", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_HirmosTextBox.Location = New System.Drawing.Point(881, 429)
         Me.T_HirmosTextBox.Name = "T_HirmosTextBox"
         Me.T_HirmosTextBox.Size = New System.Drawing.Size(159, 22)
@@ -968,7 +968,7 @@ Partial Class BASIC_TRIODION
         '
         'T_KinonikonTextBox
         '
-        Me.T_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Kinonikon", True))
+        Me.T_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Kinonikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_KinonikonTextBox.Location = New System.Drawing.Point(881, 451)
         Me.T_KinonikonTextBox.Name = "T_KinonikonTextBox"
         Me.T_KinonikonTextBox.Size = New System.Drawing.Size(159, 22)
@@ -976,7 +976,7 @@ Partial Class BASIC_TRIODION
         '
         'T_Post_CommunionTextBox
         '
-        Me.T_Post_CommunionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Post Communion", True))
+        Me.T_Post_CommunionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Post Communion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_Post_CommunionTextBox.Location = New System.Drawing.Point(881, 473)
         Me.T_Post_CommunionTextBox.Name = "T_Post_CommunionTextBox"
         Me.T_Post_CommunionTextBox.Size = New System.Drawing.Size(159, 22)
@@ -984,7 +984,7 @@ Partial Class BASIC_TRIODION
         '
         'T_ApolysisTextBox
         '
-        Me.T_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Apolysis", True))
+        Me.T_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Apolysis", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_ApolysisTextBox.Location = New System.Drawing.Point(881, 495)
         Me.T_ApolysisTextBox.Name = "T_ApolysisTextBox"
         Me.T_ApolysisTextBox.Size = New System.Drawing.Size(159, 22)
@@ -992,7 +992,7 @@ Partial Class BASIC_TRIODION
         '
         'T_Special_BlessingsTextBox
         '
-        Me.T_Special_BlessingsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Special Blessings", True))
+        Me.T_Special_BlessingsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TriodionBindingSource, "T-Special Blessings", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.T_Special_BlessingsTextBox.Location = New System.Drawing.Point(881, 517)
         Me.T_Special_BlessingsTextBox.Name = "T_Special_BlessingsTextBox"
         Me.T_Special_BlessingsTextBox.Size = New System.Drawing.Size(159, 22)
@@ -1001,7 +1001,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_IndexTextBox
         '
-        Me.Dt_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Index", True))
+        Me.Dt_IndexTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Index", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_IndexTextBox.Location = New System.Drawing.Point(1214, 49)
         Me.Dt_IndexTextBox.Name = "Dt_IndexTextBox"
         Me.Dt_IndexTextBox.Size = New System.Drawing.Size(50, 22)
@@ -1015,7 +1015,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_AntiphonsTextBox
         '
-        Me.Dt_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Antiphons", True))
+        Me.Dt_AntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Antiphons", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_AntiphonsTextBox.Location = New System.Drawing.Point(1214, 180)
         Me.Dt_AntiphonsTextBox.Name = "Dt_AntiphonsTextBox"
         Me.Dt_AntiphonsTextBox.Size = New System.Drawing.Size(261, 22)
@@ -1023,7 +1023,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_IsozikonTextBox
         '
-        Me.Dt_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Isozikon", True))
+        Me.Dt_IsozikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Isozikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_IsozikonTextBox.Location = New System.Drawing.Point(1214, 227)
         Me.Dt_IsozikonTextBox.Name = "Dt_IsozikonTextBox"
         Me.Dt_IsozikonTextBox.Size = New System.Drawing.Size(261, 22)
@@ -1031,7 +1031,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_Troparion1TextBox
         '
-        Me.Dt_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Troparion1", True))
+        Me.Dt_Troparion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Troparion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_Troparion1TextBox.Location = New System.Drawing.Point(1214, 253)
         Me.Dt_Troparion1TextBox.Name = "Dt_Troparion1TextBox"
         Me.Dt_Troparion1TextBox.Size = New System.Drawing.Size(261, 22)
@@ -1039,7 +1039,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_Troparion2TextBox
         '
-        Me.Dt_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Troparion2", True))
+        Me.Dt_Troparion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Troparion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_Troparion2TextBox.Location = New System.Drawing.Point(1214, 275)
         Me.Dt_Troparion2TextBox.Name = "Dt_Troparion2TextBox"
         Me.Dt_Troparion2TextBox.Size = New System.Drawing.Size(261, 22)
@@ -1047,7 +1047,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_Troparion3TextBox
         '
-        Me.Dt_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Troparion3", True))
+        Me.Dt_Troparion3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Troparion3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_Troparion3TextBox.Location = New System.Drawing.Point(1214, 297)
         Me.Dt_Troparion3TextBox.Name = "Dt_Troparion3TextBox"
         Me.Dt_Troparion3TextBox.Size = New System.Drawing.Size(261, 22)
@@ -1055,7 +1055,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_Kondakion1TextBox
         '
-        Me.Dt_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Kondakion1", True))
+        Me.Dt_Kondakion1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Kondakion1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_Kondakion1TextBox.Location = New System.Drawing.Point(1214, 319)
         Me.Dt_Kondakion1TextBox.Name = "Dt_Kondakion1TextBox"
         Me.Dt_Kondakion1TextBox.Size = New System.Drawing.Size(261, 22)
@@ -1063,7 +1063,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_Kondakion2TextBox
         '
-        Me.Dt_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Kondakion2", True))
+        Me.Dt_Kondakion2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Kondakion2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_Kondakion2TextBox.Location = New System.Drawing.Point(1214, 341)
         Me.Dt_Kondakion2TextBox.Name = "Dt_Kondakion2TextBox"
         Me.Dt_Kondakion2TextBox.Size = New System.Drawing.Size(261, 22)
@@ -1071,7 +1071,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_TrisagionTextBox
         '
-        Me.Dt_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Trisagion", True))
+        Me.Dt_TrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Trisagion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_TrisagionTextBox.Location = New System.Drawing.Point(1214, 363)
         Me.Dt_TrisagionTextBox.Name = "Dt_TrisagionTextBox"
         Me.Dt_TrisagionTextBox.Size = New System.Drawing.Size(261, 22)
@@ -1079,7 +1079,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_Liturgy_EpistleTextBox
         '
-        Me.Dt_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Liturgy Epistle", True))
+        Me.Dt_Liturgy_EpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Liturgy Epistle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_Liturgy_EpistleTextBox.Location = New System.Drawing.Point(1214, 385)
         Me.Dt_Liturgy_EpistleTextBox.Name = "Dt_Liturgy_EpistleTextBox"
         Me.Dt_Liturgy_EpistleTextBox.Size = New System.Drawing.Size(261, 22)
@@ -1087,7 +1087,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_Liturgy_GospelTextBox
         '
-        Me.Dt_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Liturgy Gospel", True))
+        Me.Dt_Liturgy_GospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Liturgy Gospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_Liturgy_GospelTextBox.Location = New System.Drawing.Point(1214, 407)
         Me.Dt_Liturgy_GospelTextBox.Name = "Dt_Liturgy_GospelTextBox"
         Me.Dt_Liturgy_GospelTextBox.Size = New System.Drawing.Size(261, 22)
@@ -1095,7 +1095,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_HirmosTextBox
         '
-        Me.Dt_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Hirmos", True))
+        Me.Dt_HirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Hirmos", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_HirmosTextBox.Location = New System.Drawing.Point(1214, 429)
         Me.Dt_HirmosTextBox.Name = "Dt_HirmosTextBox"
         Me.Dt_HirmosTextBox.Size = New System.Drawing.Size(261, 22)
@@ -1103,7 +1103,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_KinonikonTextBox
         '
-        Me.Dt_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Kinonikon", True))
+        Me.Dt_KinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Kinonikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_KinonikonTextBox.Location = New System.Drawing.Point(1214, 451)
         Me.Dt_KinonikonTextBox.Name = "Dt_KinonikonTextBox"
         Me.Dt_KinonikonTextBox.Size = New System.Drawing.Size(261, 22)
@@ -1111,7 +1111,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_ApolysisTextBox
         '
-        Me.Dt_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Apolysis", True))
+        Me.Dt_ApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Apolysis", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_ApolysisTextBox.Location = New System.Drawing.Point(1214, 495)
         Me.Dt_ApolysisTextBox.Name = "Dt_ApolysisTextBox"
         Me.Dt_ApolysisTextBox.Size = New System.Drawing.Size(261, 22)
@@ -1119,7 +1119,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_Field1TextBox
         '
-        Me.Dt_Field1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Field1", True))
+        Me.Dt_Field1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Field1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_Field1TextBox.Location = New System.Drawing.Point(1214, 137)
         Me.Dt_Field1TextBox.Name = "Dt_Field1TextBox"
         Me.Dt_Field1TextBox.Size = New System.Drawing.Size(133, 22)
@@ -1127,7 +1127,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_Field2TextBox
         '
-        Me.Dt_Field2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Field2", True))
+        Me.Dt_Field2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Field2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_Field2TextBox.Location = New System.Drawing.Point(1214, 202)
         Me.Dt_Field2TextBox.Name = "Dt_Field2TextBox"
         Me.Dt_Field2TextBox.Size = New System.Drawing.Size(192, 22)
@@ -1135,7 +1135,7 @@ Partial Class BASIC_TRIODION
         '
         'Dt_Field3TextBox
         '
-        Me.Dt_Field3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Field3", True))
+        Me.Dt_Field3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedTriodionBindingSource, "dt-Field3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Dt_Field3TextBox.Location = New System.Drawing.Point(1214, 547)
         Me.Dt_Field3TextBox.Name = "Dt_Field3TextBox"
         Me.Dt_Field3TextBox.Size = New System.Drawing.Size(177, 22)

@@ -749,7 +749,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'SBIdTextBox
         '
-        Me.SBIdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBId", True))
+        Me.SBIdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBId", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SBIdTextBox.Location = New System.Drawing.Point(145, 46)
         Me.SBIdTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.SBIdTextBox.Name = "SBIdTextBox"
@@ -760,7 +760,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'SBMenaionQTextBox
         '
-        Me.SBMenaionQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBMenaionQ", True))
+        Me.SBMenaionQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBMenaionQ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SBMenaionQTextBox.Location = New System.Drawing.Point(145, 72)
         Me.SBMenaionQTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.SBMenaionQTextBox.Name = "SBMenaionQTextBox"
@@ -771,7 +771,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'SBTriodionQTextBox
         '
-        Me.SBTriodionQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTriodionQ", True))
+        Me.SBTriodionQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTriodionQ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SBTriodionQTextBox.Location = New System.Drawing.Point(145, 98)
         Me.SBTriodionQTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.SBTriodionQTextBox.Name = "SBTriodionQTextBox"
@@ -782,7 +782,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'SBAfterCrossQTextBox
         '
-        Me.SBAfterCrossQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBAfterCrossQ", True))
+        Me.SBAfterCrossQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBAfterCrossQ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SBAfterCrossQTextBox.Location = New System.Drawing.Point(145, 125)
         Me.SBAfterCrossQTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.SBAfterCrossQTextBox.Name = "SBAfterCrossQTextBox"
@@ -793,7 +793,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'SBDayQTextBox
         '
-        Me.SBDayQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBDayQ", True))
+        Me.SBDayQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBDayQ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SBDayQTextBox.Location = New System.Drawing.Point(145, 151)
         Me.SBDayQTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.SBDayQTextBox.Name = "SBDayQTextBox"
@@ -1106,7 +1106,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBIdTextBox
         '
-        Me.CBIdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBId", True))
+        Me.CBIdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBId", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBIdTextBox.Location = New System.Drawing.Point(656, 113)
         Me.CBIdTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBIdTextBox.Name = "CBIdTextBox"
@@ -1115,7 +1115,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBMenaionQTextBox
         '
-        Me.CBMenaionQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBMenaionQ", True))
+        Me.CBMenaionQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBMenaionQ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBMenaionQTextBox.Location = New System.Drawing.Point(656, 146)
         Me.CBMenaionQTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBMenaionQTextBox.Name = "CBMenaionQTextBox"
@@ -1124,7 +1124,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBTriodionQTextBox
         '
-        Me.CBTriodionQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTriodionQ", True))
+        Me.CBTriodionQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTriodionQ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBTriodionQTextBox.Location = New System.Drawing.Point(656, 180)
         Me.CBTriodionQTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBTriodionQTextBox.Name = "CBTriodionQTextBox"
@@ -1133,7 +1133,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBAfterCrossQTextBox
         '
-        Me.CBAfterCrossQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBAfterCrossQ", True))
+        Me.CBAfterCrossQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBAfterCrossQ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBAfterCrossQTextBox.Location = New System.Drawing.Point(656, 214)
         Me.CBAfterCrossQTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBAfterCrossQTextBox.Name = "CBAfterCrossQTextBox"
@@ -1142,7 +1142,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBDayQTextBox
         '
-        Me.CBDayQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBDayQ", True))
+        Me.CBDayQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBDayQ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBDayQTextBox.Location = New System.Drawing.Point(656, 247)
         Me.CBDayQTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBDayQTextBox.Name = "CBDayQTextBox"
@@ -1151,7 +1151,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBTrop1TextBox
         '
-        Me.CBTrop1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrop1", True))
+        Me.CBTrop1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrop1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBTrop1TextBox.Location = New System.Drawing.Point(247, 443)
         Me.CBTrop1TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBTrop1TextBox.Name = "CBTrop1TextBox"
@@ -1161,7 +1161,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBTrop2TextBox
         '
-        Me.CBTrop2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrop2", True))
+        Me.CBTrop2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrop2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBTrop2TextBox.Location = New System.Drawing.Point(247, 469)
         Me.CBTrop2TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBTrop2TextBox.Name = "CBTrop2TextBox"
@@ -1171,7 +1171,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBTrop3TextBox
         '
-        Me.CBTrop3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrop3", True))
+        Me.CBTrop3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrop3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBTrop3TextBox.Location = New System.Drawing.Point(247, 496)
         Me.CBTrop3TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBTrop3TextBox.Name = "CBTrop3TextBox"
@@ -1181,7 +1181,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBTitularTextBox
         '
-        Me.CBTitularTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTitular", True))
+        Me.CBTitularTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTitular", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBTitularTextBox.Location = New System.Drawing.Point(247, 522)
         Me.CBTitularTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBTitularTextBox.Name = "CBTitularTextBox"
@@ -1191,7 +1191,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBKondakionTextBox
         '
-        Me.CBKondakionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBKondakion", True))
+        Me.CBKondakionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBKondakion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBKondakionTextBox.Location = New System.Drawing.Point(247, 548)
         Me.CBKondakionTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBKondakionTextBox.Name = "CBKondakionTextBox"
@@ -1201,7 +1201,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBAntiphonsTextBox
         '
-        Me.CBAntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBAntiphons", True))
+        Me.CBAntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBAntiphons", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBAntiphonsTextBox.Location = New System.Drawing.Point(247, 378)
         Me.CBAntiphonsTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBAntiphonsTextBox.Name = "CBAntiphonsTextBox"
@@ -1211,7 +1211,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBIsodhikonTextBox
         '
-        Me.CBIsodhikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBIsodhikon", True))
+        Me.CBIsodhikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBIsodhikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBIsodhikonTextBox.Location = New System.Drawing.Point(247, 404)
         Me.CBIsodhikonTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBIsodhikonTextBox.Name = "CBIsodhikonTextBox"
@@ -1221,7 +1221,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBTrisagionTextBox
         '
-        Me.CBTrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrisagion", True))
+        Me.CBTrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrisagion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBTrisagionTextBox.Location = New System.Drawing.Point(247, 587)
         Me.CBTrisagionTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBTrisagionTextBox.Name = "CBTrisagionTextBox"
@@ -1231,7 +1231,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBHirmosTextBox
         '
-        Me.CBHirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBHirmos", True))
+        Me.CBHirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBHirmos", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBHirmosTextBox.Location = New System.Drawing.Point(247, 716)
         Me.CBHirmosTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBHirmosTextBox.Name = "CBHirmosTextBox"
@@ -1241,7 +1241,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBKinonikonTextBox
         '
-        Me.CBKinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBKinonikon", True))
+        Me.CBKinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBKinonikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBKinonikonTextBox.Location = New System.Drawing.Point(247, 743)
         Me.CBKinonikonTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBKinonikonTextBox.Name = "CBKinonikonTextBox"
@@ -1251,7 +1251,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBPostComTextBox
         '
-        Me.CBPostComTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBPostCom", True))
+        Me.CBPostComTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBPostCom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBPostComTextBox.Location = New System.Drawing.Point(247, 769)
         Me.CBPostComTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBPostComTextBox.Name = "CBPostComTextBox"
@@ -1261,7 +1261,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBApolysisTextBox
         '
-        Me.CBApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBApolysis", True))
+        Me.CBApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBApolysis", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBApolysisTextBox.Location = New System.Drawing.Point(247, 796)
         Me.CBApolysisTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBApolysisTextBox.Name = "CBApolysisTextBox"
@@ -1271,7 +1271,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBSpecialTextBox
         '
-        Me.CBSpecialTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBSpecial", True))
+        Me.CBSpecialTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBSpecial", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBSpecialTextBox.Location = New System.Drawing.Point(247, 822)
         Me.CBSpecialTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBSpecialTextBox.Name = "CBSpecialTextBox"
@@ -1281,7 +1281,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBLiturgyTextBox
         '
-        Me.CBLiturgyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBLiturgy", True))
+        Me.CBLiturgyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBLiturgy", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBLiturgyTextBox.Location = New System.Drawing.Point(247, 860)
         Me.CBLiturgyTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBLiturgyTextBox.Name = "CBLiturgyTextBox"
@@ -1291,7 +1291,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBGMATextBox
         '
-        Me.CBGMATextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBGMA", True))
+        Me.CBGMATextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBGMA", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBGMATextBox.Location = New System.Drawing.Point(656, 286)
         Me.CBGMATextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBGMATextBox.Name = "CBGMATextBox"
@@ -1300,7 +1300,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBOrthrosTextBox
         '
-        Me.CBOrthrosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBOrthros", True))
+        Me.CBOrthrosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBOrthros", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBOrthrosTextBox.Location = New System.Drawing.Point(247, 625)
         Me.CBOrthrosTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBOrthrosTextBox.Name = "CBOrthrosTextBox"
@@ -1310,7 +1310,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBEpistleTextBox
         '
-        Me.CBEpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEpistle", True))
+        Me.CBEpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEpistle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEpistleTextBox.Location = New System.Drawing.Point(247, 652)
         Me.CBEpistleTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBEpistleTextBox.Name = "CBEpistleTextBox"
@@ -1320,7 +1320,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBGospelTextBox
         '
-        Me.CBGospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBGospel", True))
+        Me.CBGospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBGospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBGospelTextBox.Location = New System.Drawing.Point(247, 678)
         Me.CBGospelTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBGospelTextBox.Name = "CBGospelTextBox"
@@ -1330,7 +1330,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBEmpty1TextBox
         '
-        Me.CBEmpty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty1", True))
+        Me.CBEmpty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty1TextBox.Location = New System.Drawing.Point(656, 355)
         Me.CBEmpty1TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBEmpty1TextBox.Name = "CBEmpty1TextBox"
@@ -1339,7 +1339,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBEmpty2TextBox
         '
-        Me.CBEmpty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty2", True))
+        Me.CBEmpty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty2TextBox.Location = New System.Drawing.Point(656, 382)
         Me.CBEmpty2TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBEmpty2TextBox.Name = "CBEmpty2TextBox"
@@ -1348,7 +1348,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBEmpty3TextBox
         '
-        Me.CBEmpty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty3", True))
+        Me.CBEmpty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty3TextBox.Location = New System.Drawing.Point(247, 913)
         Me.CBEmpty3TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBEmpty3TextBox.Name = "CBEmpty3TextBox"
@@ -1358,7 +1358,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBEmpty4TextBox
         '
-        Me.CBEmpty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty4", True))
+        Me.CBEmpty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty4TextBox.Location = New System.Drawing.Point(247, 287)
         Me.CBEmpty4TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBEmpty4TextBox.Name = "CBEmpty4TextBox"
@@ -1368,7 +1368,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBEmpty5TextBox
         '
-        Me.CBEmpty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty5", True))
+        Me.CBEmpty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty5TextBox.Location = New System.Drawing.Point(247, 313)
         Me.CBEmpty5TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBEmpty5TextBox.Name = "CBEmpty5TextBox"
@@ -1378,7 +1378,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBEmpty6TextBox
         '
-        Me.CBEmpty6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty6", True))
+        Me.CBEmpty6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty6TextBox.Location = New System.Drawing.Point(247, 340)
         Me.CBEmpty6TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBEmpty6TextBox.Name = "CBEmpty6TextBox"
@@ -1388,7 +1388,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBEmpty7TextBox
         '
-        Me.CBEmpty7TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty7", True))
+        Me.CBEmpty7TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty7", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty7TextBox.Location = New System.Drawing.Point(656, 434)
         Me.CBEmpty7TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBEmpty7TextBox.Name = "CBEmpty7TextBox"
@@ -1397,7 +1397,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBEmpty8TextBox
         '
-        Me.CBEmpty8TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty8", True))
+        Me.CBEmpty8TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty8", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty8TextBox.Location = New System.Drawing.Point(656, 461)
         Me.CBEmpty8TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBEmpty8TextBox.Name = "CBEmpty8TextBox"
@@ -1406,7 +1406,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBEmpty9TextBox
         '
-        Me.CBEmpty9TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty9", True))
+        Me.CBEmpty9TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty9", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty9TextBox.Location = New System.Drawing.Point(247, 887)
         Me.CBEmpty9TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBEmpty9TextBox.Name = "CBEmpty9TextBox"
@@ -1416,7 +1416,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBEmpty10TextBox
         '
-        Me.CBEmpty10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty10", True))
+        Me.CBEmpty10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty10", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty10TextBox.Location = New System.Drawing.Point(197, 98)
         Me.CBEmpty10TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBEmpty10TextBox.Name = "CBEmpty10TextBox"
@@ -1427,7 +1427,7 @@ Partial Class BUILD_INDEX_BOARD
         '
         'CBEmpty11TextBox
         '
-        Me.CBEmpty11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty11", True))
+        Me.CBEmpty11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty11", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty11TextBox.Location = New System.Drawing.Point(197, 72)
         Me.CBEmpty11TextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CBEmpty11TextBox.Name = "CBEmpty11TextBox"

@@ -15,8 +15,12 @@ Public Class DETAILED_FIELD
 
     End Sub
 
-    Private Sub UNDERLINEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UNDERLINEToolStripMenuItem.Click
+    Private Sub REDToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles REDToolStripMenuItem.Click
+        Me.MODIFIERtxtbx.SelectionColor = Color.Red
+    End Sub
 
+    Private Sub UNDERLINEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UNDERLINEToolStripMenuItem.Click
+        Me.MODIFIERtxtbx.SelectionFont = New Font(Me.MODIFIERtxtbx.SelectionFont, FontStyle.Underline)
     End Sub
 
     Private Sub DETAILED_FIELD_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing

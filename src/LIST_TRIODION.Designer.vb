@@ -189,7 +189,7 @@ Partial Class LIST_TRIODION
         '
         'RecordDateDateTimePicker
         '
-        Me.RecordDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.SimilarCodeTankBindingSource, "RecordDate", True))
+        Me.RecordDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.SimilarCodeTankBindingSource, "RecordDate", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.RecordDateDateTimePicker.Location = New System.Drawing.Point(145, 430)
         Me.RecordDateDateTimePicker.Name = "RecordDateDateTimePicker"
         Me.RecordDateDateTimePicker.Size = New System.Drawing.Size(200, 22)

@@ -914,7 +914,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBIdTextBox1
         '
-        Me.CBIdTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBId", True))
+        Me.CBIdTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBId", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBIdTextBox1.Location = New System.Drawing.Point(171, 53)
         Me.CBIdTextBox1.Name = "CBIdTextBox1"
         Me.CBIdTextBox1.Size = New System.Drawing.Size(100, 23)
@@ -922,7 +922,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBMenaionQTextBox
         '
-        Me.CBMenaionQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBMenaionQ", True))
+        Me.CBMenaionQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBMenaionQ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBMenaionQTextBox.Location = New System.Drawing.Point(171, 76)
         Me.CBMenaionQTextBox.Name = "CBMenaionQTextBox"
         Me.CBMenaionQTextBox.Size = New System.Drawing.Size(100, 23)
@@ -930,7 +930,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBTriodionQTextBox
         '
-        Me.CBTriodionQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTriodionQ", True))
+        Me.CBTriodionQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTriodionQ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBTriodionQTextBox.Location = New System.Drawing.Point(171, 99)
         Me.CBTriodionQTextBox.Name = "CBTriodionQTextBox"
         Me.CBTriodionQTextBox.Size = New System.Drawing.Size(100, 23)
@@ -938,7 +938,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBAfterCrossQTextBox
         '
-        Me.CBAfterCrossQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBAfterCrossQ", True))
+        Me.CBAfterCrossQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBAfterCrossQ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBAfterCrossQTextBox.Location = New System.Drawing.Point(171, 122)
         Me.CBAfterCrossQTextBox.Name = "CBAfterCrossQTextBox"
         Me.CBAfterCrossQTextBox.Size = New System.Drawing.Size(100, 23)
@@ -946,7 +946,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBDayQTextBox
         '
-        Me.CBDayQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBDayQ", True))
+        Me.CBDayQTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBDayQ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBDayQTextBox.Location = New System.Drawing.Point(171, 145)
         Me.CBDayQTextBox.Name = "CBDayQTextBox"
         Me.CBDayQTextBox.Size = New System.Drawing.Size(100, 23)
@@ -954,7 +954,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBTrop1TextBox
         '
-        Me.CBTrop1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrop1", True))
+        Me.CBTrop1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrop1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBTrop1TextBox.Location = New System.Drawing.Point(171, 342)
         Me.CBTrop1TextBox.Name = "CBTrop1TextBox"
         Me.CBTrop1TextBox.Size = New System.Drawing.Size(100, 23)
@@ -962,7 +962,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBTrop2TextBox
         '
-        Me.CBTrop2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrop2", True))
+        Me.CBTrop2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrop2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBTrop2TextBox.Location = New System.Drawing.Point(171, 365)
         Me.CBTrop2TextBox.Name = "CBTrop2TextBox"
         Me.CBTrop2TextBox.Size = New System.Drawing.Size(100, 23)
@@ -970,7 +970,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBTrop3TextBox
         '
-        Me.CBTrop3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrop3", True))
+        Me.CBTrop3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrop3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBTrop3TextBox.Location = New System.Drawing.Point(171, 388)
         Me.CBTrop3TextBox.Name = "CBTrop3TextBox"
         Me.CBTrop3TextBox.Size = New System.Drawing.Size(100, 23)
@@ -978,7 +978,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBTitularTextBox
         '
-        Me.CBTitularTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTitular", True))
+        Me.CBTitularTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTitular", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBTitularTextBox.Location = New System.Drawing.Point(171, 411)
         Me.CBTitularTextBox.Name = "CBTitularTextBox"
         Me.CBTitularTextBox.Size = New System.Drawing.Size(100, 23)
@@ -986,7 +986,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBKondakionTextBox
         '
-        Me.CBKondakionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBKondakion", True))
+        Me.CBKondakionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBKondakion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBKondakionTextBox.Location = New System.Drawing.Point(171, 434)
         Me.CBKondakionTextBox.Name = "CBKondakionTextBox"
         Me.CBKondakionTextBox.Size = New System.Drawing.Size(100, 23)
@@ -994,7 +994,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBAntiphonsTextBox
         '
-        Me.CBAntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBAntiphons", True))
+        Me.CBAntiphonsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBAntiphons", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBAntiphonsTextBox.Location = New System.Drawing.Point(171, 290)
         Me.CBAntiphonsTextBox.Name = "CBAntiphonsTextBox"
         Me.CBAntiphonsTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1002,7 +1002,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBIsodhikonTextBox
         '
-        Me.CBIsodhikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBIsodhikon", True))
+        Me.CBIsodhikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBIsodhikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBIsodhikonTextBox.Location = New System.Drawing.Point(171, 313)
         Me.CBIsodhikonTextBox.Name = "CBIsodhikonTextBox"
         Me.CBIsodhikonTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1010,7 +1010,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBTrisagionTextBox
         '
-        Me.CBTrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrisagion", True))
+        Me.CBTrisagionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBTrisagion", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBTrisagionTextBox.Location = New System.Drawing.Point(171, 463)
         Me.CBTrisagionTextBox.Name = "CBTrisagionTextBox"
         Me.CBTrisagionTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1018,7 +1018,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBHirmosTextBox
         '
-        Me.CBHirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBHirmos", True))
+        Me.CBHirmosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBHirmos", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBHirmosTextBox.Location = New System.Drawing.Point(171, 546)
         Me.CBHirmosTextBox.Name = "CBHirmosTextBox"
         Me.CBHirmosTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1026,7 +1026,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBKinonikonTextBox
         '
-        Me.CBKinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBKinonikon", True))
+        Me.CBKinonikonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBKinonikon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBKinonikonTextBox.Location = New System.Drawing.Point(171, 569)
         Me.CBKinonikonTextBox.Name = "CBKinonikonTextBox"
         Me.CBKinonikonTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1034,7 +1034,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBPostComTextBox
         '
-        Me.CBPostComTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBPostCom", True))
+        Me.CBPostComTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBPostCom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBPostComTextBox.Location = New System.Drawing.Point(171, 592)
         Me.CBPostComTextBox.Name = "CBPostComTextBox"
         Me.CBPostComTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1042,7 +1042,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBApolysisTextBox
         '
-        Me.CBApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBApolysis", True))
+        Me.CBApolysisTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBApolysis", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBApolysisTextBox.Location = New System.Drawing.Point(171, 615)
         Me.CBApolysisTextBox.Name = "CBApolysisTextBox"
         Me.CBApolysisTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1050,7 +1050,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBSpecialTextBox
         '
-        Me.CBSpecialTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBSpecial", True))
+        Me.CBSpecialTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBSpecial", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBSpecialTextBox.Location = New System.Drawing.Point(171, 644)
         Me.CBSpecialTextBox.Name = "CBSpecialTextBox"
         Me.CBSpecialTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1058,7 +1058,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBLiturgyTextBox
         '
-        Me.CBLiturgyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBLiturgy", True))
+        Me.CBLiturgyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBLiturgy", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBLiturgyTextBox.Location = New System.Drawing.Point(171, 258)
         Me.CBLiturgyTextBox.Name = "CBLiturgyTextBox"
         Me.CBLiturgyTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1066,7 +1066,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBGMATextBox1
         '
-        Me.CBGMATextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBGMA", True))
+        Me.CBGMATextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBGMA", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBGMATextBox1.Location = New System.Drawing.Point(774, 426)
         Me.CBGMATextBox1.Name = "CBGMATextBox1"
         Me.CBGMATextBox1.Size = New System.Drawing.Size(100, 23)
@@ -1074,7 +1074,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBOrthrosTextBox
         '
-        Me.CBOrthrosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBOrthros", True))
+        Me.CBOrthrosTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBOrthros", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBOrthrosTextBox.Location = New System.Drawing.Point(171, 226)
         Me.CBOrthrosTextBox.Name = "CBOrthrosTextBox"
         Me.CBOrthrosTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1082,7 +1082,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBEpistleTextBox
         '
-        Me.CBEpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEpistle", True))
+        Me.CBEpistleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEpistle", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEpistleTextBox.Location = New System.Drawing.Point(171, 493)
         Me.CBEpistleTextBox.Name = "CBEpistleTextBox"
         Me.CBEpistleTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1090,7 +1090,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBGospelTextBox
         '
-        Me.CBGospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBGospel", True))
+        Me.CBGospelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBGospel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBGospelTextBox.Location = New System.Drawing.Point(171, 516)
         Me.CBGospelTextBox.Name = "CBGospelTextBox"
         Me.CBGospelTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1098,7 +1098,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBEmpty1TextBox
         '
-        Me.CBEmpty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty1", True))
+        Me.CBEmpty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty1TextBox.Location = New System.Drawing.Point(478, 529)
         Me.CBEmpty1TextBox.Name = "CBEmpty1TextBox"
         Me.CBEmpty1TextBox.Size = New System.Drawing.Size(100, 23)
@@ -1106,7 +1106,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBEmpty2TextBox
         '
-        Me.CBEmpty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty2", True))
+        Me.CBEmpty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty2TextBox.Location = New System.Drawing.Point(478, 552)
         Me.CBEmpty2TextBox.Name = "CBEmpty2TextBox"
         Me.CBEmpty2TextBox.Size = New System.Drawing.Size(100, 23)
@@ -1114,7 +1114,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBEmpty3TextBox
         '
-        Me.CBEmpty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty3", True))
+        Me.CBEmpty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty3TextBox.Location = New System.Drawing.Point(478, 575)
         Me.CBEmpty3TextBox.Name = "CBEmpty3TextBox"
         Me.CBEmpty3TextBox.Size = New System.Drawing.Size(100, 23)
@@ -1122,7 +1122,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBEmpty4TextBox
         '
-        Me.CBEmpty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty4", True))
+        Me.CBEmpty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty4TextBox.Location = New System.Drawing.Point(478, 450)
         Me.CBEmpty4TextBox.Name = "CBEmpty4TextBox"
         Me.CBEmpty4TextBox.Size = New System.Drawing.Size(100, 23)
@@ -1130,7 +1130,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBEmpty5TextBox
         '
-        Me.CBEmpty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty5", True))
+        Me.CBEmpty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty5TextBox.Location = New System.Drawing.Point(478, 397)
         Me.CBEmpty5TextBox.Name = "CBEmpty5TextBox"
         Me.CBEmpty5TextBox.Size = New System.Drawing.Size(100, 23)
@@ -1138,7 +1138,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBEmpty6TextBox
         '
-        Me.CBEmpty6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty6", True))
+        Me.CBEmpty6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty6TextBox.Location = New System.Drawing.Point(478, 420)
         Me.CBEmpty6TextBox.Name = "CBEmpty6TextBox"
         Me.CBEmpty6TextBox.Size = New System.Drawing.Size(100, 23)
@@ -1146,7 +1146,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBEmpty7TextBox1
         '
-        Me.CBEmpty7TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty7", True))
+        Me.CBEmpty7TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty7", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty7TextBox1.Location = New System.Drawing.Point(774, 480)
         Me.CBEmpty7TextBox1.Name = "CBEmpty7TextBox1"
         Me.CBEmpty7TextBox1.Size = New System.Drawing.Size(100, 23)
@@ -1154,7 +1154,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBEmpty8TextBox1
         '
-        Me.CBEmpty8TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty8", True))
+        Me.CBEmpty8TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty8", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty8TextBox1.Location = New System.Drawing.Point(774, 503)
         Me.CBEmpty8TextBox1.Name = "CBEmpty8TextBox1"
         Me.CBEmpty8TextBox1.Size = New System.Drawing.Size(100, 23)
@@ -1162,7 +1162,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBEmpty9TextBox1
         '
-        Me.CBEmpty9TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty9", True))
+        Me.CBEmpty9TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty9", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty9TextBox1.Location = New System.Drawing.Point(774, 526)
         Me.CBEmpty9TextBox1.Name = "CBEmpty9TextBox1"
         Me.CBEmpty9TextBox1.Size = New System.Drawing.Size(100, 23)
@@ -1170,7 +1170,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBEmpty10TextBox
         '
-        Me.CBEmpty10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty10", True))
+        Me.CBEmpty10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty10", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty10TextBox.Location = New System.Drawing.Point(171, 196)
         Me.CBEmpty10TextBox.Name = "CBEmpty10TextBox"
         Me.CBEmpty10TextBox.Size = New System.Drawing.Size(100, 23)
@@ -1178,7 +1178,7 @@ Partial Class LIST_USED_SYMBOLS
         '
         'CBEmpty11TextBox
         '
-        Me.CBEmpty11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty11", True))
+        Me.CBEmpty11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckerBoardBindingSource1, "CBEmpty11", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CBEmpty11TextBox.Location = New System.Drawing.Point(171, 173)
         Me.CBEmpty11TextBox.Name = "CBEmpty11TextBox"
         Me.CBEmpty11TextBox.Size = New System.Drawing.Size(100, 23)

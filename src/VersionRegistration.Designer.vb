@@ -84,7 +84,7 @@ Partial Class VersionRegistration
         '
         'DSt_Field1TextBox
         '
-        Me.DSt_Field1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Field1", True))
+        Me.DSt_Field1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailedSSatBindingSource, "dSt-Field1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DSt_Field1TextBox.Location = New System.Drawing.Point(92, 12)
         Me.DSt_Field1TextBox.Name = "DSt_Field1TextBox"
         Me.DSt_Field1TextBox.Size = New System.Drawing.Size(100, 22)

@@ -45,6 +45,20 @@ Public Class DayViewTests
     End Sub
 
     <Fact>
+    Public Sub TonesTurnWeeklyFromThomasSunday()
+        ' Thomas Sunday 2026 is 12 April.
+        Main.DatePicker.Value = New Date(2026, 4, 18)
+        Assert.Equal("Tone 1", Main.CalendarToneBox.Text)
+        Main.PlusOneDay.PerformClick()
+        Assert.Equal("2", Main.Calculated_Tone.Text)
+        Main.DatePicker.Value = New Date(2026, 6, 7)
+        Assert.Equal("1", Main.Calculated_Tone.Text)
+        ' Before Thomas Sunday the tones go on from last year's.
+        Main.DatePicker.Value = New Date(2026, 4, 11)
+        Assert.Equal("2", Main.Calculated_Tone.Text)
+    End Sub
+
+    <Fact>
     Public Sub CalendarIndexCountsTheDaysOfALeapYear()
         Main.DatePicker.Value = New Date(2024, 2, 29)
         Assert.Equal(60, Main.CalendarIndex)

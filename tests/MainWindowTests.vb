@@ -15,13 +15,6 @@ Public Class MainWindowTests
         If Main IsNot Nothing AndAlso Not Main.IsDisposed Then Main.Close()
     End Sub
 
-    Private Function ReadTable(name As String) As DataTable
-        Dim data As New typiconc_QualeNorDataSet
-        Dim adapter = CType(Activator.CreateInstance(GetType(typiconc_QualeNorDataSetTableAdapters.TableAdapter).Assembly.GetType("PrineTec.typiconc_QualeNorDataSetTableAdapters." & name & "TableAdapter")), typiconc_QualeNorDataSetTableAdapters.TableAdapter)
-        adapter.Fill(data.Tables(name))
-        Return data.Tables(name)
-    End Function
-
     <Fact>
     Public Sub SaveCheckerBoardKeepsTheDaysEdit()
         Main = Program.Start(True, "MASTER")
@@ -29,7 +22,7 @@ Public Class MainWindowTests
         Main.MainTabControl.SelectedTab = Main.TabPage16
         Main.CheckerBoard_Trop1.Text = "2M"
         Main.SaveCHECKERBOARD.PerformClick()
-        Assert.Equal("2M", ReadTable("CheckerBoard").Rows(0)("CBTrop1"))
+        Assert.Equal("2M", TestDatabase.ReadTable("CheckerBoard").Rows(0)("CBTrop1"))
     End Sub
 
     <Fact>
@@ -39,7 +32,7 @@ Public Class MainWindowTests
         Main.UPLOAD_TODAY_TYPICON.PerformClick()
         Main.GOLiturgy.Text = "Changed"
         Main.UPLOAD_TODAY_TYPICON.PerformClick()
-        Dim row = Assert.Single(ReadTable("CalculatedTable").Rows.Cast(Of DataRow))
+        Dim row = Assert.Single(TestDatabase.ReadTable("CalculatedTable").Rows.Cast(Of DataRow))
         Assert.Equal({360, 341, Main.AfterCrossFeastIndex, 5}, {row("MenaionQ"), row("TriodionQ"), row("AfterCrossQ"), row("DayQ")})
         Assert.Equal("Changed", row("LiturgyCAL"))
         Assert.Equal(Main.GOHirmos.Text, row("HirmosCal"))

@@ -19,7 +19,9 @@ Public Module Program
 
     ''' <summary>Clicks the button of a message box or input box that bears the text.</summary>
     Public Sub Click(dialog As Form, text As String)
-        dialog.Controls.OfType(Of Button).First(Function(b) b.Text = text).PerformClick()
+        Dim button = dialog.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = text)
+        If button Is Nothing Then Throw New InvalidOperationException(dialog.GetType().Name & " """ & dialog.Text & """ has no button " & text & ": " & MessageText(dialog))
+        button.PerformClick()
     End Sub
 
     ''' <summary>The text a message box shows (Mono's message box draws it rather than holding it in a label).</summary>
@@ -29,6 +31,10 @@ Public Module Program
     End Function
 
     Public Function Start(consent As Boolean, password As String, Optional answer As Action(Of Form) = Nothing) As HEAD_FORM
+        ' A clean start: no window of an earlier test is left.
+        For Each window In Application.OpenForms.Cast(Of Form).ToList()
+            window.Dispose()
+        Next
         Dim main As HEAD_FORM = Global.PrineTec.My.MyProject.Forms.HEAD_FORM
         Using Answering(
             Sub(dialog)

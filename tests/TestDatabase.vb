@@ -25,6 +25,29 @@ Public Module TestDatabase
         Execute("INSERT INTO `DetailedSSat` (`dSt-Index`, `dSt-Field1`) VALUES (1, @p0)", Global.PrineTec.My.MyProject.Application.Info.Version.ToString())
     End Sub
 
+    ''' <summary>The table as the database holds it, read through the program's adapter.</summary>
+    Public Function ReadTable(name As String) As DataTable
+        Dim data As New typiconc_QualeNorDataSet
+        Dim adapter = CType(Activator.CreateInstance(GetType(typiconc_QualeNorDataSet).Assembly.GetType("PrineTec.typiconc_QualeNorDataSetTableAdapters." & name & "TableAdapter")), typiconc_QualeNorDataSetTableAdapters.TableAdapter)
+        adapter.Fill(data.Tables(name))
+        Return data.Tables(name)
+    End Function
+
+    ''' <summary>Rows 1 to count of the table, each text column holding "column n".</summary>
+    Public Sub Seed(table As String, key As String, count As Integer, ParamArray texts As String())
+        Dim values As New List(Of Object)
+        Dim rows As New List(Of String)
+        For i = 1 To count
+            Dim row As New List(Of String)
+            For Each value In {CObj(i)}.Concat(texts.Select(Function(t) CObj(t & " " & i)))
+                row.Add("@p" & values.Count)
+                values.Add(value)
+            Next
+            rows.Add("(" & String.Join(", ", row) & ")")
+        Next
+        Execute("INSERT INTO `" & table & "` (`" & String.Join("`, `", {key}.Concat(texts)) & "`) VALUES " & String.Join(", ", rows), values.ToArray())
+    End Sub
+
     ''' <summary>Pumps messages until the condition holds (or 30 seconds pass).</summary>
     Public Sub WaitFor(condition As Func(Of Boolean))
         Dim limit = Now.AddSeconds(30)
