@@ -155,9 +155,8 @@ Partial Public Class HEAD_FORM
 
         ' This is the default for any GOLiturgy text except the exact string tested next.
         Dim John_string As String = "and of our father among the saints John Chrysostom, Archbishop of Constantinople, "
-        ' The comparison is exact and case-sensitive, so a trailing space or different wording
-        ' keeps the Chrysostom text.
-        If GOLiturgy.Text = "Liturgy of St. Basil" Then
+        ' The comparison is exact and case-sensitive: it matches the text DIVINE_LITURGY_INDEXING sets.
+        If GOLiturgy.Text = "Liturgy Of St. Basil" Then
             John_string = "and of our father among the saints Basil the Great, Archbishop of Caesarea in Cappadocia, "
         End If
 

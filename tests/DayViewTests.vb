@@ -45,6 +45,15 @@ Public Class DayViewTests
     End Sub
 
     <Fact>
+    Public Sub SaintBasilsLiturgyNamesHimInTheDismissal()
+        Main.DatePicker.Value = New Date(2026, 1, 1)
+        Assert.Equal("Liturgy Of St. Basil", Main.GOLiturgy.Text)
+        Assert.Contains("Basil the Great, Archbishop of Caesarea in Cappadocia", Main.GOApolysis.Text)
+        Main.PlusOneDay.PerformClick()
+        Assert.Contains("John Chrysostom, Archbishop of Constantinople", Main.GOApolysis.Text)
+    End Sub
+
+    <Fact>
     Public Sub TonesTurnWeeklyFromThomasSunday()
         ' Thomas Sunday 2026 is 12 April.
         Main.DatePicker.Value = New Date(2026, 4, 18)
