@@ -6,8 +6,8 @@ Imports System.Drawing.Printing
 Public Class myRichTextBoxEx
     Inherits RichTextBox
 
-    ' The text not printed yet; each page takes what fits from its start.
-    Private TextLeftToPrint As String
+    ' The lines not printed yet: the text broken at spaces into lines as wide as the page.
+    Private LinesLeftToPrint As Queue(Of String)
 
     ''' <summary>
     ''' Prints the whole text on the default printer, as many pages as it needs, without a dialog.
@@ -15,47 +15,47 @@ Public Class myRichTextBoxEx
     Public Sub PrintRichTextContents()
         Using doc As New PrintDocument()
             AddHandler doc.PrintPage, AddressOf PrintPage
-            TextLeftToPrint = Me.Text
+            LinesLeftToPrint = Nothing
             doc.Print()
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Prints as many whole lines as fit inside the margins and keeps the rest for the next page.
+    ''' </summary>
     Private Sub PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
-        ' A RectangleF the size of the page inside the margins.
-        Dim stringformat As New StringFormat()
-        Dim font As Font = Me.Font
-        Dim layout_rect As New RectangleF(
-            e.MarginBounds.Left, e.MarginBounds.Top,
-            e.MarginBounds.Width, e.MarginBounds.Height)
+        Dim PageState = e.Graphics.Save()
+        ' Under Mono, libgdiplus draws printed text at 96/72 of the page's units; scaled back, the
+        ' text lands where it was measured.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.ScaleTransform(0.75F, 0.75F)
+        If LinesLeftToPrint Is Nothing Then LinesLeftToPrint = New Queue(Of String)(BreakLines(e.Graphics, e.MarginBounds.Width))
 
-        ' The same size less the room for one line of text, so the last line is never cut.
-        Dim layout_size As New SizeF(
-            e.MarginBounds.Width,
-            e.MarginBounds.Height - font.GetHeight(e.Graphics))
-
-        ' Show as many whole lines of text as fit on the page.
-        stringformat.Trimming = StringTrimming.Word
-
-        ' Find out how many characters of the text will fit.
-        Dim characters_fitted As Integer
-        Dim lines_fitted As Integer
-        e.Graphics.MeasureString(TextLeftToPrint, font,
-            layout_size, stringformat, characters_fitted,
-            lines_fitted)
-
-        ' Print the characters that fit.
-        e.Graphics.DrawString(TextLeftToPrint.Substring(0, characters_fitted), font, Brushes.Black,
-            layout_rect, stringformat)
-
-        ' Keep the rest for the next page. When nothing fits at all, stop rather than print
-        ' blank pages forever.
-        If characters_fitted > 0 AndAlso characters_fitted < TextLeftToPrint.Length Then
-            TextLeftToPrint = TextLeftToPrint.Substring(characters_fitted)
-            e.HasMorePages = True
-        Else
-            TextLeftToPrint = ""
-            e.HasMorePages = False
-        End If
+        Dim LineHeight As Single = Me.Font.GetHeight(e.Graphics)
+        Dim Y As Single = e.MarginBounds.Top
+        Do While LinesLeftToPrint.Count > 0 AndAlso Y + LineHeight <= e.MarginBounds.Bottom
+            e.Graphics.DrawString(LinesLeftToPrint.Dequeue(), Me.Font, Brushes.Black, e.MarginBounds.Left, Y, StringFormat.GenericTypographic)
+            Y += LineHeight
+        Loop
+        e.Graphics.Restore(PageState)
+        e.HasMorePages = LinesLeftToPrint.Count > 0
     End Sub
+
+    Private Function BreakLines(Page As Graphics, Width As Single) As List(Of String)
+        Dim Lines As New List(Of String)
+        For Each Paragraph In Me.Text.Replace(vbCr, "").Split(CChar(vbLf))
+            Dim Line As String = ""
+            For Each Word In Paragraph.Split(" "c)
+                Dim Longer As String = If(Line = "", Word, Line & " " & Word)
+                If Line <> "" AndAlso Page.MeasureString(Longer, Me.Font, PointF.Empty, StringFormat.GenericTypographic).Width > Width Then
+                    Lines.Add(Line)
+                    Line = Word
+                Else
+                    Line = Longer
+                End If
+            Next
+            Lines.Add(Line)
+        Next
+        Return Lines
+    End Function
 
 End Class

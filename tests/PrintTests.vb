@@ -55,6 +55,8 @@ Public Class PrintTests
         Assert.True(pages >= 2)
         Assert.Contains("Line 1 of the troparion", text)
         Assert.Contains("Line 90 of the troparion", text)
+        ' The Nativity's isodikon is longer than a line: it is wrapped, not cut at the margin.
+        Assert.Contains("according to the order of Melchizedek", text)
         Assert.Contains("END OF SUGGESTED TYPICON FOR Friday, December 25, 2026", text)
     End Sub
 
