@@ -6,7 +6,7 @@ Public Class DayViewTests
     Public Sub New()
         TestDatabase.Reset()
         For Each index In {359, 360}
-            TestDatabase.Execute("INSERT INTO `Menaion` (`M-Index`, `M-Feast`, `M-Class`) VALUES (@p0, @p1, '1')", index, "Feast of day " & index)
+            TestDatabase.Execute("INSERT INTO `Menaion` (`M-Index`, `M-Feast`, `M-Class`, `M-Troparion1`) VALUES (@p0, @p1, '1', 'Troparion (Tone 4)')", index, "Feast of day " & index)
             TestDatabase.Execute("INSERT INTO `DetailedMenaion` (`dM-Index`, `dM-Troparion1`) VALUES (@p0, @p1)", index, "Troparion of day " & index)
         Next
         ' 25 December 2026 is 264 days after Pascha (5 April), so its Triodion index is 341.
@@ -33,6 +33,19 @@ Public Class DayViewTests
         Assert.Equal("Feast of day 359", Main.M_FeastTextBox.Text)
         Assert.Equal(0, Main.CheckerBoardBindingSource.Count)
         Assert.Equal("", Main.CheckerBoard_Trop1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ViewerButtonsShowTheDaysTexts()
+        Main.DatePicker.Value = New Date(2026, 12, 25)
+        Main.MainTabControl.SelectedTab = Main.TabPage4
+        Main.SubTabControl.SelectedTab = Main.TabPage7
+        Main.TropariaMBtn.PerformClick()
+        Assert.Contains("TROPARION (TONE 4)" & vbNewLine & "Troparion of day 360", Main.TropariaViewer.Text)
+        ' 25 December 2026 is a Friday: the Sunday readings leave the viewer empty.
+        Main.SubTabControl.SelectedTab = Main.TabPage6
+        Main.ReadingSSBtn.PerformClick()
+        Assert.Equal("", Main.ReadingViewer.Text)
     End Sub
 
     <Fact>

@@ -39,7 +39,8 @@ Public Module TestDatabase
         Dim rows As New List(Of String)
         For i = 1 To count
             Dim row As New List(Of String)
-            For Each value In {CObj(i)}.Concat(texts.Select(Function(t) CObj(t & " " & i)))
+            Dim index = i
+            For Each value In {CObj(index)}.Concat(texts.Select(Function(t) CObj(t & " " & index)))
                 row.Add("@p" & values.Count)
                 values.Add(value)
             Next
