@@ -283,6 +283,7 @@ Partial Public Class HEAD_FORM
         ' and updates the progress bar accordingly
         ' to the established increment.
         Timer1.Start()
+        QUIET_BINDINGS(True)
 
         BackgroundDone = 22
 
@@ -325,6 +326,7 @@ Partial Public Class HEAD_FORM
 
         If BackgroundDone < 1 Then
 
+            QUIET_BINDINGS(False)
             DatePicker.Value = Today
 
             Timer1.Stop()

@@ -117,6 +117,17 @@ Partial Public Class HEAD_FORM
     End Sub
 
     ''' <summary>
+    ''' Stops (or starts again, showing what was filled) the binding sources' change notices, so
+    ''' that tables filled on the BackgroundWorkers' threads touch no control.
+    ''' </summary>
+    Private Sub QUIET_BINDINGS(Quiet As Boolean)
+        For Each Source As BindingSource In components.Components.OfType(Of BindingSource)()
+            Source.RaiseListChangedEvents = Not Quiet
+            If Not Quiet Then Source.ResetBindings(False)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Easter Sunday of the Gregorian calendar (the anonymous Gregorian algorithm).
     ''' </summary>
     Private Shared Function GregorianEaster(Year_ As Integer) As Date

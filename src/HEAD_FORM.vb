@@ -14,8 +14,8 @@ Partial Public Class HEAD_FORM
     ''' <summary>
     ''' Generated adapters clear a table before Fill by default (ClearBeforeFill), so refilling
     ''' replaces its rows rather than adding to them. Tables bound through the binding sources below
-    ''' raise change notifications on whatever thread fills them. Filling one inside a
-    ''' BackgroundWorker's DoWork therefore updates bound controls off the UI thread.
+    ''' raise change notifications on whatever thread fills them, so the binding sources are kept
+    ''' quiet while the BackgroundWorkers fill them (QUIET_BINDINGS).
     ''' </summary>
     Friend WithEvents Nordedor_QualeNorDataSet As typiconc_QualeNorDataSet
     Friend WithEvents LOGPlatformTextBox As TextBox

@@ -1108,7 +1108,7 @@ Partial Class HEAD_FORM
         Me.TRIODIONFeastComboBox.Size = New System.Drawing.Size(260, 26)
         Me.TRIODIONFeastComboBox.Name = "TRIODIONFeastComboBox"
         ' The feast list has a binding source of its own, so filtering the day's Triodion row leaves it whole.
-        Me.TRIODIONFeastComboBox.DataSource = New System.Windows.Forms.BindingSource(Me.Typiconc_QualeNorDataSet, "Triodion")
+        Me.TRIODIONFeastComboBox.DataSource = New System.Windows.Forms.BindingSource(Me.components) With {.DataSource = Me.Typiconc_QualeNorDataSet, .DataMember = "Triodion"}
         Me.TRIODIONFeastComboBox.DisplayMember = "T-Feast"
         Me.TRIODIONFeastComboBox.ValueMember = "T-Index"
         Me.TRIODIONFeastComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
