@@ -21,7 +21,6 @@ Partial Public Class HEAD_FORM
         If Today_ < TriodionStartDate Then EasterDate = LastEasterDate
         TriodionIndex = CInt((Today_ - EasterDate).TotalDays) + 77
         AllSaintsDay = EasterDate.AddDays(56)
-        LeaveTakingPentecost = EasterDate.AddDays(55)
 
         ' The Presentation (2 February) is kept until 9 February, or until Cheesefare Sunday when
         ' the fast begins earlier.
