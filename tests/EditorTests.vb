@@ -116,8 +116,17 @@ Public Class EditorTests
         Assert.Equal(CStr(Main.Eothina), editor.EO_IndexTextBox.Text)
         editor.D_Troparion1TextBox.Text = "Daily edit"
         editor.SaveDAILY.PerformClick()
+        ' + on the Eothina navigator adds a row of its own, leaving the row shown before as it was.
+        editor.BindingNavigatorAddNewItem1.PerformClick()
+        editor.EO_IndexTextBox.Text = "12"
+        editor.EO_Orthros_GospelTextBox.Text = "New gospel"
+        editor.SaveEOTHENA.PerformClick()
         CloseWithoutSaving(editor)
         Assert.Equal("Daily edit", TestDatabase.ReadTable("Daily").Select("[D-Index] = 4")(0)("D-Troparion1"))
+        Dim eothina = TestDatabase.ReadTable("Eothena")
+        Assert.Equal(12, eothina.Rows.Count)
+        Assert.Equal("EO-Orthros Gospel " & Main.Eothina, eothina.Select("[EO-Index] = " & Main.Eothina)(0)("EO-Orthros Gospel"))
+        Assert.Equal("New gospel", eothina.Select("[EO-Index] = 12")(0)("EO-Orthros Gospel"))
     End Sub
 
     <Fact>
