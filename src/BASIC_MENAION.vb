@@ -25,7 +25,7 @@ Public Class BASIC_MENAION
 
     ''' <summary>
     ''' TextBox1 holds the M-Index of the current row, and the other three tables are matched on
-    ''' that same number. TextBox1 must hold a number, or the filter expression is incomplete.
+    ''' that same number. Val makes an empty box 0, which matches no row.
     ''' </summary>
     Private Sub MenaionDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles MenaionDataGridView.SelectionChanged
         'The below codes i use to filter-Navigate to a data of the Menaion DataTable based on the TextBox1 content
@@ -37,9 +37,9 @@ Public Class BASIC_MENAION
         'as you may see i do use those ONLY FOR NAVIGATION ABOVE THE USER THROUGHT THE DATA
         'AND NOT FOR ANY Block of Calendar Records
         
-        MvReadingsBindingSource.Filter = "[mvIndex] = " + TextBox1.Text
-        WorkMenaionBindingSource.Filter = "[Id] = " + TextBox1.Text
-        DetailedMenaionBindingSource.Filter = "[dM-Index] = " + TextBox1.Text
+        MvReadingsBindingSource.Filter = "[mvIndex] = " & Val(TextBox1.Text)
+        WorkMenaionBindingSource.Filter = "[Id] = " & Val(TextBox1.Text)
+        DetailedMenaionBindingSource.Filter = "[dM-Index] = " & Val(TextBox1.Text)
 
     End Sub
 
@@ -191,11 +191,20 @@ Public Class BASIC_MENAION
         Me.MenaionBindingSource.EndEdit()
         Me.DetailedMenaionBindingSource.EndEdit()
 
-        ' Any exception here is not caught, and tables updated before the failing one stay saved.
-        Me.DetailedMenaionTableAdapter.Update(Me.Typiconc_QualeNorDataSet.DetailedMenaion)
-        Me.MvReadingsTableAdapter.Update(Me.Typiconc_QualeNorDataSet.mvReadings)
-        Me.WorkMenaionTableAdapter.Update(Me.Typiconc_QualeNorDataSet.WorkMenaion)
-        Me.MenaionTableAdapter.Update(Me.Typiconc_QualeNorDataSet.Menaion)
+        ' The four tables are written in one transaction: when one fails, none is written, its
+        ' message is shown and the edits stay on the form to be saved again.
+        Try
+            Using Save As New Transactions.TransactionScope()
+                Me.DetailedMenaionTableAdapter.Update(Me.Typiconc_QualeNorDataSet.DetailedMenaion)
+                Me.MvReadingsTableAdapter.Update(Me.Typiconc_QualeNorDataSet.mvReadings)
+                Me.WorkMenaionTableAdapter.Update(Me.Typiconc_QualeNorDataSet.WorkMenaion)
+                Me.MenaionTableAdapter.Update(Me.Typiconc_QualeNorDataSet.Menaion)
+                Save.Complete()
+            End Using
+            Me.Typiconc_QualeNorDataSet.AcceptChanges()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub BASIC_MENAION_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing

@@ -22,8 +22,8 @@ Public Class BASIC_SHORT_CYCLES
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' WeekdayName takes 1 to 7 and, with the default first day, 1 gives Sunday. D-Index must
-        ' stay in that range while the timer runs.
-        DateTextBox.Text = WeekdayName(D_IndexTextBox.Text)
+        ' stay in that range while the timer runs; an empty D-Index (no Daily row) names no day.
+        If D_IndexTextBox.Text <> "" Then DateTextBox.Text = WeekdayName(D_IndexTextBox.Text)
     End Sub
 
     Private Sub DD_Antiphons_PrayerTextBox_Click(sender As Object, e As EventArgs) Handles DD_Antiphons_PrayerTextBox.Click
@@ -158,8 +158,8 @@ Public Class BASIC_SHORT_CYCLES
     Private Sub D_IndexTextBox_TextChanged(sender As Object, e As EventArgs) Handles D_IndexTextBox.TextChanged
         ' Daily shows D-Index one higher than the matching DetailedDaily dD-Index, so D-Index 3
         ' shows the detailed row with dD-Index 2. This runs whenever binding changes the Daily
-        ' record, and the text is turned into a number implicitly.
-        DetailedDailyBindingSource.Filter = ("[dD-Index] = " & (D_IndexTextBox.Text - 1))
+        ' record; Val makes an empty D-Index 0, so the filter then matches no row.
+        DetailedDailyBindingSource.Filter = ("[dD-Index] = " & (Val(D_IndexTextBox.Text) - 1))
     End Sub
 
     Private Sub OCTOECHOSSave_Click(sender As Object, e As EventArgs) Handles OCTOECHOSSave.Click
@@ -173,11 +173,20 @@ Public Class BASIC_SHORT_CYCLES
     Private Sub SaveDAILY_Click(sender As Object, e As EventArgs) Handles SaveDAILY.Click
         Me.Validate()
         ' Both Daily sources are committed before either table is written, and DetailedDaily is
-        ' written first.
+        ' written first, in one transaction with Daily: when one fails, neither is written.
         Me.DetailedDailyBindingSource.EndEdit()
         Me.DailyBindingSource.EndEdit()
-        Me.DetailedDailyTableAdapter.Update(Me.Typiconc_CTRenrivoDataSet.DetailedDaily)
-        Me.DailyTableAdapter.Update(Me.Typiconc_CTRenrivoDataSet.Daily)
+        Try
+            Using Save As New Transactions.TransactionScope()
+                Me.DetailedDailyTableAdapter.Update(Me.Typiconc_CTRenrivoDataSet.DetailedDaily)
+                Me.DailyTableAdapter.Update(Me.Typiconc_CTRenrivoDataSet.Daily)
+                Save.Complete()
+            End Using
+            Me.Typiconc_CTRenrivoDataSet.DetailedDaily.AcceptChanges()
+            Me.Typiconc_CTRenrivoDataSet.Daily.AcceptChanges()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub SaveEOTHENA_Click(sender As Object, e As EventArgs) Handles SaveEOTHENA.Click

@@ -17,9 +17,9 @@ Public Class BASIC_SSAT
     Private Sub SpecialSaturdayDataGridView_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpecialSaturdayDataGridView.SelectionChanged
         ' Both detail panes are keyed to the SSAT-Index text shown in the bound box. Only
         ' SStReadings rows with that SStIndex and DetailedSSat rows with that dSt-Index stay
-        ' visible. The text goes into the filter expression unquoted.
-        Me.SStReadingsBindingSource.Filter = "[SStIndex] = " & SSAT_IndexTextBox.Text
-        Me.DetailedSSatBindingSource.Filter = "[dSt-Index] = " & SSAT_IndexTextBox.Text
+        ' visible. Val makes an empty box 0, which matches no row.
+        Me.SStReadingsBindingSource.Filter = "[SStIndex] = " & Val(SSAT_IndexTextBox.Text)
+        Me.DetailedSSatBindingSource.Filter = "[dSt-Index] = " & Val(SSAT_IndexTextBox.Text)
     End Sub
     Private Sub DSt_IsozikonTextBox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DSt_IsozikonTextBox.Click
         DETAILED_FIELD.MODIFIERtxtbx.Text = DSt_IsozikonTextBox.Text
@@ -112,11 +112,19 @@ Public Class BASIC_SSAT
         SStReadingsBindingSource.EndEdit()
         SpecialSaturdayBindingSource.EndEdit()
 
-        ' Each table is written separately, parent table first. An exception from one stops the
-        ' later updates and is not caught here.
-        Me.SpecialSaturdayTableAdapter.Update(Typiconc_QualeNorDataSet.SpecialSaturday)
-        Me.SStReadingsTableAdapter.Update(Typiconc_QualeNorDataSet.SStReadings)
-        Me.DetailedSSatTableAdapter.Update(Typiconc_QualeNorDataSet.DetailedSSat)
+        ' The tables are written in one transaction, parent table first. When one fails, none is
+        ' written, its message is shown and the edits stay on the form to be saved again.
+        Try
+            Using Save As New Transactions.TransactionScope()
+                Me.SpecialSaturdayTableAdapter.Update(Typiconc_QualeNorDataSet.SpecialSaturday)
+                Me.SStReadingsTableAdapter.Update(Typiconc_QualeNorDataSet.SStReadings)
+                Me.DetailedSSatTableAdapter.Update(Typiconc_QualeNorDataSet.DetailedSSat)
+                Save.Complete()
+            End Using
+            Typiconc_QualeNorDataSet.AcceptChanges()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
     Private Sub BASIC_SSAT_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

@@ -26,9 +26,10 @@ Public Class BASIC_SSUN
     Private Sub SpecialSunDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles SpecialSunDataGridView.SelectionChanged
         ' SSUN_IndexTextBox is bound to the current SpecialSun row, so its text follows the grid
         ' selection. Square brackets are required because names like dSS-Index contain a hyphen.
-        SSnReadingsBindingSource.Filter = "[SSnIndex] = " + SSUN_IndexTextBox.Text
+        ' Val makes an empty box 0, which matches no row.
+        SSnReadingsBindingSource.Filter = "[SSnIndex] = " & Val(SSUN_IndexTextBox.Text)
 
-        DetailedSSunBindingSource.Filter = "[dSS-Index] = " + SSUN_IndexTextBox.Text
+        DetailedSSunBindingSource.Filter = "[dSS-Index] = " & Val(SSUN_IndexTextBox.Text)
 
     End Sub
 
@@ -126,11 +127,19 @@ Public Class BASIC_SSUN
         Me.SpecialSunBindingSource.EndEdit()
         Me.SSnReadingsBindingSource.EndEdit()
         Me.DetailedSSunBindingSource.EndEdit()
-        ' The three updates run one after another with no transaction, so a failure in a later
-        ' table leaves the earlier tables already written.
-        Me.DetailedSSunTableAdapter.Update(Me.Typiconc_QualeNorDataSet.DetailedSSun)
-        Me.SpecialSunTableAdapter.Update(Me.Typiconc_QualeNorDataSet.SpecialSun)
-        Me.SSnReadingsTableAdapter.Update(Me.Typiconc_QualeNorDataSet.SSnReadings)
+        ' The three updates run in one transaction: when one fails, none is written, its message
+        ' is shown and the edits stay on the form to be saved again.
+        Try
+            Using Save As New Transactions.TransactionScope()
+                Me.DetailedSSunTableAdapter.Update(Me.Typiconc_QualeNorDataSet.DetailedSSun)
+                Me.SpecialSunTableAdapter.Update(Me.Typiconc_QualeNorDataSet.SpecialSun)
+                Me.SSnReadingsTableAdapter.Update(Me.Typiconc_QualeNorDataSet.SSnReadings)
+                Save.Complete()
+            End Using
+            Me.Typiconc_QualeNorDataSet.AcceptChanges()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
 

@@ -48,12 +48,11 @@ Public Class BASIC_TRIODION
         ' T-INDEX CHANGES ALL OTHER DATA ON THE TABLES DUE TO IT SERVING AS THE PRIMARY
         ' KEY IN ALL THE TABLES IN THE TRIODION DATABASE
         '-------------------------------------------------------------------------------
-        TvReadingsBindingSource.Filter = "[tvIndex] = " & T_IndexTextBox.Text
+        TvReadingsBindingSource.Filter = "[tvIndex] = " & Val(T_IndexTextBox.Text)
         ' The readings filter above and this detail filter both take the key from T_IndexTextBox.
         ' That box is bound to the current Triodion row, so both panes follow the selected grid
-        ' row. The text is joined into the filter expression as it is, unquoted, so the filter
-        ' works only while it holds a plain number.
-        DetailedTriodionBindingSource.Filter = "[dt-Index] = " & T_IndexTextBox.Text
+        ' row. Val makes an empty box 0, which matches no row.
+        DetailedTriodionBindingSource.Filter = "[dt-Index] = " & Val(T_IndexTextBox.Text)
     End Sub
     ''' <summary>
     ''' Opens the default instance of DETAILED_FIELD as a modal dialog, preloaded with this box's
@@ -296,7 +295,7 @@ Public Class BASIC_TRIODION
     ''' <summary>
     ''' Validate comes first so that text still being typed in the focused box is pushed into its
     ''' bound row. Without it, the last edit before pressing Save would be missing from the data
-    ''' tables. No Try wraps this handler, so a failure in any Update passes straight to the caller.
+    ''' tables.
     ''' </summary>
     Private Sub TriodionBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles TriodionBindingNavigatorSaveItem.Click
         '-------------------------------------------------------------------------------
@@ -310,13 +309,20 @@ Public Class BASIC_TRIODION
         ' visible row.
         Me.TvReadingsBindingSource.EndEdit()
         '-------------------------------------------------------------------------------
-        Me.DetailedTriodionTableAdapter.Update(Me.Typiconc_QualeNorDataSet.DetailedTriodion)
-        ' Each adapter sends its table's changes in a separate call. If a later Update fails, the
-        ' tables already written by earlier calls stay saved in the database.
-        Me.TriodionTableAdapter.Update(Me.Typiconc_QualeNorDataSet.Triodion)
-        ' Readings are written last. An error here leaves the detail and Triodion changes already
-        ' saved.
-        Me.TvReadingsTableAdapter.Update(Me.Typiconc_QualeNorDataSet.tvReadings)
+        ' The three tables are written in one transaction: when one fails, none is written, its
+        ' message is shown and the edits stay on the form to be saved again.
+        Try
+            Using Save As New Transactions.TransactionScope()
+                Me.DetailedTriodionTableAdapter.Update(Me.Typiconc_QualeNorDataSet.DetailedTriodion)
+                Me.TriodionTableAdapter.Update(Me.Typiconc_QualeNorDataSet.Triodion)
+                ' Readings are written last.
+                Me.TvReadingsTableAdapter.Update(Me.Typiconc_QualeNorDataSet.tvReadings)
+                Save.Complete()
+            End Using
+            Me.Typiconc_QualeNorDataSet.AcceptChanges()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
 
@@ -328,7 +334,7 @@ Public Class BASIC_TRIODION
         ' Answering No closes the form and drops every change not yet saved with the Save button.
         If (MsgBox("DO YOU WANT TO SAVE?", vbYesNo, "W A R N I N G") = vbYes) Then
             ' PerformClick runs the same Save handler, so closing and the toolbar button save in
-            ' the same order. An exception from the save arrives here while the form is closing.
+            ' the same order.
             TriodionBindingNavigatorSaveItem.PerformClick()
         End If
     End Sub

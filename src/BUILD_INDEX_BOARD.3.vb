@@ -165,7 +165,8 @@ Partial Public Class BUILD_INDEX_BOARD
 
                 Case Else
                     If MContinue = False Then
-                        CheckerBoardBindingSource1.Filter = "[cbTriodionQ] >= " & F2 & " And " & "[cbTriodionQ] <= " & T2
+                        CheckerBoardBindingSource1.Filter = "[cbTriodionQ] >= " & F2 & " And " & "[cbTriodionQ] <= " & T2 &
+                    " And [cbempty11] = " & MClassCombo.SelectedIndex
                     ElseIf TContinue = False Then
                         CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 &
                     "And [cbempty11] = " & MClassCombo.SelectedIndex & POR
@@ -272,9 +273,8 @@ Partial Public Class BUILD_INDEX_BOARD
 
     Private Sub PRNbtn_Click(sender As Object, e As EventArgs) Handles PRNbtn.Click
         TextToPrint.Text = ""
-        ' This needs a parseable date in DateOfMenaion. It is blank for index 60 in a common year,
-        ' and CDate of an empty string throws InvalidCastException.
-        TextToPrint.Text = "MANAION Date: " & CDate(DateOfMenaion.Text).ToLongDateString
+        ' DateOfMenaion is blank for index 60 in a common year, and then so is the printed date.
+        TextToPrint.Text = "MANAION Date: " & If(DateOfMenaion.Text = "", "", CDate(DateOfMenaion.Text).ToLongDateString)
         TextToPrint.Text = TextToPrint.Text & vbCrLf & StrDup(50, "-")
         TextToPrint.Text = TextToPrint.Text & vbCrLf & "Reference Index No: " & CBIdTextBox.Text
         TextToPrint.Text = TextToPrint.Text & vbCrLf & "Menaion Index: " & CBMenaionQTextBox.Text

@@ -10,9 +10,9 @@ Partial Public Class BUILD_INDEX_BOARD
 
         Dim repl As String
         repl = ToReplacementTXT.Text
-        ' A VB string equals Nothing when it is empty, so an empty replacement box ends here with
-        ' no row changed and nothing saved.
-        If repl = Nothing Then Exit Sub
+        ' A VB string equals Nothing when it is empty, so an empty replacement box, like a field
+        ' not chosen, ends here with no row changed and nothing saved.
+        If repl = Nothing Or SpecificFIELD.SelectedItem Is Nothing Then Exit Sub
 
         Dim Sfield As Object
         ' SelectedItem is an Object, so Trim and ToUpper bind late, and the combo items must be

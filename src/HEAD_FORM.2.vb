@@ -36,7 +36,9 @@ Partial Public Class HEAD_FORM
 
                     Else
 
-                        If CheckVERSION() = Application.ProductVersion Then
+                        Dim RemoteVersion As String = CheckVERSION()
+
+                        If RemoteVersion = Application.ProductVersion Then
 
                             SET_SOFTWARE_TITLE()
 
@@ -44,10 +46,15 @@ Partial Public Class HEAD_FORM
 
                             LoadingAsync()
 
+                        ElseIf RemoteVersion Is Nothing Then
+
+                            ' The version could not be read; its message has been shown.
+                            Me.Close()
+
                         Else
 
                             Dim response = MsgBox("WOULD YOU LIKE ME TO UNINSTALL " & Application.ProductVersion & vbCrLf &
-                                  "DOWNLOAD AND INSTALL VERSION " & CheckVERSION, MsgBoxStyle.YesNo)
+                                  "DOWNLOAD AND INSTALL VERSION " & RemoteVersion, MsgBoxStyle.YesNo)
 
                             If response = MsgBoxResult.Yes Then
 
@@ -129,6 +136,7 @@ Partial Public Class HEAD_FORM
         Catch ex As Exception
 
             MessageBox.Show(ex.Message)
+            RemoteVersion = Nothing
 
         End Try
 

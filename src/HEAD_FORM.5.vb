@@ -28,6 +28,8 @@ Partial Public Class HEAD_FORM
             ' first assignment makes the first record January 1.
             DatePicker.Value = Start_DateTime
 
+            ' Should a write fail, Finally still closes the file and hides the progress bar.
+            Try
             With writer    'starts the process of creating file.
 
                 .WriteStartDocument()
@@ -103,8 +105,10 @@ Partial Public Class HEAD_FORM
                 .Close()
 
             End With
-
-            ProgressBar.Hide()
+            Finally
+                writer.Close()
+                ProgressBar.Hide()
+            End Try
             ' The path shown is built the same way as the one passed to XmlWriter.Create.
             MsgBox(FolderBrowserDialog1.SelectedPath.ToString & "\CalendarXML" & DatePicker.Value.Year & ".xml has been created.")
 

@@ -202,9 +202,9 @@ Partial Public Class HEAD_FORM
                         SSnReading6TextBox.Text.Trim, True)
             LineEntryViewer(ScriptureViewer, "SPECIAL SUNDAY seventh READING",
                         SSnReading7TextBox.Text.Trim, True)
-            LineEntryViewer(ScriptureViewer, "SPECIAL SATURDAY eight READING",
+            LineEntryViewer(ScriptureViewer, "SPECIAL SUNDAY eight READING",
                         SSnReading8TextBox.Text.Trim, True)
-            LineEntryViewer(ScriptureViewer, "SPECIAL SATURDAY ninth READING",
+            LineEntryViewer(ScriptureViewer, "SPECIAL SUNDAY ninth READING",
                         SSnReading9TextBox.Text.Trim, True)
 
         End If
@@ -358,7 +358,7 @@ Partial Public Class HEAD_FORM
         ' "1" on a Wednesday even when the class value is above 2.
         Select Case CalendarIndex
 
-            Case 169 To 180, 214 To 218, 220 To 227, 345 To 358
+            Case 169 To 180, 214 To 218, 220 To 227, 345 To 356
 
                 GoFast_Abstinence.Text = "2"
 

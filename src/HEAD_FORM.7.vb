@@ -139,11 +139,10 @@ Partial Public Class HEAD_FORM
                 Christ_string = "May Christ our true God who is risen from the dead"
             Case 70
                 Christ_string = "May Christ our true God who entered Jerusalem in great glory"
-            ' Day 84 is caught here before the Thomas case below, so it gets the resurrection
-            ' phrase even though the hirmos gives day 84 Thomas Sunday's text.
-            Case 77 To 84, 91 To 115
+            ' Day 84, Thomas Sunday, takes the Thomas phrase, as the hirmos gives it Thomas Sunday's text.
+            Case 77 To 83, 91 To 115
                 Christ_string = "May Christ our true God who is risen from the dead"
-            Case 85 To 90
+            Case 84 To 90
                 Christ_string = "May Christ our true God who has trampled death and confirmed Thomas in faith for our salvation"
             Case 116 To 124
                 Christ_string = "May Christ our true God who ascended in glory to Heaven for our salvation"

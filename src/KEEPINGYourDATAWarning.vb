@@ -2,7 +2,8 @@ Public Class KEEPINGYourDATAWarning
     Private Sub LOGWarning_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The formatting below counts offsets back from TextLength, so a version string of any
         ' length does not shift them; any edit to the fixed text means redoing all three offsets.
-        LOGRichTextBox.Text = "PRINETEC " & " VERSION" & " " & " " & Application.ProductVersion & vbCrLf & vbCrLf _
+        ' Each line break is one character (vbLf), as the box counts its positions.
+        LOGRichTextBox.Text = ("PRINETEC " & " VERSION" & " " & " " & Application.ProductVersion & vbCrLf & vbCrLf _
 & "PRINETEC AUTOMATICALLY RECORDS THE FOLLOWING INFORMATION WHEN YOU USE IT:" & vbCrLf & vbCrLf _
 & "1.  The date and time you connect to the PrineTec database." & vbCrLf _
 & "2.  Your computer name." & vbCrLf _
@@ -12,7 +13,7 @@ Public Class KEEPINGYourDATAWarning
 & "WE DO NOT DISCLOSE, SHARE, OR SELL THIS DATA." & vbCrLf _
 & "THIS DATA IS USED ONLY TO IMPROVE PRINETEC." & vbCrLf _
 & "THIS DATA IS PERIODICALLY DELETED." & vbCrLf & vbCrLf & vbCrLf _
-& "DO YOU CONSENT TO RECORDING THESE FOUR (4) ITEMS?"
+& "DO YOU CONSENT TO RECORDING THESE FOUR (4) ITEMS?").Replace(vbCrLf, vbLf)
 
         ' ===================================================================================================================================
         ' Quick Note about "RichTextBox1.Select" VB codes.
@@ -26,15 +27,15 @@ Public Class KEEPINGYourDATAWarning
 
         '===== BOLD Symbol: B =====
         'information about ".SelectionFont" at https://www.vbforums.com/showthread.php?436105-HOW-TO-Bold-Italic-Underline-and-Color-Parts-of-the-Contents-of-RichTextBox-(with-screenshots).
-        Me.LOGRichTextBox.Select(Me.LOGRichTextBox.TextLength - 370, 155)
+        ' The bold span is items 1 to 4.
+        Me.LOGRichTextBox.Select(Me.LOGRichTextBox.TextLength - 361, 149)
         ' A new Font with one style replaces the old style rather than adding to it; the underline
-        ' span ends where the bold span starts (-450 + 80 = -370), so neither overwrites the
-        ' other.
+        ' span (the heading) ends before the bold span starts, so neither overwrites the other.
         Me.LOGRichTextBox.SelectionFont = New Font(Me.LOGRichTextBox.SelectionFont, FontStyle.Bold)
 
         '===== UNDERLINE Symbol: U =====
         'information about ".SelectionFont" at https://www.vbforums.com/showthread.php?436105-HOW-TO-Bold-Italic-Underline-and-Color-Parts-of-the-Contents-of-RichTextBox-(with-screenshots).
-        Me.LOGRichTextBox.Select(Me.LOGRichTextBox.TextLength - 450, 80)
+        Me.LOGRichTextBox.Select(Me.LOGRichTextBox.TextLength - 436, 73)
         Me.LOGRichTextBox.SelectionFont = New Font(Me.LOGRichTextBox.SelectionFont, FontStyle.Underline)
 
         '===== CENTER Symbol =====

@@ -31,6 +31,7 @@ Public Class LIST_TRIODION
         Y = CInt((PrintDocument1.DefaultPageSettings.PaperSize.Height / 2) - (ScreenCapture.Height / 2))
         Me.DrawToBitmap(ScreenCapture, New Rectangle(0, 0, Me.Width, Me.Height))
         e.Graphics.DrawImage(ScreenCapture, X, Y)
+        ScreenCapture.Dispose()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

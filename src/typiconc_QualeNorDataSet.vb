@@ -239,6 +239,8 @@ Namespace typiconc_QualeNorDataSetTableAdapters
             Next
             Using adapter = NewDataAdapter(), builder As New MySqlCommandBuilder(adapter)
                 builder.ConflictOption = ConflictOption.OverwriteChanges
+                ' Within a save's transaction the rows keep their changes until it has committed.
+                adapter.AcceptChangesDuringUpdate = Transactions.Transaction.Current Is Nothing
                 Dim key = dataTable.Columns.Cast(Of DataColumn).FirstOrDefault(Function(c) c.AutoIncrement)
                 AddHandler adapter.RowUpdated, Sub(sender, e)
                                                    If key IsNot Nothing And e.StatementType = StatementType.Insert Then e.Row(key) = CInt(e.Command.LastInsertedId)

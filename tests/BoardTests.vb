@@ -54,6 +54,11 @@ Public Class BoardTests
         Assert.Equal({12, 14, 40}, ShownMenaionIndexes())
         Filter("1", "100", 1, 1, Board.NOFilter)
         Assert.Equal({12, 40}, ShownMenaionIndexes())
+        ' A Triodion range alone keeps the class too.
+        Board.FROMt.Text = "30"
+        Filter("", "", -1, 1, Board.NOFilter)
+        Assert.Equal({12, 40}, ShownMenaionIndexes())
+        Board.FROMt.Text = ""
         Board.TClassCombo.SelectedIndex = 2
         Board.TriodionFilterBTN.PerformClick()
         Assert.Equal({12, 13, 40}, ShownMenaionIndexes())
@@ -68,6 +73,14 @@ Public Class BoardTests
         TestDatabase.WaitFor(Function() Board.DateOfMenaion.Text = New Date(2025, 3, 1).ToShortDateString)
         Main.DatePicker.Value = New Date(2024, 5, 5)
         TestDatabase.WaitFor(Function() Board.DateOfMenaion.Text = New Date(2024, 3, 1).ToShortDateString)
+        ' Index 60 has no date in a common year, and the entry prints without one.
+        Main.DatePicker.Value = New Date(2025, 5, 5)
+        Board.CBMenaionQTextBox.Text = "60"
+        TestDatabase.WaitFor(Function() Board.DateOfMenaion.Text = "")
+        Board.COPYbtn.PerformClick()
+        Board.PrintDocument1.PrintController = New Drawing.Printing.PreviewPrintController()
+        Board.PRNbtn.PerformClick()
+        Assert.StartsWith("MANAION Date: " & vbCrLf, Board.TextToPrint.Text)
     End Sub
 
     <Fact>
@@ -83,10 +96,12 @@ Public Class BoardTests
 
     <Fact>
     Public Sub FillSpecificReplacesMatchingCodesWhateverTheirCaseAndSaves()
-        Board.SpecificFIELD.SelectedItem = "Troparion1"
         Board.FromTXT.Text = " M "
         Board.ToReplacementTXT.Text = "t2"
         Using Program.Answering(Sub(dialog) If dialog IsNot Board Then Program.Click(dialog, "OK"))
+            ' With no field chosen nothing is replaced.
+            Board.FILLspecificBTN.PerformClick()
+            Board.SpecificFIELD.SelectedItem = "Troparion1"
             Board.FILLspecificBTN.PerformClick()
         End Using
         Assert.Equal({"T2", "T2", "T", "SS", "M2"}, TestDatabase.ReadTable("CheckerBoard").Select("", "CBMenaionQ").Select(Function(r) CStr(r("CBTrop1"))))

@@ -55,6 +55,21 @@ Public Class DayViewTests
         Assert.Equal("77", Main.DialedCoordinator.Text)
         Assert.Equal("4/5/2026", Main.EastrDte.Text)
         Assert.Contains("May Christ our true God who is risen from the dead", Main.Liturgy_Face.Text)
+        ' Thomas Sunday, a week on, takes the Thomas dismissal with the Thomas hirmos.
+        Main.PlusOneWeek.PerformClick()
+        Assert.Equal(84, Main.TriodionIndex)
+        Assert.Contains("Thomas Sunday", Main.GOHirmos.Text)
+        Assert.Contains("confirmed Thomas in faith", Main.GOApolysis.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FridaysBeforeTheNativityKeepTheFridayFast()
+        ' 22 December 2023 (CalendarIndex 357) is a Friday; the Thursday before keeps code 2.
+        Main.DatePicker.Value = New Date(2023, 12, 22)
+        Assert.Equal(357, Main.CalendarIndex)
+        Assert.Equal("3", Main.GoFast_Abstinence.Text)
+        Main.MinusOneDay.PerformClick()
+        Assert.Equal("2", Main.GoFast_Abstinence.Text)
     End Sub
 
     <Fact>

@@ -52,6 +52,20 @@ Public Class EditorTests
         Assert.Equal(text, box.Text)
     End Sub
 
+    ''' <summary>Saves with a row's key changed to the next row's, and back: the first save fails and writes nothing.</summary>
+    Private Shared Sub SaveFailsOnADuplicateKeyThenSaves(editor As Form, row As DataRowView, key As String, save As ToolStripButton, written As Func(Of Boolean))
+        Dim said As String = ""
+        Dim index = row(key)
+        row(key) = index + 1
+        Using Program.Answering(Sub(dialog) If dialog IsNot editor Then said &= Program.MessageText(dialog) : Program.Click(dialog, "OK"))
+            save.PerformClick()
+        End Using
+        Assert.Contains("Duplicate entry", said)
+        Assert.False(written())
+        row(key) = index
+        save.PerformClick()
+    End Sub
+
     ''' <summary>Closes the screen, answering its question whether to save with No.</summary>
     Private Shared Sub CloseWithoutSaving(editor As Form)
         Using Program.Answering(Sub(dialog) If dialog.Text = "W A R N I N G" Then Program.Click(dialog, "No"))
@@ -69,9 +83,10 @@ Public Class EditorTests
         editor.MenaionBindingSource.MoveNext()
         Assert.Equal("dM-Troparion1 22", editor.DM_Troparion1TextBox.Text)
         EditInDetailedField(editor.DM_Troparion1TextBox, "Edited troparion")
-        editor.MenaionBindingNavigatorSaveItem.PerformClick()
+        Dim written = Function() TestDatabase.ReadTable("DetailedMenaion").Select("[dM-Index] = 22")(0)("dM-Troparion1") = "Edited troparion"
+        SaveFailsOnADuplicateKeyThenSaves(editor, editor.MenaionBindingSource.Current, "M-Index", editor.MenaionBindingNavigatorSaveItem, written)
         CloseWithoutSaving(editor)
-        Assert.Equal("Edited troparion", TestDatabase.ReadTable("DetailedMenaion").Select("[dM-Index] = 22")(0)("dM-Troparion1"))
+        Assert.True(written())
     End Sub
 
     <Fact>
@@ -81,9 +96,10 @@ Public Class EditorTests
         Assert.Equal("3", editor.T_IndexTextBox.Text)
         Assert.Equal("dt-Troparion1 3", editor.Dt_Troparion1TextBox.Text)
         EditInDetailedField(editor.Dt_Troparion1TextBox, "Edited")
-        editor.TriodionBindingNavigatorSaveItem.PerformClick()
+        Dim written = Function() TestDatabase.ReadTable("DetailedTriodion").Select("[dt-Index] = 3")(0)("dt-Troparion1") = "Edited"
+        SaveFailsOnADuplicateKeyThenSaves(editor, editor.TriodionBindingSource.Current, "T-Index", editor.TriodionBindingNavigatorSaveItem, written)
         CloseWithoutSaving(editor)
-        Assert.Equal("Edited", TestDatabase.ReadTable("DetailedTriodion").Select("[dt-Index] = 3")(0)("dt-Troparion1"))
+        Assert.True(written())
     End Sub
 
     <Fact>
@@ -116,6 +132,10 @@ Public Class EditorTests
         Assert.Equal(CStr(Main.Eothina), editor.EO_IndexTextBox.Text)
         editor.D_Troparion1TextBox.Text = "Daily edit"
         editor.SaveDAILY.PerformClick()
+        ' A new Daily row has no D-Index yet: it names no day and shows no detailed row.
+        editor.BindingNavigatorAddNewItem2.PerformClick()
+        GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor.Timer1, {EventArgs.Empty})
+        Assert.Equal(0, editor.DetailedDailyBindingSource.Count)
         ' + on the Eothina navigator adds a row of its own, leaving the row shown before as it was.
         editor.BindingNavigatorAddNewItem1.PerformClick()
         editor.EO_IndexTextBox.Text = "12"

@@ -42,6 +42,20 @@ Public Class UpgradeTests
     End Sub
 
     <Fact>
+    Public Sub AVersionThatCannotBeReadOffersNoUpgrade()
+        TestDatabase.Execute("RENAME TABLE `DetailedSSat` TO `DetailedSSatAway`")
+        Dim messages As String = Nothing
+        Try
+            Assert.True(Offer("user@example.org", messages).IsDisposed)
+        Finally
+            TestDatabase.Execute("RENAME TABLE `DetailedSSatAway` TO `DetailedSSat`")
+        End Try
+        Assert.Contains("DetailedSSat", messages)
+        Assert.DoesNotContain("DOWNLOAD AND INSTALL", messages)
+        Assert.False(IO.File.Exists(Installer))
+    End Sub
+
+    <Fact>
     Public Sub AnInvalidEmailIsRefusedAndNothingLogged()
         Dim messages As String = Nothing
         Assert.True(Offer("user@example", messages).IsDisposed)
