@@ -272,6 +272,8 @@ Partial Public Class BUILD_INDEX_BOARD
     End Sub
 
     Private Sub PRNbtn_Click(sender As Object, e As EventArgs) Handles PRNbtn.Click
+        ' Nothing is printed before the first COPY has stored an entry.
+        If Mny1 Is Nothing Then Exit Sub
         TextToPrint.Text = ""
         ' DateOfMenaion is blank for index 60 in a common year, and then so is the printed date.
         TextToPrint.Text = "MANAION Date: " & If(DateOfMenaion.Text = "", "", CDate(DateOfMenaion.Text).ToLongDateString)
@@ -281,9 +283,7 @@ Partial Public Class BUILD_INDEX_BOARD
         TextToPrint.Text = TextToPrint.Text & vbCrLf & "Triodion Index: " & CBTriodionQTextBox.Text
         TextToPrint.Text = TextToPrint.Text & vbCrLf & "After Cross Index: " & CBAfterCrossQTextBox.Text
         TextToPrint.Text = TextToPrint.Text & vbCrLf & StrDup(50, "-")
-        ' The body prints the values stored by the last COPY, not the current text boxes. Until
-        ' COPY has run those fields are Nothing and ToUpper throws, so COPY must come before
-        ' printing.
+        ' The body prints the values stored by the last COPY, not the current text boxes.
         TextToPrint.Text = TextToPrint.Text & vbCrLf & "Orthros Gospel: " & Mny1.ToUpper
         TextToPrint.Text = TextToPrint.Text & vbCrLf & StrDup(50, "-")
         TextToPrint.Text = TextToPrint.Text & vbCrLf & "Liturgy: " & My14.ToUpper

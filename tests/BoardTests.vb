@@ -77,8 +77,11 @@ Public Class BoardTests
         Main.DatePicker.Value = New Date(2025, 5, 5)
         Board.CBMenaionQTextBox.Text = "60"
         TestDatabase.WaitFor(Function() Board.DateOfMenaion.Text = "")
-        Board.COPYbtn.PerformClick()
         Board.PrintDocument1.PrintController = New Drawing.Printing.PreviewPrintController()
+        ' Before a COPY there is no entry to print.
+        Board.PRNbtn.PerformClick()
+        Assert.Equal("", Board.TextToPrint.Text)
+        Board.COPYbtn.PerformClick()
         Board.PRNbtn.PerformClick()
         Assert.StartsWith("MANAION Date: " & vbCrLf, Board.TextToPrint.Text)
     End Sub
