@@ -58,7 +58,7 @@ Partial Class BASIC_AC
         Me.AC_DescriptionTextBox = New System.Windows.Forms.TextBox()
         Me.AC_Liturgy_GospelTextBox = New System.Windows.Forms.TextBox()
         Me.AC_Gospel_TextTextBox = New System.Windows.Forms.TextBox()
-        Me.Typiconc_CTRenrivoDataSet = New PrineTec.typiconc_QualeNorDataSet()
+        Me.Typiconc_QualeNorDataSet = New PrineTec.typiconc_QualeNorDataSet()
         Me.AfterCrossBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.AfterCrossTableAdapter1 = New PrineTec.typiconc_QualeNorDataSetTableAdapters.AfterCrossTableAdapter()
         AC_IndexLabel = New System.Windows.Forms.Label()
@@ -72,7 +72,7 @@ Partial Class BASIC_AC
         CType(Me.AfterCrossBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.AfterCrossBindingNavigator.SuspendLayout()
         CType(Me.AfterCrossDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Typiconc_CTRenrivoDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Typiconc_QualeNorDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.AfterCrossBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -371,15 +371,15 @@ Partial Class BASIC_AC
         Me.AC_Gospel_TextTextBox.Size = New System.Drawing.Size(641, 22)
         Me.AC_Gospel_TextTextBox.TabIndex = 17
         '
-        'Typiconc_CTRenrivoDataSet
+        'Typiconc_QualeNorDataSet
         '
-        Me.Typiconc_CTRenrivoDataSet.DataSetName = "typiconc_CTRenrivoDataSet"
-        Me.Typiconc_CTRenrivoDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        Me.Typiconc_QualeNorDataSet.DataSetName = "typiconc_QualeNorDataSet"
+        Me.Typiconc_QualeNorDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'AfterCrossBindingSource1
         '
         Me.AfterCrossBindingSource1.DataMember = "AfterCross"
-        Me.AfterCrossBindingSource1.DataSource = Me.Typiconc_CTRenrivoDataSet
+        Me.AfterCrossBindingSource1.DataSource = Me.Typiconc_QualeNorDataSet
         '
         'AfterCrossTableAdapter1
         '
@@ -418,7 +418,7 @@ Partial Class BASIC_AC
         Me.AfterCrossBindingNavigator.ResumeLayout(False)
         Me.AfterCrossBindingNavigator.PerformLayout()
         CType(Me.AfterCrossDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Typiconc_CTRenrivoDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Typiconc_QualeNorDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AfterCrossBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -448,7 +448,7 @@ Partial Class BASIC_AC
     Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
     Friend WithEvents AC_Gospel_TextTextBox As TextBox
-    Friend WithEvents Typiconc_CTRenrivoDataSet As typiconc_QualeNorDataSet
+    Friend WithEvents Typiconc_QualeNorDataSet As typiconc_QualeNorDataSet
     Friend WithEvents AfterCrossBindingSource1 As BindingSource
     Friend WithEvents AfterCrossTableAdapter1 As typiconc_QualeNorDataSetTableAdapters.AfterCrossTableAdapter
 End Class

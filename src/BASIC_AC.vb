@@ -4,7 +4,7 @@ Public Class BASIC_AC
     End Sub
     Private Sub BASIC_TRIODION_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Me.AfterCrossTableAdapter1.Fill(Me.Typiconc_CTRenrivoDataSet.AfterCross)
+            Me.AfterCrossTableAdapter1.Fill(Me.Typiconc_QualeNorDataSet.AfterCross)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -26,6 +26,6 @@ Public Class BASIC_AC
         ' the last edit.
         Me.Validate()
         Me.AfterCrossBindingSource1.EndEdit()
-        Me.AfterCrossTableAdapter1.Update(Me.Typiconc_CTRenrivoDataSet.AfterCross)
+        Me.AfterCrossTableAdapter1.Update(Me.Typiconc_QualeNorDataSet.AfterCross)
     End Sub
 End Class

@@ -77,7 +77,7 @@ Partial Class BASIC_SHORT_CYCLES
         Dim DD_Post_CommunionLabel As System.Windows.Forms.Label
         Dim DD_ApolysisLabel As System.Windows.Forms.Label
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(BASIC_SHORT_CYCLES))
-        Me.Typiconc_CTRenrivoDataSet = New PrineTec.typiconc_QualeNorDataSet()
+        Me.Typiconc_QualeNorDataSet = New PrineTec.typiconc_QualeNorDataSet()
         Me.OCTOECHOSBindingSource = New PrineTec.myBindingSourceEx(Me.components)
         Me.OCTOECHOSTableAdapter = New PrineTec.typiconc_QualeNorDataSetTableAdapters.OCTOECHOSTableAdapter()
         Me.SaveOCTOECHOS = New System.Windows.Forms.BindingNavigator(Me.components)
@@ -233,7 +233,7 @@ Partial Class BASIC_SHORT_CYCLES
         DD_KinonikonLabel = New System.Windows.Forms.Label()
         DD_Post_CommunionLabel = New System.Windows.Forms.Label()
         DD_ApolysisLabel = New System.Windows.Forms.Label()
-        CType(Me.Typiconc_CTRenrivoDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Typiconc_QualeNorDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.OCTOECHOSBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SaveOCTOECHOS, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SaveOCTOECHOS.SuspendLayout()
@@ -723,15 +723,15 @@ Partial Class BASIC_SHORT_CYCLES
         DD_ApolysisLabel.TabIndex = 105
         DD_ApolysisLabel.Text = "d D-Apolysis:"
         '
-        'Typiconc_CTRenrivoDataSet
+        'Typiconc_QualeNorDataSet
         '
-        Me.Typiconc_CTRenrivoDataSet.DataSetName = "typiconc_CTRenrivoDataSet"
-        Me.Typiconc_CTRenrivoDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        Me.Typiconc_QualeNorDataSet.DataSetName = "typiconc_QualeNorDataSet"
+        Me.Typiconc_QualeNorDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'OCTOECHOSBindingSource
         '
         Me.OCTOECHOSBindingSource.DataMember = "OCTOECHOS"
-        Me.OCTOECHOSBindingSource.DataSource = Me.Typiconc_CTRenrivoDataSet
+        Me.OCTOECHOSBindingSource.DataSource = Me.Typiconc_QualeNorDataSet
         '
         'OCTOECHOSTableAdapter
         '
@@ -950,7 +950,7 @@ Partial Class BASIC_SHORT_CYCLES
         'EothenaBindingSource
         '
         Me.EothenaBindingSource.DataMember = "Eothena"
-        Me.EothenaBindingSource.DataSource = Me.Typiconc_CTRenrivoDataSet
+        Me.EothenaBindingSource.DataSource = Me.Typiconc_QualeNorDataSet
         '
         'EothenaTableAdapter
         '
@@ -991,7 +991,7 @@ Partial Class BASIC_SHORT_CYCLES
         'DailyBindingSource
         '
         Me.DailyBindingSource.DataMember = "Daily"
-        Me.DailyBindingSource.DataSource = Me.Typiconc_CTRenrivoDataSet
+        Me.DailyBindingSource.DataSource = Me.Typiconc_QualeNorDataSet
         '
         'DailyTableAdapter
         '
@@ -1152,7 +1152,7 @@ Partial Class BASIC_SHORT_CYCLES
         'DetailedDailyBindingSource
         '
         Me.DetailedDailyBindingSource.DataMember = "DetailedDaily"
-        Me.DetailedDailyBindingSource.DataSource = Me.Typiconc_CTRenrivoDataSet
+        Me.DetailedDailyBindingSource.DataSource = Me.Typiconc_QualeNorDataSet
         '
         'DetailedDailyTableAdapter
         '
@@ -1658,7 +1658,7 @@ Partial Class BASIC_SHORT_CYCLES
         Me.Name = "BASIC_SHORT_CYCLES"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "W E E K L Y   -   T O N E    and    E O T H I N A     C Y C L E S"
-        CType(Me.Typiconc_CTRenrivoDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Typiconc_QualeNorDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.OCTOECHOSBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SaveOCTOECHOS, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SaveOCTOECHOS.ResumeLayout(False)
@@ -1677,7 +1677,7 @@ Partial Class BASIC_SHORT_CYCLES
 
     End Sub
 
-    Friend WithEvents Typiconc_CTRenrivoDataSet As PrineTec.typiconc_QualeNorDataSet
+    Friend WithEvents Typiconc_QualeNorDataSet As PrineTec.typiconc_QualeNorDataSet
     Friend WithEvents OCTOECHOSBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents OCTOECHOSTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.OCTOECHOSTableAdapter
     Friend WithEvents SaveOCTOECHOS As System.Windows.Forms.BindingNavigator

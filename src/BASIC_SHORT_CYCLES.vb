@@ -3,10 +3,10 @@ Public Class BASIC_SHORT_CYCLES
         Try
             ' If any fill fails, only its message is shown and loading goes on. The positions
             ' below may then land in empty lists.
-            Me.DetailedDailyTableAdapter.Fill(Me.Typiconc_CTRenrivoDataSet.DetailedDaily)
-            Me.DailyTableAdapter.Fill(Me.Typiconc_CTRenrivoDataSet.Daily)
-            Me.EothenaTableAdapter.Fill(Me.Typiconc_CTRenrivoDataSet.Eothena)
-            Me.OCTOECHOSTableAdapter.Fill(Me.Typiconc_CTRenrivoDataSet.OCTOECHOS)
+            Me.DetailedDailyTableAdapter.Fill(Me.Typiconc_QualeNorDataSet.DetailedDaily)
+            Me.DailyTableAdapter.Fill(Me.Typiconc_QualeNorDataSet.Daily)
+            Me.EothenaTableAdapter.Fill(Me.Typiconc_QualeNorDataSet.Eothena)
+            Me.OCTOECHOSTableAdapter.Fill(Me.Typiconc_QualeNorDataSet.OCTOECHOS)
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
@@ -167,7 +167,7 @@ Public Class BASIC_SHORT_CYCLES
         ' the current row, so Update sees the edit.
         Me.Validate()
         Me.OCTOECHOSBindingSource.EndEdit()
-        Me.OCTOECHOSTableAdapter.Update(Me.Typiconc_CTRenrivoDataSet.OCTOECHOS)
+        Me.OCTOECHOSTableAdapter.Update(Me.Typiconc_QualeNorDataSet.OCTOECHOS)
     End Sub
 
     Private Sub SaveDAILY_Click(sender As Object, e As EventArgs) Handles SaveDAILY.Click
@@ -178,12 +178,12 @@ Public Class BASIC_SHORT_CYCLES
         Me.DailyBindingSource.EndEdit()
         Try
             Using Save As New Transactions.TransactionScope()
-                Me.DetailedDailyTableAdapter.Update(Me.Typiconc_CTRenrivoDataSet.DetailedDaily)
-                Me.DailyTableAdapter.Update(Me.Typiconc_CTRenrivoDataSet.Daily)
+                Me.DetailedDailyTableAdapter.Update(Me.Typiconc_QualeNorDataSet.DetailedDaily)
+                Me.DailyTableAdapter.Update(Me.Typiconc_QualeNorDataSet.Daily)
                 Save.Complete()
             End Using
-            Me.Typiconc_CTRenrivoDataSet.DetailedDaily.AcceptChanges()
-            Me.Typiconc_CTRenrivoDataSet.Daily.AcceptChanges()
+            Me.Typiconc_QualeNorDataSet.DetailedDaily.AcceptChanges()
+            Me.Typiconc_QualeNorDataSet.Daily.AcceptChanges()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -192,7 +192,7 @@ Public Class BASIC_SHORT_CYCLES
     Private Sub SaveEOTHENA_Click(sender As Object, e As EventArgs) Handles SaveEOTHENA.Click
         Me.Validate()
         Me.EothenaBindingSource.EndEdit()
-        Me.EothenaTableAdapter.Update(Me.Typiconc_CTRenrivoDataSet.Eothena)
+        Me.EothenaTableAdapter.Update(Me.Typiconc_QualeNorDataSet.Eothena)
     End Sub
 
     Private Sub BASIC_AC_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

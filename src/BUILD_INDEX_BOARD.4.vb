@@ -1,8 +1,6 @@
 Partial Public Class BUILD_INDEX_BOARD
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Typiconc_CTRenrivoDataSet As typiconc_QualeNorDataSet
-
     ''' <summary>
     ''' Replaces one value in the chosen field on every grid row, then saves.
     ''' </summary>
@@ -109,7 +107,7 @@ Partial Public Class BUILD_INDEX_BOARD
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
         Me.Validate()
         Me.CheckerBoardBindingSource1.EndEdit()
-        Me.CheckerBoardTableAdapter1.Update(Me.Typiconc_CTRenrivoDataSet.CheckerBoard)
+        Me.CheckerBoardTableAdapter1.Update(Me.Typiconc_QualeNorDataSet.CheckerBoard)
     End Sub
 
     ''' <summary>

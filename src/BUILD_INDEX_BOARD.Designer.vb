@@ -50,7 +50,7 @@ Partial Class BUILD_INDEX_BOARD
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.BindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.CheckerBoardBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.Typiconc_CTRenrivoDataSet = New PrineTec.typiconc_QualeNorDataSet()
+        Me.Typiconc_QualeNorDataSet = New PrineTec.typiconc_QualeNorDataSet()
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
@@ -223,7 +223,7 @@ Partial Class BUILD_INDEX_BOARD
         CType(Me.BindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.BindingNavigator.SuspendLayout()
         CType(Me.CheckerBoardBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Typiconc_CTRenrivoDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Typiconc_QualeNorDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CheckerBoardDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -626,12 +626,12 @@ Partial Class BUILD_INDEX_BOARD
         'CheckerBoardBindingSource1
         '
         Me.CheckerBoardBindingSource1.DataMember = "CheckerBoard"
-        Me.CheckerBoardBindingSource1.DataSource = Me.Typiconc_CTRenrivoDataSet
+        Me.CheckerBoardBindingSource1.DataSource = Me.Typiconc_QualeNorDataSet
         '
-        'Typiconc_CTRenrivoDataSet
+        'Typiconc_QualeNorDataSet
         '
-        Me.Typiconc_CTRenrivoDataSet.DataSetName = "typiconc_CTRenrivoDataSet"
-        Me.Typiconc_CTRenrivoDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        Me.Typiconc_QualeNorDataSet.DataSetName = "typiconc_QualeNorDataSet"
+        Me.Typiconc_QualeNorDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'BindingNavigatorCountItem
         '
@@ -2010,7 +2010,7 @@ Partial Class BUILD_INDEX_BOARD
         Me.BindingNavigator.ResumeLayout(False)
         Me.BindingNavigator.PerformLayout()
         CType(Me.CheckerBoardBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Typiconc_CTRenrivoDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Typiconc_QualeNorDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CheckerBoardDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()

@@ -9,7 +9,7 @@ Partial Public Class BUILD_INDEX_BOARD
         Try
             ' Loads the saved board rows into the CheckerBoard table of this form's own dataset
             ' instance.
-            Me.CheckerBoardTableAdapter1.Fill(Me.Typiconc_CTRenrivoDataSet.CheckerBoard)
+            Me.CheckerBoardTableAdapter1.Fill(Me.Typiconc_QualeNorDataSet.CheckerBoard)
         Catch ex As System.Exception
             ' Only the message text is shown and nothing is rethrown. The form still opens, with
             ' the CheckerBoard table holding whatever the fill left in it, possibly no rows.

@@ -127,7 +127,7 @@ Partial Public Class HEAD_FORM
         Try
 
             ' Fill the table from your database
-            Me.DetailedSSatTableAdapter.Fill(Me.Typiconc_CTCouturierDataSet.DetailedSSat)
+            Me.DetailedSSatTableAdapter.Fill(Me.Typiconc_QualeNorDataSet.DetailedSSat)
 
             Me.DetailedSSatBindingSource.MoveFirst()
 
@@ -240,7 +240,7 @@ Partial Public Class HEAD_FORM
     Private Sub NEWlogENTRY()
 
         ' Fill the table from your database
-        Me.LOGUsersTableAdapter.Fill(Me.Typiconc_CTCouturierDataSet.LOGUsers)
+        Me.LOGUsersTableAdapter.Fill(Me.Typiconc_QualeNorDataSet.LOGUsers)
 
         Me.LOGUsersBindingSource.AddNew()
 
@@ -260,7 +260,7 @@ Partial Public Class HEAD_FORM
 
         Me.Validate()
         Me.LOGUsersBindingSource.EndEdit()
-        Me.LOGUsersTableAdapter.Update(Me.Typiconc_CTCouturierDataSet.LOGUsers)
+        Me.LOGUsersTableAdapter.Update(Me.Typiconc_QualeNorDataSet.LOGUsers)
 
         Me.LOGUsersBindingSource.Dispose()
         Me.LOGUsersBindingSource = Nothing

@@ -17,7 +17,7 @@ Partial Public Class HEAD_FORM
     ''' raise change notifications on whatever thread fills them, so the binding sources are kept
     ''' quiet while the BackgroundWorkers fill them (QUIET_BINDINGS).
     ''' </summary>
-    Friend WithEvents Nordedor_QualeNorDataSet As typiconc_QualeNorDataSet
+    Friend WithEvents Typiconc_QualeNorDataSet As typiconc_QualeNorDataSet
     Friend WithEvents LOGPlatformTextBox As TextBox
     Friend WithEvents GoFast_Abstinence As TextBox
     Friend WithEvents GoPetitions As TextBox

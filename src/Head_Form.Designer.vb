@@ -67,7 +67,6 @@ Partial Class HEAD_FORM
     Friend WithEvents PrintDialog1 As PrintDialog
     Friend WithEvents Liturgy_Face As myRichTextBoxEx
     Friend WithEvents TabPage10 As TabPage
-    Friend WithEvents Typiconc_CTRenrivoDataSet As typiconc_QualeNorDataSet
     Friend WithEvents AfterCrossBindingSource As BindingSource
     Friend WithEvents AfterCrossTableAdapter As typiconc_QualeNorDataSetTableAdapters.AfterCrossTableAdapter
 
@@ -88,18 +87,11 @@ Partial Class HEAD_FORM
         End Try
     End Sub
 
-    Friend WithEvents Typiconc_QualeNorDataSet As PrineTec.typiconc_QualeNorDataSet
-    Friend WithEvents Typiconc_CTCouturierDataSet As PrineTec.typiconc_QualeNorDataSet
-
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.Typiconc_QualeNorDataSet = New PrineTec.typiconc_QualeNorDataSet()
-        ' One dataset instance behind every name the form's parts use.
-        Me.Typiconc_CTCouturierDataSet = Me.Typiconc_QualeNorDataSet
-        Me.Typiconc_CTRenrivoDataSet = Me.Typiconc_QualeNorDataSet
-        Me.Nordedor_QualeNorDataSet = Me.Typiconc_QualeNorDataSet
         Me.LOGPlatformTextBox = New System.Windows.Forms.TextBox()
         Me.GoFast_Abstinence = New System.Windows.Forms.TextBox()
         Me.GoPetitions = New System.Windows.Forms.TextBox()

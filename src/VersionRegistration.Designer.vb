@@ -23,13 +23,13 @@ Partial Class VersionRegistration
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.Typiconc_CTCouturierDataSet = New PrineTec.typiconc_QualeNorDataSet()
+        Me.Typiconc_QualeNorDataSet = New PrineTec.typiconc_QualeNorDataSet()
         Me.DetailedSSatBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DetailedSSatTableAdapter = New PrineTec.typiconc_QualeNorDataSetTableAdapters.DetailedSSatTableAdapter()
         Me.TableAdapterManager = New PrineTec.typiconc_QualeNorDataSetTableAdapters.TableAdapterManager()
         Me.DSt_Field1TextBox = New System.Windows.Forms.TextBox()
         Dim DSt_Field1Label As System.Windows.Forms.Label = New System.Windows.Forms.Label()
-        CType(Me.Typiconc_CTCouturierDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Typiconc_QualeNorDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DetailedSSatBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -42,15 +42,15 @@ Partial Class VersionRegistration
         DSt_Field1Label.TabIndex = 1
         DSt_Field1Label.Text = "d St-Field1:"
         '
-        'Typiconc_CTCouturierDataSet
+        'Typiconc_QualeNorDataSet
         '
-        Me.Typiconc_CTCouturierDataSet.DataSetName = "typiconc_CTCouturierDataSet"
-        Me.Typiconc_CTCouturierDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        Me.Typiconc_QualeNorDataSet.DataSetName = "typiconc_QualeNorDataSet"
+        Me.Typiconc_QualeNorDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'DetailedSSatBindingSource
         '
         Me.DetailedSSatBindingSource.DataMember = "DetailedSSat"
-        Me.DetailedSSatBindingSource.DataSource = Me.Typiconc_CTCouturierDataSet
+        Me.DetailedSSatBindingSource.DataSource = Me.Typiconc_QualeNorDataSet
         '
         'DetailedSSatTableAdapter
         '
@@ -99,14 +99,14 @@ Partial Class VersionRegistration
         Me.Controls.Add(Me.DSt_Field1TextBox)
         Me.Name = "VersionRegistration"
         Me.Text = "VersionRegistration"
-        CType(Me.Typiconc_CTCouturierDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Typiconc_QualeNorDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DetailedSSatBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
 
-    Friend WithEvents Typiconc_CTCouturierDataSet As PrineTec.typiconc_QualeNorDataSet
+    Friend WithEvents Typiconc_QualeNorDataSet As PrineTec.typiconc_QualeNorDataSet
     Friend WithEvents DetailedSSatBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DetailedSSatTableAdapter As PrineTec.typiconc_QualeNorDataSetTableAdapters.DetailedSSatTableAdapter
     Friend WithEvents TableAdapterManager As PrineTec.typiconc_QualeNorDataSetTableAdapters.TableAdapterManager
