@@ -2,7 +2,7 @@ Public Class BASIC_AC
     Sub New()
         InitializeComponent()
     End Sub
-    Private Sub BASIC_TRIODION_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub BASIC_AC_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.AfterCrossTableAdapter1.Fill(Me.Typiconc_QualeNorDataSet.AfterCross)
         Catch ex As Exception

@@ -195,7 +195,7 @@ Public Class BASIC_SHORT_CYCLES
         Me.EothenaTableAdapter.Update(Me.Typiconc_QualeNorDataSet.Eothena)
     End Sub
 
-    Private Sub BASIC_AC_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub BASIC_SHORT_CYCLES_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Dim warning
         ' Yes runs all three save handlers through their buttons, and No drops unsaved changes.
         ' Either way closing goes ahead.

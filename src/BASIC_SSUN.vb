@@ -120,7 +120,7 @@ Public Class BASIC_SSUN
         DETAILED_FIELD.Dispose()
     End Sub
 
-    Private Sub SpecialSunBindingNavigatorSaveItem_Click_1(sender As Object, e As EventArgs) Handles SpecialSunBindingNavigatorSaveItem.Click
+    Private Sub SpecialSunBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles SpecialSunBindingNavigatorSaveItem.Click
         ' Validate commits the focused text box, and EndEdit pushes pending row edits into the
         ' DataSet. Without both, the last typed change would not reach Update.
         Me.Validate()
@@ -143,7 +143,7 @@ Public Class BASIC_SSUN
 
     End Sub
 
-    Private Sub BASIC_MENAION_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub BASIC_SSUN_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Yes saves through the toolbar button, so both paths share one save routine. No closes
         ' without saving, and closing is never cancelled.
         If MsgBox("DO YOU WANT TO SAVE?", vbYesNo, "W A R N I N G") = vbYes Then

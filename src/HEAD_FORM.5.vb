@@ -117,7 +117,7 @@ Partial Public Class HEAD_FORM
     End Sub
 
 
-    Private Sub FIND_TRIODION_Click(sender As Object, e As EventArgs) Handles FIND_OCCURENCES.Click
+    Private Sub FIND_OCCURENCES_Click(sender As Object, e As EventArgs) Handles FIND_OCCURENCES.Click
         'MAINLY used for those who are not sure when a particular Triodion Feast occurs.
         'This routine finds which date certain Triodion Feasts occur.
         If TRIODIONFeastComboBox.SelectedValue < 1 Or TRIODIONFeastComboBox.SelectedValue > 350 Then
@@ -577,17 +577,17 @@ Partial Public Class HEAD_FORM
     End Sub
 
     '==============Antiphons=========================
-    Private Sub MButtonColor_Click(sender As Object, e As EventArgs) Handles AntiphonMBtn.Click
+    Private Sub AntiphonMBtn_Click(sender As Object, e As EventArgs) Handles AntiphonMBtn.Click
         LineEntryViewer(AntiphonsViewer, "ANTIPHONS PRAYER", DM_Field2TextBox.Text.Trim, False)
         LineEntryViewer(AntiphonsViewer, M_AntiphonsTextBox.Text.Trim, DM_AntiphonsTextBox.Text.Trim, True)
     End Sub
 
-    Private Sub TButtonColor_Click(sender As Object, e As EventArgs) Handles AntiphonTBtn.Click
+    Private Sub AntiphonTBtn_Click(sender As Object, e As EventArgs) Handles AntiphonTBtn.Click
         LineEntryViewer(AntiphonsViewer, "ANTIPHONS PRAYER", Dt_Field2TextBox.Text.Trim, False)
         LineEntryViewer(AntiphonsViewer, T_AntiphonsTextBox.Text.Trim, Dt_AntiphonsTextBox.Text.Trim, True)
     End Sub
 
-    Private Sub SSUNButtonColor_Click(sender As Object, e As EventArgs) Handles AntiphonSSBtn.Click
+    Private Sub AntiphonSSBtn_Click(sender As Object, e As EventArgs) Handles AntiphonSSBtn.Click
         If DatePicker.Value.DayOfWeek = DayOfWeek.Sunday Then
             LineEntryViewer(AntiphonsViewer, "ANTIPHONS PRAYER", DSS_Field2TextBox.Text.Trim, False)
             LineEntryViewer(AntiphonsViewer, SSUN_AntiphonsTextBox.Text.Trim, DSS_AntiphonsTextBox.Text.Trim, True)

@@ -1,5 +1,5 @@
 Public Class KEEPINGYourDATAWarning
-    Private Sub LOGWarning_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub KEEPINGYourDATAWarning_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The formatting below counts offsets back from TextLength, so a version string of any
         ' length does not shift them; any edit to the fixed text means redoing all three offsets.
         ' Each line break is one character (vbLf), as the box counts its positions.
@@ -54,7 +54,7 @@ Public Class KEEPINGYourDATAWarning
         Me.Close()
     End Sub
 
-    Private Sub LOGWarning_FormClosing(sender As Object, e As Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub KEEPINGYourDATAWarning_FormClosing(sender As Object, e As Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Me.Dispose()
     End Sub
 
