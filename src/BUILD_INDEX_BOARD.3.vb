@@ -4,14 +4,14 @@ Partial Public Class BUILD_INDEX_BOARD
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The year comes from HEAD_FORM's DatePicker, so the shown date changes when that picker
         ' changes.
-        Dim yrx As Integer = HEAD_FORM.DatePicker.Value.Year
-        Dim MenaionDate As New Date(yrx, 01, 01)
+        Dim Year_ As Integer = HEAD_FORM.DatePicker.Value.Year
+        Dim MenaionDate As New Date(Year_, 01, 01)
         Dim ind As Integer
         ' The Menaion index runs over 366 days with 29 February at 60. In a common year, indices
         ' above 59 are shifted down one so later dates still line up. For example, index 61
         ' becomes 60, and 1 January plus 59 days gives 1 March, the same date index 61 gives in a
         ' leap year.
-        If Not Date.IsLeapYear(yrx) And Val(CBMenaionQTextBox.Text) > 59 Then
+        If Not Date.IsLeapYear(Year_) And Val(CBMenaionQTextBox.Text) > 59 Then
             ind = CInt(Val(CBMenaionQTextBox.Text) - 1)
         Else
             ind = CInt(Val(CBMenaionQTextBox.Text))
@@ -20,7 +20,7 @@ Partial Public Class BUILD_INDEX_BOARD
         MenaionDate = MenaionDate.AddDays(Val(ind - 1))
         ' Index 60 has no date in a common year, where the arithmetic would give 28 February (59
         ' minus 1 days after 1 January). The box is therefore left blank for it.
-        If Not Date.IsLeapYear(yrx) And Val(CBMenaionQTextBox.Text) = 60 Then
+        If Not Date.IsLeapYear(Year_) And Val(CBMenaionQTextBox.Text) = 60 Then
             DateOfMenaion.Text = ""
         Else
             DateOfMenaion.Text = MenaionDate.ToShortDateString
@@ -52,26 +52,26 @@ Partial Public Class BUILD_INDEX_BOARD
 
         ' An unused range is shown here as 0 To 0.
         ActualSelection.Text = "FROM MENAION INDEX " & F1 & " To " & T1 & "   FROM TRIODION INDEX " & F2 & " To " & T2
-        Dim POR As String = ""   'POENTECOSTARION
+        Dim SeasonClause As String = ""
         ' The season choice comes from whichever radio button in GroupBox6 is checked.
         Dim rb As RadioButton = GroupBox6.Controls.OfType(Of RadioButton)().FirstOrDefault(Function(rd As RadioButton) rd.Checked)
         Select Case rb.Name
             Case "NoTRIODIONSrb"
                 ' Each season string follows " And ", so it must be a complete filter expression
                 ' by itself.
-                POR = " And " & ExcludeTriodion
+                SeasonClause = " And " & ExcludeTriodion
             Case "TRIODIONSrb"
-                POR = " And " & IncludeTriodion
+                SeasonClause = " And " & IncludeTriodion
             Case "WithLentBtn"
-                POR = " And " & DuringLent
+                SeasonClause = " And " & DuringLent
             Case "WITHOUTFASTINGbtn"
-                POR = " And " & OutsideLent
+                SeasonClause = " And " & OutsideLent
             Case "NoPENTECOSTARIONSrb"
-                POR = " And " & ExcludePENTECOSTARION
+                SeasonClause = " And " & ExcludePENTECOSTARION
             Case "PENTECOSTARIONSrb"
-                POR = " And " & IncludePENTECOSTARION
+                SeasonClause = " And " & IncludePENTECOSTARION
             Case "NOFilter"
-                POR = ""
+                SeasonClause = ""
         End Select
 
         ' Class index 0 means no class restriction. Any other index is compared with cbempty11.
@@ -87,7 +87,7 @@ Partial Public Class BUILD_INDEX_BOARD
                     ElseIf TContinue = False Then
                         ' The season clause is appended only when the Menaion range is used alone.
                         ' Combined and Triodion-only filters ignore the season choice.
-                        CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & " And [cbdayQ] = " & DayofWeekCB.SelectedIndex & POR
+                        CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & " And [cbdayQ] = " & DayofWeekCB.SelectedIndex & SeasonClause
                     Else
                         CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & " And [cbTriodionQ] >= " & F2 & " And " & "[cbTriodionQ] <= " & T2 & " And [cbdayQ] = " & DayofWeekCB.SelectedIndex
                     End If
@@ -96,7 +96,7 @@ Partial Public Class BUILD_INDEX_BOARD
                     If MContinue = False Then
                         CheckerBoardBindingSource1.Filter = "[cbTriodionQ] >= " & F2 & " And " & "[cbTriodionQ] <= " & T2 & " And [cbdayQ] > 0 And [cbdayQ] <6"
                     ElseIf TContinue = False Then
-                        CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & " And [cbdayQ] > 0 And [cbdayQ] <6" & POR
+                        CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & " And [cbdayQ] > 0 And [cbdayQ] <6" & SeasonClause
                     Else
                         CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & " And [cbTriodionQ] >= " & F2 & " And " & "[cbTriodionQ] <= " & T2 & " And [cbdayQ] > 0 And [cbdayQ] <6"
                     End If
@@ -105,7 +105,7 @@ Partial Public Class BUILD_INDEX_BOARD
                     If MContinue = False Then
                         CheckerBoardBindingSource1.Filter = "[cbTriodionQ] >= " & F2 & " And " & "[cbTriodionQ] <= " & T2 & " And [cbdayQ] <> 0"
                     ElseIf TContinue = False Then
-                        CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & " And [cbdayQ] <> 0" & POR
+                        CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & " And [cbdayQ] <> 0" & SeasonClause
                     Else
                         CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & " And [cbTriodionQ] >= " & F2 & " And " & "[cbTriodionQ] <= " & T2 & " And [cbdayQ] <> 0"
                     End If
@@ -115,7 +115,7 @@ Partial Public Class BUILD_INDEX_BOARD
                     If MContinue = False Then
                         CheckerBoardBindingSource1.Filter = "[cbTriodionQ] >= " & F2 & " And " & "[cbTriodionQ] <= " & T2
                     ElseIf TContinue = False Then
-                        CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & POR
+                        CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & SeasonClause
                     Else
                         CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & " And [cbTriodionQ] >= " & F2 & " And " & "[cbTriodionQ] <= " & T2
                     End If
@@ -129,7 +129,7 @@ Partial Public Class BUILD_INDEX_BOARD
                     " And [cbdayQ] = " & DayofWeekCB.SelectedIndex & "And [cbempty11] = " & MClassCombo.SelectedIndex
                     ElseIf TContinue = False Then
                         CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And [cbMenaionQ] <= " & T1 &
-                    " And [cbdayQ] = " & DayofWeekCB.SelectedIndex & "And [cbempty11] = " & MClassCombo.SelectedIndex & POR
+                    " And [cbdayQ] = " & DayofWeekCB.SelectedIndex & "And [cbempty11] = " & MClassCombo.SelectedIndex & SeasonClause
                     Else
                         CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And [cbMenaionQ] <= " & T1 &
                     " And [cbTriodionQ] >= " & F2 & " And " & "[cbTriodionQ] <= " & T2 &
@@ -143,7 +143,7 @@ Partial Public Class BUILD_INDEX_BOARD
                     "And [cbempty11] = " & MClassCombo.SelectedIndex
                     ElseIf TContinue = False Then
                         CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & " And [cbdayQ] > 0 And [cbdayQ] < 6 " &
-                    "And [cbempty11] = " & MClassCombo.SelectedIndex & POR
+                    "And [cbempty11] = " & MClassCombo.SelectedIndex & SeasonClause
                     Else
                         CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 &
                     " And [cbTriodionQ] >= " & F2 & " And " & "[cbTriodionQ] <= " & T2 & " And [cbdayQ] > 0 And [cbdayQ] < 6 " &
@@ -156,7 +156,7 @@ Partial Public Class BUILD_INDEX_BOARD
                     " And [cbempty11] = " & MClassCombo.SelectedIndex
                     ElseIf TContinue = False Then
                         CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 & " And [cbdayQ] <> 0" &
-                    " And [cbempty11] = " & MClassCombo.SelectedIndex & POR
+                    " And [cbempty11] = " & MClassCombo.SelectedIndex & SeasonClause
                     Else
                         CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 &
                     " And [cbTriodionQ] >= " & F2 & " And " & "[cbTriodionQ] <= " & T2 & " And [cbdayQ] <> 0" &
@@ -169,7 +169,7 @@ Partial Public Class BUILD_INDEX_BOARD
                     " And [cbempty11] = " & MClassCombo.SelectedIndex
                     ElseIf TContinue = False Then
                         CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 &
-                    "And [cbempty11] = " & MClassCombo.SelectedIndex & POR
+                    "And [cbempty11] = " & MClassCombo.SelectedIndex & SeasonClause
                     Else
                         CheckerBoardBindingSource1.Filter = "[cbMenaionQ] >= " & F1 & " And " & "[cbMenaionQ] <= " & T1 &
                     " And [cbTriodionQ] >= " & F2 & " And " & "[cbTriodionQ] <= " & T2 &
@@ -206,34 +206,34 @@ Partial Public Class BUILD_INDEX_BOARD
     ''' Texts are trimmed when copied, so pasted values carry no leading or trailing spaces.
     ''' </summary>
     Private Sub COPYbtn_Click(sender As Object, e As EventArgs) Handles COPYbtn.Click
-        My1 = CBTrop1TextBox.Text.Trim
-        My2 = CBTrop2TextBox.Text.Trim
-        My3 = CBTrop3TextBox.Text.Trim
-        My4 = CBTitularTextBox.Text.Trim
-        My5 = CBKondakionTextBox.Text.Trim
-        My6 = CBAntiphonsTextBox.Text.Trim
-        My7 = CBIsodhikonTextBox.Text.Trim
-        My8 = CBTrisagionTextBox.Text.Trim
-        My9 = CBHirmosTextBox.Text.Trim
-        My10 = CBKinonikonTextBox.Text.Trim
-        My11 = CBPostComTextBox.Text.Trim
-        My12 = CBApolysisTextBox.Text.Trim
-        My13 = CBSpecialTextBox.Text.Trim
-        My14 = CBLiturgyTextBox.Text.Trim
-        Mny1 = CBOrthrosTextBox.Text.Trim
-        Mny2 = CBEpistleTextBox.Text.Trim
-        Mny3 = CBGospelTextBox.Text.Trim
-        Mny4 = CBEmpty1TextBox.Text.Trim
-        Mny5 = CBEmpty2TextBox.Text.Trim
-        Mny6 = CBEmpty3TextBox.Text.Trim
-        Mny7 = CBEmpty4TextBox.Text.Trim
-        Mny8 = CBEmpty5TextBox.Text.Trim
-        Mny9 = CBEmpty6TextBox.Text.Trim
-        Mny10 = CBEmpty7TextBox.Text.Trim
-        Mny11 = CBEmpty8TextBox.Text.Trim
-        Mny12 = CBEmpty9TextBox.Text.Trim
-        Mny13 = CBEmpty10TextBox.Text.Trim
-        Mny14 = CBEmpty11TextBox.Text.Trim
+        CopiedTrop1 = CBTrop1TextBox.Text.Trim
+        CopiedTrop2 = CBTrop2TextBox.Text.Trim
+        CopiedTrop3 = CBTrop3TextBox.Text.Trim
+        CopiedTitular = CBTitularTextBox.Text.Trim
+        CopiedKondakion = CBKondakionTextBox.Text.Trim
+        CopiedAntiphons = CBAntiphonsTextBox.Text.Trim
+        CopiedIsodhikon = CBIsodhikonTextBox.Text.Trim
+        CopiedTrisagion = CBTrisagionTextBox.Text.Trim
+        CopiedHirmos = CBHirmosTextBox.Text.Trim
+        CopiedKinonikon = CBKinonikonTextBox.Text.Trim
+        CopiedPostCom = CBPostComTextBox.Text.Trim
+        CopiedApolysis = CBApolysisTextBox.Text.Trim
+        CopiedSpecial = CBSpecialTextBox.Text.Trim
+        CopiedLiturgy = CBLiturgyTextBox.Text.Trim
+        CopiedOrthros = CBOrthrosTextBox.Text.Trim
+        CopiedEpistle = CBEpistleTextBox.Text.Trim
+        CopiedGospel = CBGospelTextBox.Text.Trim
+        CopiedEmpty1 = CBEmpty1TextBox.Text.Trim
+        CopiedEmpty2 = CBEmpty2TextBox.Text.Trim
+        CopiedEmpty3 = CBEmpty3TextBox.Text.Trim
+        CopiedEmpty4 = CBEmpty4TextBox.Text.Trim
+        CopiedEmpty5 = CBEmpty5TextBox.Text.Trim
+        CopiedEmpty6 = CBEmpty6TextBox.Text.Trim
+        CopiedEmpty7 = CBEmpty7TextBox.Text.Trim
+        CopiedEmpty8 = CBEmpty8TextBox.Text.Trim
+        CopiedEmpty9 = CBEmpty9TextBox.Text.Trim
+        CopiedEmpty10 = CBEmpty10TextBox.Text.Trim
+        CopiedEmpty11 = CBEmpty11TextBox.Text.Trim
 
     End Sub
 
@@ -241,39 +241,39 @@ Partial Public Class BUILD_INDEX_BOARD
     ''' Before any COPY the fields are Nothing, which sets each box to an empty string.
     ''' </summary>
     Private Sub PASTEbtn_Click(sender As Object, e As EventArgs) Handles PASTEbtn.Click
-        CBTrop1TextBox.Text = My1
-        CBTrop2TextBox.Text = My2
-        CBTrop3TextBox.Text = My3
-        CBTitularTextBox.Text = My4
-        CBKondakionTextBox.Text = My5
-        CBAntiphonsTextBox.Text = My6
-        CBIsodhikonTextBox.Text = My7
-        CBTrisagionTextBox.Text = My8
-        CBHirmosTextBox.Text = My9
-        CBKinonikonTextBox.Text = My10
-        CBPostComTextBox.Text = My11
-        CBApolysisTextBox.Text = My12
-        CBSpecialTextBox.Text = My13
-        CBLiturgyTextBox.Text = My14
-        CBOrthrosTextBox.Text = Mny1
-        CBEpistleTextBox.Text = Mny2
-        CBGospelTextBox.Text = Mny3
-        CBEmpty1TextBox.Text = Mny4
-        CBEmpty2TextBox.Text = Mny5
-        CBEmpty3TextBox.Text = Mny6
-        CBEmpty4TextBox.Text = Mny7
-        CBEmpty5TextBox.Text = Mny8
-        CBEmpty6TextBox.Text = Mny9
-        CBEmpty7TextBox.Text = Mny10
-        CBEmpty8TextBox.Text = Mny11
-        CBEmpty9TextBox.Text = Mny12
-        CBEmpty10TextBox.Text = Mny13
-        CBEmpty11TextBox.Text = Mny14
+        CBTrop1TextBox.Text = CopiedTrop1
+        CBTrop2TextBox.Text = CopiedTrop2
+        CBTrop3TextBox.Text = CopiedTrop3
+        CBTitularTextBox.Text = CopiedTitular
+        CBKondakionTextBox.Text = CopiedKondakion
+        CBAntiphonsTextBox.Text = CopiedAntiphons
+        CBIsodhikonTextBox.Text = CopiedIsodhikon
+        CBTrisagionTextBox.Text = CopiedTrisagion
+        CBHirmosTextBox.Text = CopiedHirmos
+        CBKinonikonTextBox.Text = CopiedKinonikon
+        CBPostComTextBox.Text = CopiedPostCom
+        CBApolysisTextBox.Text = CopiedApolysis
+        CBSpecialTextBox.Text = CopiedSpecial
+        CBLiturgyTextBox.Text = CopiedLiturgy
+        CBOrthrosTextBox.Text = CopiedOrthros
+        CBEpistleTextBox.Text = CopiedEpistle
+        CBGospelTextBox.Text = CopiedGospel
+        CBEmpty1TextBox.Text = CopiedEmpty1
+        CBEmpty2TextBox.Text = CopiedEmpty2
+        CBEmpty3TextBox.Text = CopiedEmpty3
+        CBEmpty4TextBox.Text = CopiedEmpty4
+        CBEmpty5TextBox.Text = CopiedEmpty5
+        CBEmpty6TextBox.Text = CopiedEmpty6
+        CBEmpty7TextBox.Text = CopiedEmpty7
+        CBEmpty8TextBox.Text = CopiedEmpty8
+        CBEmpty9TextBox.Text = CopiedEmpty9
+        CBEmpty10TextBox.Text = CopiedEmpty10
+        CBEmpty11TextBox.Text = CopiedEmpty11
     End Sub
 
     Private Sub PRNbtn_Click(sender As Object, e As EventArgs) Handles PRNbtn.Click
         ' Nothing is printed before the first COPY has stored an entry.
-        If Mny1 Is Nothing Then Exit Sub
+        If CopiedOrthros Is Nothing Then Exit Sub
         TextToPrint.Text = ""
         ' DateOfMenaion is blank for index 60 in a common year, and then so is the printed date.
         TextToPrint.Text = "MANAION Date: " & If(DateOfMenaion.Text = "", "", CDate(DateOfMenaion.Text).ToLongDateString)
@@ -284,29 +284,29 @@ Partial Public Class BUILD_INDEX_BOARD
         TextToPrint.Text = TextToPrint.Text & vbCrLf & "After Cross Index: " & CBAfterCrossQTextBox.Text
         TextToPrint.Text = TextToPrint.Text & vbCrLf & StrDup(50, "-")
         ' The body prints the values stored by the last COPY, not the current text boxes.
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Orthros Gospel: " & Mny1.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Orthros Gospel: " & CopiedOrthros.ToUpper
         TextToPrint.Text = TextToPrint.Text & vbCrLf & StrDup(50, "-")
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Liturgy: " & My14.ToUpper
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Antiphons: " & My6.ToUpper
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Isodhikon: " & My7.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Liturgy: " & CopiedLiturgy.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Antiphons: " & CopiedAntiphons.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Isodhikon: " & CopiedIsodhikon.ToUpper
         TextToPrint.Text = TextToPrint.Text & vbCrLf & StrDup(50, "-")
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Troparion1: " & My1.ToUpper
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Troparion2: " & My2.ToUpper
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Troparion3: " & My3.ToUpper
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Titular: " & My4.ToUpper
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Kondakion: " & My5.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Troparion1: " & CopiedTrop1.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Troparion2: " & CopiedTrop2.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Troparion3: " & CopiedTrop3.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Titular: " & CopiedTitular.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Kondakion: " & CopiedKondakion.ToUpper
         TextToPrint.Text = TextToPrint.Text & vbCrLf & StrDup(50, "-")
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Trisagion: " & My8.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Trisagion: " & CopiedTrisagion.ToUpper
         TextToPrint.Text = TextToPrint.Text & vbCrLf & StrDup(50, "-")
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Epistle: " & Mny2.ToUpper
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Gospel: " & Mny3.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Epistle: " & CopiedEpistle.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Gospel: " & CopiedGospel.ToUpper
         TextToPrint.Text = TextToPrint.Text & vbCrLf & StrDup(50, "-")
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Hirmos: " & My9.ToUpper
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Kinonikon: " & My10.ToUpper
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Post-Communion: " & My11.ToUpper
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Apolysis: " & My12.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Hirmos: " & CopiedHirmos.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Kinonikon: " & CopiedKinonikon.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Post-Communion: " & CopiedPostCom.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Apolysis: " & CopiedApolysis.ToUpper
         TextToPrint.Text = TextToPrint.Text & vbCrLf & StrDup(50, "-")
-        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Special Instruction: " & My13.ToUpper
+        TextToPrint.Text = TextToPrint.Text & vbCrLf & "Special Instruction: " & CopiedSpecial.ToUpper
         PrintDocument1.Print()
     End Sub
 

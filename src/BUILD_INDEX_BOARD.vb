@@ -95,39 +95,39 @@ Partial Public Class BUILD_INDEX_BOARD
     ''' Nothing string compares equal to "" and concatenates as empty text. Calling a member on it,
     ''' such as Length or Trim, throws NullReferenceException, so check it before use.
     ''' </summary>
-    Dim My1 As String
-    Dim My2 As String
-    Dim My3 As String
-    Dim My4 As String
-    Dim My5 As String
-    Dim My6 As String
-    Dim My7 As String
-    Dim My8 As String
-    Dim My9 As String
-    Dim My10 As String
-    Dim My11 As String
-    Dim My12 As String
-    Dim My13 As String
-    Dim My14 As String
+    Dim CopiedTrop1 As String
+    Dim CopiedTrop2 As String
+    Dim CopiedTrop3 As String
+    Dim CopiedTitular As String
+    Dim CopiedKondakion As String
+    Dim CopiedAntiphons As String
+    Dim CopiedIsodhikon As String
+    Dim CopiedTrisagion As String
+    Dim CopiedHirmos As String
+    Dim CopiedKinonikon As String
+    Dim CopiedPostCom As String
+    Dim CopiedApolysis As String
+    Dim CopiedSpecial As String
+    Dim CopiedLiturgy As String
 
     ''' <summary>
     ''' These fourteen strings follow the same rule: each is Nothing until assigned. Because there
-    ''' are as many of them as the My fields, any code that walks both sets in step must keep the
+    ''' are as many of them as the fields above, any code that walks both sets in step must keep the
     ''' two counts the same.
     ''' </summary>
-    Dim Mny1 As String
-    Dim Mny2 As String
-    Dim Mny3 As String
-    Dim Mny4 As String
-    Dim Mny5 As String
-    Dim Mny6 As String
-    Dim Mny7 As String
-    Dim Mny8 As String
-    Dim Mny9 As String
-    Dim Mny10 As String
-    Dim Mny11 As String
-    Dim Mny12 As String
-    Dim Mny13 As String
-    Dim Mny14 As String
+    Dim CopiedOrthros As String
+    Dim CopiedEpistle As String
+    Dim CopiedGospel As String
+    Dim CopiedEmpty1 As String
+    Dim CopiedEmpty2 As String
+    Dim CopiedEmpty3 As String
+    Dim CopiedEmpty4 As String
+    Dim CopiedEmpty5 As String
+    Dim CopiedEmpty6 As String
+    Dim CopiedEmpty7 As String
+    Dim CopiedEmpty8 As String
+    Dim CopiedEmpty9 As String
+    Dim CopiedEmpty10 As String
+    Dim CopiedEmpty11 As String
 
 End Class
