@@ -377,56 +377,56 @@ Partial Public Class HEAD_FORM
 
     Private Sub ADD_TODAY_KINO()
 
-        Dim TodayKind As String = ""
+        Dim TodayKinonikon As String = ""
         ' DayOfWeek runs from 0 for Sunday to 6 for Saturday.
         Select Case DatePicker.Value.DayOfWeek
 
             Case 0
-                TodayKind = "Praise the Lord from the highest. Alleluia!"
+                TodayKinonikon = "Praise the Lord from the highest. Alleluia!"
             Case 1
-                TodayKind = "You make your angels like winds, and your ministers like blazing fires. Alleluia!"
+                TodayKinonikon = "You make your angels like winds, and your ministers like blazing fires. Alleluia!"
             Case 2
-                TodayKind = "The just shall be remembered forever. Alleluia!"
+                TodayKinonikon = "The just shall be remembered forever. Alleluia!"
             Case 3
-                TodayKind = "I will take the chalice of salvation and call upon the name of the Lord. Alleluia!"
+                TodayKinonikon = "I will take the chalice of salvation and call upon the name of the Lord. Alleluia!"
             Case 4
-                TodayKind = "Their voice has gone forth over the whole world and their words to the limits of the universe. Alleluia!"
+                TodayKinonikon = "Their voice has gone forth over the whole world and their words to the limits of the universe. Alleluia!"
             Case 5
-                TodayKind = "O Christ God, you brought about salvation in the midst of the earth. Alleluia!"
+                TodayKinonikon = "O Christ God, you brought about salvation in the midst of the earth. Alleluia!"
             Case 6
-                TodayKind = "O Lord, blessed are those You chose and adopted; their memory is from generation to generation. Alleluia!"
+                TodayKinonikon = "O Lord, blessed are those You chose and adopted; their memory is from generation to generation. Alleluia!"
         End Select
         ' The class text is compared against numbers here, not as a string.
         Select Case M_ClassTextBox.Text
             Case 3
-                If DM_KinonikonTextBox.Text.Trim.Length > 0 Then TodayKind = DM_KinonikonTextBox.Text.Trim
+                If DM_KinonikonTextBox.Text.Trim.Length > 0 Then TodayKinonikon = DM_KinonikonTextBox.Text.Trim
                 ' On a Sunday the Sunday verse is joined in front with " AND ".
-                If DatePicker.Value.DayOfWeek = 0 Then TodayKind = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKind).Trim
+                If DatePicker.Value.DayOfWeek = 0 Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKinonikon).Trim
             Case 4
-                If DM_KinonikonTextBox.Text.Trim.Length > 0 Then TodayKind = DM_KinonikonTextBox.Text.Trim
+                If DM_KinonikonTextBox.Text.Trim.Length > 0 Then TodayKinonikon = DM_KinonikonTextBox.Text.Trim
         End Select
 
         ' Feast days by CalendarIndex override the weekday and class choice, and assign the
         ' Menaion verse even when it is empty.
         Select Case CalendarIndex
             Case 6, 219, 258, 360
-                TodayKind = DM_KinonikonTextBox.Text.Trim
+                TodayKinonikon = DM_KinonikonTextBox.Text.Trim
             Case 14, 226, 265, 366
-                TodayKind = DM_KinonikonTextBox.Text.Trim
-                If DatePicker.Value.DayOfWeek = 0 Then TodayKind = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKind).Trim
+                TodayKinonikon = DM_KinonikonTextBox.Text.Trim
+                If DatePicker.Value.DayOfWeek = 0 Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKinonikon).Trim
             Case 33, 85, 228, 252, 326, 344
-                TodayKind = DM_KinonikonTextBox.Text.Trim
-                If DatePicker.Value.DayOfWeek = 0 Then TodayKind = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKind).Trim
+                TodayKinonikon = DM_KinonikonTextBox.Text.Trim
+                If DatePicker.Value.DayOfWeek = 0 Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKinonikon).Trim
             ' LeaveTakingPresentation.DayOfYear is evaluated at run time. If it equals a value in
             ' an earlier Case, that earlier Case is taken.
             Case LeaveTakingPresentation.DayOfYear, 236, 256, 330
-                TodayKind = DM_KinonikonTextBox.Text.Trim
-                If DatePicker.Value.DayOfWeek = 0 Then TodayKind = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKind).Trim
+                TodayKinonikon = DM_KinonikonTextBox.Text.Trim
+                If DatePicker.Value.DayOfWeek = 0 Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKinonikon).Trim
             Case 86
                 ' Day 86 takes the Menaion verse only when TriodionIndex is 48 or 55; otherwise
                 ' the earlier choice stands.
                 If TriodionIndex = 48 Or TriodionIndex = 55 Then
-                    TodayKind = DM_KinonikonTextBox.Text.Trim
+                    TodayKinonikon = DM_KinonikonTextBox.Text.Trim
                 End If
         End Select
 
@@ -434,13 +434,13 @@ Partial Public Class HEAD_FORM
         ' verse even when its own text is empty.
         Select Case T_ClassTextBox.Text
             Case 1
-                TodayKind = Dt_KinonikonTextBox.Text.Trim
+                TodayKinonikon = Dt_KinonikonTextBox.Text.Trim
             Case 3
-                If Dt_KinonikonTextBox.Text.Trim.Length > 0 Then TodayKind = Dt_KinonikonTextBox.Text.Trim
-                If DatePicker.Value.DayOfWeek = 0 Then TodayKind = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKind).Trim
+                If Dt_KinonikonTextBox.Text.Trim.Length > 0 Then TodayKinonikon = Dt_KinonikonTextBox.Text.Trim
+                If DatePicker.Value.DayOfWeek = 0 Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKinonikon).Trim
         End Select
         ' The Kinonikon line is always printed, even when the verse has ended up empty.
-        LineEntry(Liturgy_Face, "KINONIKON: ", TodayKind, True, True, "Left")
+        LineEntry(Liturgy_Face, "KINONIKON: ", TodayKinonikon, True, True, "Left")
     End Sub
 
 

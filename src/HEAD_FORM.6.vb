@@ -461,16 +461,16 @@ Partial Public Class HEAD_FORM
 
         ' The two halves are joined only at the end, so each case may replace either one on its
         ' own.
-        Dim GoSting1 As String = "Come Let us worship And bow " _
+        Dim IsozikonVerse As String = "Come Let us worship And bow " _
         & "down before Christ."
-        Dim GoSting2 As String = "O Son Of God, who are wonderful " _
+        Dim IsozikonRefrain As String = "O Son Of God, who are wonderful " _
         & "In your saints, save us who sing To You. Alleluia!"
 
-        ' The Sunday refrain is set before the fixed-date Select. Cases that assign GoSting2
+        ' The Sunday refrain is set before the fixed-date Select. Cases that assign IsozikonRefrain
         ' without a day check, such as 8 To 13, replace it even on a Sunday.
         If DatePicker.Value.DayOfWeek = DayOfWeek.Sunday Then
 
-            GoSting2 = "O Son Of God, who are risen from " _
+            IsozikonRefrain = "O Son Of God, who are risen from " _
         & "the dead, save us who sing To You. Alleluia!"
 
         End If
@@ -478,56 +478,56 @@ Partial Public Class HEAD_FORM
         Select Case CalendarIndex
 
             Case 6, 7, 14
-                GoSting1 = "Blessed Is He who comes In the name Of the Lord. " _
+                IsozikonVerse = "Blessed Is He who comes In the name Of the Lord. " _
                 & "The Lord Is God And He has " _
                 & "appeared To us."
-                GoSting2 = "O Son Of God who were baptized by John In " _
+                IsozikonRefrain = "O Son Of God who were baptized by John In " _
                 & "the Jordan river, save us who sing " _
                 & "to You: Alleluia!"
 
             Case 8 To 13
-                GoSting2 = "O Son Of God who were baptized by John In " _
+                IsozikonRefrain = "O Son Of God who were baptized by John In " _
                & "the Jordan river, save us who sing " _
                & "to You: Alleluia!"
 
             Case 219, 226
-                GoSting1 = "Tabor and Hermon rejoice in Your name."
-                GoSting2 = "O Son of God, who were transfigured on Mount " _
+                IsozikonVerse = "Tabor and Hermon rejoice in Your name."
+                IsozikonRefrain = "O Son of God, who were transfigured on Mount " _
                 & "Tabor, save us who sing to You: Alleluia!"
 
             Case 220 To 225
-                GoSting2 = "O Son of God, who were transfigured on Mount " _
+                IsozikonRefrain = "O Son of God, who were transfigured on Mount " _
                  & "Tabor, save us who sing to You: Alleluia!"
 
 
             Case 258, 265
-                GoSting1 = "Extol the Lord our God and worship at His " _
+                IsozikonVerse = "Extol the Lord our God and worship at His " _
                 & "footstool for He is holy."
-                GoSting2 = "O Son of God who were crucified in the flesh, " _
+                IsozikonRefrain = "O Son of God who were crucified in the flesh, " _
                & "save us who sing to You: Alleluia!"
 
             Case 259 To 264
-                GoSting2 = "O Son of God who were crucified in the flesh, " _
+                IsozikonRefrain = "O Son of God who were crucified in the flesh, " _
                & "save us who sing to You: Alleluia!"
 
             Case 360, 361, 366
-                GoSting1 = "From the womb before the morning " _
+                IsozikonVerse = "From the womb before the morning " _
                 & "star, I begot You. The Lord has sworn " _
                 & "and will not change His mind: 'You are a priest " _
                 & "forever, according to the order of Melchizedek.'"
-                GoSting2 = "O Son Of God, who were " _
+                IsozikonRefrain = "O Son Of God, who were " _
                 & "born from the Virgin, save us who sing " _
                 & "to You: Alleluia!"
 
             Case 362 To 365
-                GoSting2 = "O Son Of God, who were " _
+                IsozikonRefrain = "O Son Of God, who were " _
                & "born from the Virgin, save us who sing " _
                & "to You: Alleluia!"
 
             Case 33
-                GoSting1 = "The Lord has made his Salvation " _
+                IsozikonVerse = "The Lord has made his Salvation " _
                 & "known in the sight of all the nations."
-                GoSting2 = "O Son of God, who were carried in the arms of Simeon " _
+                IsozikonRefrain = "O Son of God, who were carried in the arms of Simeon " _
                 & "the Just, save us who sing to you: Alleluia!"
 
             ' VB tests Case labels top to bottom and takes the first match, so CalendarIndex 33 is
@@ -535,13 +535,13 @@ Partial Public Class HEAD_FORM
             ' LeaveTakingPresentation must hold the intended date before this runs, because its
             ' DayOfYear is read here and in the range below.
             Case LeaveTakingPresentation.DayOfYear
-                GoSting1 = "The Lord has made his Salvation " _
+                IsozikonVerse = "The Lord has made his Salvation " _
                 & "known in the sight of all the nations."
                 ' On a Sunday the resurrection refrain set above is kept, and only the verse
                 ' changes.
                 If DatePicker.Value.DayOfWeek <> DayOfWeek.Sunday Then
 
-                    GoSting2 = "O Son of God, who were carried in the arms of Simeon " _
+                    IsozikonRefrain = "O Son of God, who were carried in the arms of Simeon " _
                     & "the Just, save us who sing to you: Alleluia!"
 
                 End If
@@ -552,16 +552,16 @@ Partial Public Class HEAD_FORM
             Case 34 To LeaveTakingPresentation.DayOfYear - 1
                 If DatePicker.Value.DayOfWeek <> DayOfWeek.Sunday Then
 
-                    GoSting2 = "O Son of God, who were carried in the arms of Simeon " _
+                    IsozikonRefrain = "O Son of God, who were carried in the arms of Simeon " _
                     & "the Just, save us who sing to you: Alleluia!"
 
                 End If
 
             Case 85
-                GoSting1 = "Proclaim from day to day the salvation of our Lord."
+                IsozikonVerse = "Proclaim from day to day the salvation of our Lord."
                 If DatePicker.Value.DayOfWeek <> DayOfWeek.Sunday Then
 
-                    GoSting2 = "O Son of God who were incarnate from the Virgin, " _
+                    IsozikonRefrain = "O Son of God who were incarnate from the Virgin, " _
                     & "save us who sing To You: Alleluia!"
 
                 End If
@@ -569,7 +569,7 @@ Partial Public Class HEAD_FORM
         End Select
 
         ' This Select runs after the fixed-date one, so a TriodionIndex case replaces whatever it
-        ' assigns. A case that sets only GoSting2, such as 117 To 123, keeps the GoSting1 chosen
+        ' assigns. A case that sets only IsozikonRefrain, such as 117 To 123, keeps the IsozikonVerse chosen
         ' above.
         Select Case TriodionIndex
 
@@ -577,72 +577,72 @@ Partial Public Class HEAD_FORM
             ' Select chose.
             Case 69
 
-                GoSting1 = "Come let us worship and bow down before Christ."
+                IsozikonVerse = "Come let us worship and bow down before Christ."
 
-                GoSting2 = "O Son of God, who are risen from the dead, " _
+                IsozikonRefrain = "O Son of God, who are risen from the dead, " _
                 & "save us who sing to You: Alleluia!"
 
             Case 70
 
-                GoSting1 = "Blessed is He who comes in the name of the Lord; " _
+                IsozikonVerse = "Blessed is He who comes in the name of the Lord; " _
                 & "the Lord is God and He has appeared to us."
 
-                GoSting2 = "O Son of God who are risen from the dead, save us " _
+                IsozikonRefrain = "O Son of God who are risen from the dead, save us " _
                 & "who sing to You: Alleluia!"
 
             Case 77 To 83, 85 To 115
 
-                GoSting1 = "In your assemblies bless the Lord. " _
+                IsozikonVerse = "In your assemblies bless the Lord. " _
                 & "From the springs of Israel."
 
-                GoSting2 = "O Son of God who are risen from the dead, " _
+                IsozikonRefrain = "O Son of God who are risen from the dead, " _
                     & "save us who sing to You: Alleluia!"
 
             Case 84
-                GoSting1 = "Praise the Lord, O Jerusalem. " _
+                IsozikonVerse = "Praise the Lord, O Jerusalem. " _
                & "Give glory to your God, O Zion."
 
-                GoSting2 = "O Son of God who joined the Disciples while the " _
+                IsozikonRefrain = "O Son of God who joined the Disciples while the " _
                     & "doors were closed, save us who sing to You: Alleluia!"
 
             Case 116, 124
 
-                GoSting1 = "God ascended amid shouts of joy; the Lord, amid trumpet blasts."
+                IsozikonVerse = "God ascended amid shouts of joy; the Lord, amid trumpet blasts."
 
-                GoSting2 = "O Son of God who ascended in glory to heavens, " _
+                IsozikonRefrain = "O Son of God who ascended in glory to heavens, " _
                     & "save us who sing to You: Alleluia!"
 
             Case 117 To 123
 
                 If DatePicker.Value.DayOfWeek <> DayOfWeek.Sunday Then
 
-                    GoSting2 = "O Son of God who ascended in glory to heavens, " _
+                    IsozikonRefrain = "O Son of God who ascended in glory to heavens, " _
                     & "save us who sing to You: Alleluia!"
 
                 End If
 
             Case 126, 127
 
-                GoSting1 = "Ascend O Lord in Your might; we sing and " _
+                IsozikonVerse = "Ascend O Lord in Your might; we sing and " _
                 & "give praise to Your power."
 
-                GoSting2 = "O Good Consoler, save us who sing to You, " _
+                IsozikonRefrain = "O Good Consoler, save us who sing to You, " _
                 & "save us who sing to You: Alleluia!"
 
             Case 137
 
-                GoSting1 = "Extol the Lord our God and worship at " _
+                IsozikonVerse = "Extol the Lord our God and worship at " _
                 & "His footstool for He is holy."
 
 
-                GoSting2 = "O Son of God, Heavenly Bread, save us " _
+                IsozikonRefrain = "O Son of God, Heavenly Bread, save us " _
                 & "who sing to You: Alleluia!"
 
         End Select
 
         ' Each half is trimmed and the two are joined with one space. For example, "A " and " B"
         ' give "A B".
-        GOIsozikon.Text = GoSting1.Trim & " " & GoSting2.Trim
+        GOIsozikon.Text = IsozikonVerse.Trim & " " & IsozikonRefrain.Trim
 
     End Sub
 
