@@ -12,9 +12,8 @@ Public Class BASIC_AC
         AfterCrossBindingSource1.Position = HEAD_FORM.AfterCrossFeastIndex - 1  ' SET POINTER TO PREVIOUS SECTION'S AC_ENTRY
     End Sub
     Private Sub BASIC_AC_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim SaveTrio_QM = MsgBox("DO YOU WANT TO SAVE?", MsgBoxStyle.YesNo, "W A R N I N G")
         ' Yes runs the save button's own handler.
-        If SaveTrio_QM = vbYes Then AfterCrossBindingNavigatorSaveItem.PerformClick()
+        If MsgBox("DO YOU WANT TO SAVE?", MsgBoxStyle.YesNo, "W A R N I N G") = vbYes Then AfterCrossBindingNavigatorSaveItem.PerformClick()
     End Sub
     Private Sub AC_Gospel_TextTextBox_click(sender As Object, e As EventArgs) Handles AC_Gospel_TextTextBox.Click
         DETAILED_FIELD.MODIFIERtxtbx.Text = AC_Gospel_TextTextBox.Text

@@ -162,7 +162,7 @@ Public Class BASIC_MENAION
         End If
 
         'Index 59 is FEB 28, Index 60 is FEB 29
-        calculateFromDate1 = (calculateFromDate1.AddDays(Val(calcIndex - 1)))
+        calculateFromDate1 = (calculateFromDate1.AddDays(calcIndex - 1))
 
 
         ' Index 60 has no date in a common year, so the box is left blank.

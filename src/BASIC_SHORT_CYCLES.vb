@@ -196,11 +196,9 @@ Public Class BASIC_SHORT_CYCLES
     End Sub
 
     Private Sub BASIC_SHORT_CYCLES_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Dim warning
         ' Yes runs all three save handlers through their buttons, and No drops unsaved changes.
         ' Either way closing goes ahead.
-        warning = MsgBox("DO YOU WANT TO SAVE?", vbYesNo, "W A R N I N G")
-        If warning = vbYes Then
+        If MsgBox("DO YOU WANT TO SAVE?", vbYesNo, "W A R N I N G") = vbYes Then
             OCTOECHOSSave.PerformClick()
             SaveDAILY.PerformClick()
             SaveEOTHENA.PerformClick()

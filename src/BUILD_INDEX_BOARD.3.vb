@@ -17,7 +17,7 @@ Partial Public Class BUILD_INDEX_BOARD
             ind = CInt(Val(CBMenaionQTextBox.Text))
         End If
         ' An empty or zero index gives ind 0, so the shown date is 31 December of the year before.
-        MenaionDate = MenaionDate.AddDays(Val(ind - 1))
+        MenaionDate = MenaionDate.AddDays(ind - 1)
         ' Index 60 has no date in a common year, where the arithmetic would give 28 February (59
         ' minus 1 days after 1 January). The box is therefore left blank for it.
         If Not Date.IsLeapYear(Year_) And Val(CBMenaionQTextBox.Text) = 60 Then
@@ -187,8 +187,7 @@ Partial Public Class BUILD_INDEX_BOARD
 
     Private Sub FILL_Click(sender As Object, e As EventArgs) Handles FILL.Click
         ' An empty grid gives -1 here, so the loop does not run.
-        Dim countn As Integer = CheckerBoardDataGridView.RowCount - 1
-        For q As Integer = 0 To countn
+        For q As Integer = 0 To CheckerBoardDataGridView.RowCount - 1
             ' Each row is made current before the paste runs. PASTEbtn only sets text box values
             ' and takes no row.
             CheckerBoardDataGridView.CurrentCell = CheckerBoardDataGridView.Rows(q).Cells(0)

@@ -6,21 +6,16 @@ Partial Public Class BUILD_INDEX_BOARD
     ''' </summary>
     Private Sub FILLspecificBTN_Click(sender As Object, e As EventArgs) Handles FILLspecificBTN.Click
 
-        Dim repl As String
-        repl = ToReplacementTXT.Text
         ' A VB string equals Nothing when it is empty, so an empty replacement box, like a field
         ' not chosen, ends here with no row changed and nothing saved.
-        If repl = Nothing Or SpecificFIELD.SelectedItem Is Nothing Then Exit Sub
+        If ToReplacementTXT.Text = Nothing Or SpecificFIELD.SelectedItem Is Nothing Then Exit Sub
 
-        Dim Sfield As Object
         ' SelectedItem is an Object, so Trim and ToUpper bind late, and the combo items must be
         ' strings.
-        Sfield = SpecificFIELD.SelectedItem.Trim.ToUpper
-
         ' Labels are matched against the trimmed, upper-cased selection, so combo text must spell
         ' these names exactly apart from case and outer spaces. The last six names map to CBEmpty
         ' boxes, not to boxes of the same name.
-        Select Case Sfield
+        Select Case SpecificFIELD.SelectedItem.Trim.ToUpper
             Case "LITURGY"
                 FILLITEM(CBLiturgyTextBox)
             Case "ANTIPHONS"

@@ -244,10 +244,7 @@ Partial Public Class HEAD_FORM
 
         Me.LOGUsersBindingSource.AddNew()
 
-        Dim CI As System.Globalization.CultureInfo = System.Globalization.CultureInfo.CurrentCulture
-        Dim RI As System.Globalization.RegionInfo = New System.Globalization.RegionInfo(CI.Name)
-
-        LOGUserNameTextBox.Text = RI.EnglishName
+        LOGUserNameTextBox.Text = New RegionInfo(CultureInfo.CurrentCulture.Name).EnglishName
         LOGDateTextBox.Text = CStr(Now().ToLocalTime())
         LOGTimeTextBox.Text = EnteredPassword
         LOGPCNameTextBox.Text = My.User.Name
@@ -276,10 +273,7 @@ Partial Public Class HEAD_FORM
         End If
 
         ' Regex pattern for basic email validation
-        Dim pattern As String = "^[A-Z0-9._%+-]+@[A-Z0-9.-]+\.[A-Z]{2,}$"
-        Dim regex As New Regex(pattern, RegexOptions.IgnoreCase)
-
-        Return regex.IsMatch(email)
+        Return Regex.IsMatch(email, "^[A-Z0-9._%+-]+@[A-Z0-9.-]+\.[A-Z]{2,}$", RegexOptions.IgnoreCase)
 
     End Function
 

@@ -5,9 +5,9 @@ Partial Public Class HEAD_FORM
         ' VL skips the whole section, including the heading.
         If CheckerBoard_Trop1.Text.Trim.ToUpper = "VL" Then Exit Sub
         LineEntry(Liturgy_Face, "TROPARIA", "'Hymns of the Feasts'", True, True, "LEFT")
-        ' DayOfWeek 0 is Sunday. The Octoechos troparion is added then only when neither class
-        ' equals 1; Val reads non-numeric text as 0.
-        If DatePicker.Value.DayOfWeek = 0 And Val(M_ClassTextBox.Text) <> 1 And Val(T_ClassTextBox.Text) <> 1 Then LineEntry(Liturgy_Face, OCTO_TroparionTextBox.Text, OCTO_TroparionTEXTTextBox.Text.Trim, False, False, "LEFT")
+        ' On a Sunday the Octoechos troparion is added only when neither class equals 1; Val reads
+        ' non-numeric text as 0.
+        If DatePicker.Value.DayOfWeek = DayOfWeek.Sunday And Val(M_ClassTextBox.Text) <> 1 And Val(T_ClassTextBox.Text) <> 1 Then LineEntry(Liturgy_Face, OCTO_TroparionTextBox.Text, OCTO_TroparionTEXTTextBox.Text.Trim, False, False, "LEFT")
 
         Dim TRP1TXT As String = ""
         Dim TRP1 As String = ""
@@ -144,25 +144,25 @@ Partial Public Class HEAD_FORM
         ' Index 1 is the default. The Triodion Select runs after the calendar one, so when both
         ' match, its index wins. The last filter set is the one in place when the text box is read
         ' below.
-        TRISAGIONtextBindingSource.Filter = "[TrisagionINDEX] = " & 1
+        TRISAGIONtextBindingSource.Filter = "[TrisagionINDEX] = 1"
         Select Case CalendarIndex
             Case 6, 7, 14, 360
-                TRISAGIONtextBindingSource.Filter = "[TrisagionINDEX] = " & 2
+                TRISAGIONtextBindingSource.Filter = "[TrisagionINDEX] = 2"
             Case 361, 366
                 ' On these two days index 2 applies only on weekdays; on a Sunday the default
                 ' stays.
-                If DatePicker.Value.DayOfWeek <> 0 Then
-                    TRISAGIONtextBindingSource.Filter = "[TrisagionINDEX] = " & 2
+                If DatePicker.Value.DayOfWeek <> DayOfWeek.Sunday Then
+                    TRISAGIONtextBindingSource.Filter = "[TrisagionINDEX] = 2"
                 End If
             Case 214, 258, 265
-                TRISAGIONtextBindingSource.Filter = "[TrisagionINDEX] = " & 3
+                TRISAGIONtextBindingSource.Filter = "[TrisagionINDEX] = 3"
         End Select
 
         Select Case TriodionIndex
             Case 49 ' first 7-day of LENT - Reg. Sunday
-                TRISAGIONtextBindingSource.Filter = "[TrisagionINDEX] = " & 3
+                TRISAGIONtextBindingSource.Filter = "[TrisagionINDEX] = 3"
             Case 69, 76, 77, 78, 79, 80, 81, 82, 83, 115, 126, 127, 132 ' post-penticost - days of the week
-                TRISAGIONtextBindingSource.Filter = "[TrisagionINDEX] = " & 2
+                TRISAGIONtextBindingSource.Filter = "[TrisagionINDEX] = 2"
 
         End Select
         LineEntry(Liturgy_Face, "TRISAGION: ", TrisagionTXTTextBox.Text, False, True, "left")
@@ -189,7 +189,7 @@ Partial Public Class HEAD_FORM
             Case "LR"
                 CalendarOrthrosBox.Text = TvReading1TextBox.Text
         End Select
-        If CalendarOrthrosBox.Text.Trim.Length < 1 And DatePicker.Value.DayOfWeek = 0 Then CalendarOrthrosBox.Text = EO_Orthros_GospelTextBox.Text
+        If CalendarOrthrosBox.Text.Trim.Length < 1 And DatePicker.Value.DayOfWeek = DayOfWeek.Sunday Then CalendarOrthrosBox.Text = EO_Orthros_GospelTextBox.Text
         ' The Epistle is selected and printed before the Gospel, which fixes their order on the
         ' page. The truncation and abbreviation below touch only the reference boxes; the printed
         ' lines keep the full EpistleHolder and GospelHolder text.
@@ -368,9 +368,9 @@ Partial Public Class HEAD_FORM
             ' petitions are skipped when the chosen field is blank.
             Select Case CBEmpty1TextBox.Text
                 Case "M"
-                    If DM_Field3TextBox.Text.Trim.Length > 0 Then LineEntry(Liturgy_Face, "SPECIAL PETITIONS: ".ToUpper, DM_Field3TextBox.Text, True, True, "Left")
+                    If DM_Field3TextBox.Text.Trim.Length > 0 Then LineEntry(Liturgy_Face, "SPECIAL PETITIONS: ", DM_Field3TextBox.Text, True, True, "Left")
                 Case "T"
-                    If DT_Field3TextBox.Text.Trim.Length > 0 Then LineEntry(Liturgy_Face, "SPECIAL PETITIONS: ".ToUpper, DT_Field3TextBox.Text, True, True, "Left")
+                    If DT_Field3TextBox.Text.Trim.Length > 0 Then LineEntry(Liturgy_Face, "SPECIAL PETITIONS: ", DT_Field3TextBox.Text, True, True, "Left")
             End Select
         End If
     End Sub
@@ -378,22 +378,21 @@ Partial Public Class HEAD_FORM
     Private Sub ADD_TODAY_KINO()
 
         Dim TodayKinonikon As String = ""
-        ' DayOfWeek runs from 0 for Sunday to 6 for Saturday.
         Select Case DatePicker.Value.DayOfWeek
 
-            Case 0
+            Case DayOfWeek.Sunday
                 TodayKinonikon = "Praise the Lord from the highest. Alleluia!"
-            Case 1
+            Case DayOfWeek.Monday
                 TodayKinonikon = "You make your angels like winds, and your ministers like blazing fires. Alleluia!"
-            Case 2
+            Case DayOfWeek.Tuesday
                 TodayKinonikon = "The just shall be remembered forever. Alleluia!"
-            Case 3
+            Case DayOfWeek.Wednesday
                 TodayKinonikon = "I will take the chalice of salvation and call upon the name of the Lord. Alleluia!"
-            Case 4
+            Case DayOfWeek.Thursday
                 TodayKinonikon = "Their voice has gone forth over the whole world and their words to the limits of the universe. Alleluia!"
-            Case 5
+            Case DayOfWeek.Friday
                 TodayKinonikon = "O Christ God, you brought about salvation in the midst of the earth. Alleluia!"
-            Case 6
+            Case DayOfWeek.Saturday
                 TodayKinonikon = "O Lord, blessed are those You chose and adopted; their memory is from generation to generation. Alleluia!"
         End Select
         ' The class text is compared against numbers here, not as a string.
@@ -401,7 +400,7 @@ Partial Public Class HEAD_FORM
             Case 3
                 If DM_KinonikonTextBox.Text.Trim.Length > 0 Then TodayKinonikon = DM_KinonikonTextBox.Text.Trim
                 ' On a Sunday the Sunday verse is joined in front with " AND ".
-                If DatePicker.Value.DayOfWeek = 0 Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKinonikon).Trim
+                If DatePicker.Value.DayOfWeek = DayOfWeek.Sunday Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND " & TodayKinonikon).Trim
             Case 4
                 If DM_KinonikonTextBox.Text.Trim.Length > 0 Then TodayKinonikon = DM_KinonikonTextBox.Text.Trim
         End Select
@@ -413,15 +412,15 @@ Partial Public Class HEAD_FORM
                 TodayKinonikon = DM_KinonikonTextBox.Text.Trim
             Case 14, 226, 265, 366
                 TodayKinonikon = DM_KinonikonTextBox.Text.Trim
-                If DatePicker.Value.DayOfWeek = 0 Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKinonikon).Trim
+                If DatePicker.Value.DayOfWeek = DayOfWeek.Sunday Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND " & TodayKinonikon).Trim
             Case 33, 85, 228, 252, 326, 344
                 TodayKinonikon = DM_KinonikonTextBox.Text.Trim
-                If DatePicker.Value.DayOfWeek = 0 Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKinonikon).Trim
+                If DatePicker.Value.DayOfWeek = DayOfWeek.Sunday Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND " & TodayKinonikon).Trim
             ' LeaveTakingPresentation.DayOfYear is evaluated at run time. If it equals a value in
             ' an earlier Case, that earlier Case is taken.
             Case LeaveTakingPresentation.DayOfYear, 236, 256, 330
                 TodayKinonikon = DM_KinonikonTextBox.Text.Trim
-                If DatePicker.Value.DayOfWeek = 0 Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKinonikon).Trim
+                If DatePicker.Value.DayOfWeek = DayOfWeek.Sunday Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND " & TodayKinonikon).Trim
             Case 86
                 ' Day 86 takes the Menaion verse only when TriodionIndex is 48 or 55; otherwise
                 ' the earlier choice stands.
@@ -437,7 +436,7 @@ Partial Public Class HEAD_FORM
                 TodayKinonikon = Dt_KinonikonTextBox.Text.Trim
             Case 3
                 If Dt_KinonikonTextBox.Text.Trim.Length > 0 Then TodayKinonikon = Dt_KinonikonTextBox.Text.Trim
-                If DatePicker.Value.DayOfWeek = 0 Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND" & " " & TodayKinonikon).Trim
+                If DatePicker.Value.DayOfWeek = DayOfWeek.Sunday Then TodayKinonikon = ("Praise the Lord from the highest. Alleluia! AND " & TodayKinonikon).Trim
         End Select
         ' The Kinonikon line is always printed, even when the verse has ended up empty.
         LineEntry(Liturgy_Face, "KINONIKON: ", TodayKinonikon, True, True, "Left")

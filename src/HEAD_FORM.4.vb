@@ -41,29 +41,27 @@ Partial Public Class HEAD_FORM
 
         End Select
 
-        LineEntry(Liturgy_Face, "POST-COMMUNION: ".ToUpper & PostcTitle, Postc, True, True, "Left")
+        LineEntry(Liturgy_Face, "POST-COMMUNION: " & PostcTitle, Postc, True, True, "Left")
     End Sub
 
     Private Sub ADD_TODAY_SPECIAL()
         'Special Worksheet Blessing
 
-        Dim CRFC As String = CheckerBoard_Special.Text.Trim.ToUpper
-
         ' Only the exact codes M, T, TM and TS add a line; any other value adds nothing.
-        Select Case CRFC
+        Select Case CheckerBoard_Special.Text.Trim.ToUpper
             Case "M"
-                LineEntry(Liturgy_Face, "SPECIAL INSTRUCTION: ".ToUpper, M_Special_BlessingsTextBox.Text, True, True, "Left")
+                LineEntry(Liturgy_Face, "SPECIAL INSTRUCTION: ", M_Special_BlessingsTextBox.Text, True, True, "Left")
 
             Case "T"
-                LineEntry(Liturgy_Face, "SPECIAL INSTRUCTION: ".ToUpper, T_Special_BlessingsTextBox.Text, True, True, "Left")
+                LineEntry(Liturgy_Face, "SPECIAL INSTRUCTION: ", T_Special_BlessingsTextBox.Text, True, True, "Left")
 
             ' Combined instructions go on their own line under the title, centred.
             Case "TM"
-                LineEntry(Liturgy_Face, "SPECIAL INSTRUCTION: ".ToUpper,
+                LineEntry(Liturgy_Face, "SPECIAL INSTRUCTION: ",
                           T_Special_BlessingsTextBox.Text & vbNewLine & M_Special_BlessingsTextBox.Text, True, False, "Center")
 
             Case "TS"
-                LineEntry(Liturgy_Face, "SPECIAL INSTRUCTION: ".ToUpper,
+                LineEntry(Liturgy_Face, "SPECIAL INSTRUCTION: ",
                           T_Special_BlessingsTextBox.Text & vbNewLine & SSAT_ApolysisTextBox.Text, True, False, "Center")
 
         End Select
@@ -222,8 +220,7 @@ Partial Public Class HEAD_FORM
             .SelectionColor = System.Drawing.Color.Gray
             .SelectionColor = System.Drawing.Color.Black
             .SelectionFont = New Font("Arial", 12, FontStyle.Bold)
-            Dim _date As String = Me.DatePicker.Value.ToLongDateString()
-            .AppendText(vbNewLine & vbNewLine & "END OF SUGGESTED TYPICON FOR " & _date & vbNewLine)
+            .AppendText(vbNewLine & vbNewLine & "END OF SUGGESTED TYPICON FOR " & Me.DatePicker.Value.ToLongDateString() & vbNewLine)
 
         End With
 
@@ -277,7 +274,7 @@ Partial Public Class HEAD_FORM
 
         ' On cancel nothing is saved, and Excel is still closed below.
         If FolderBrowserDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            xlBook.SaveAs(FolderBrowserDialog1.SelectedPath.ToString & "/" & "CALENDAR" & CurrentYear & ".xlsx")
+            xlBook.SaveAs(FolderBrowserDialog1.SelectedPath & "/CALENDAR" & CurrentYear & ".xlsx")
 
             MsgBox("Completed Transfering to Excel", MsgBoxStyle.OkOnly, "Operation Completed")
         End If

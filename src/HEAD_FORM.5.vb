@@ -13,7 +13,7 @@ Partial Public Class HEAD_FORM
             settings.Indent = True
             ' XmlWriter.Create replaces any existing file of that name. The name is CalendarXML
             ' followed by the year, e.g. CalendarXML2024.xml.
-            Dim writer As System.Xml.XmlWriter = System.Xml.XmlWriter.Create(FolderBrowserDialog1.SelectedPath.ToString & "\CalendarXML" & DatePicker.Value.Year & ".xml", settings)
+            Dim writer As System.Xml.XmlWriter = System.Xml.XmlWriter.Create(FolderBrowserDialog1.SelectedPath & "\CalendarXML" & DatePicker.Value.Year & ".xml", settings)
             ' The end year comes from the picker's displayed text, parsed with the current
             ' culture.
             Dim Till_DateTime As DateTime = CDate(DatePicker.Text)
@@ -110,7 +110,7 @@ Partial Public Class HEAD_FORM
                 ProgressBar.Hide()
             End Try
             ' The path shown is built the same way as the one passed to XmlWriter.Create.
-            MsgBox(FolderBrowserDialog1.SelectedPath.ToString & "\CalendarXML" & DatePicker.Value.Year & ".xml has been created.")
+            MsgBox(FolderBrowserDialog1.SelectedPath & "\CalendarXML" & DatePicker.Value.Year & ".xml has been created.")
 
         End If
 

@@ -7,7 +7,7 @@ Public Class LIST_TRIODION
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
-        Me.Text = MonthName(HEAD_FORM.DatePicker.Value.Month, True) & "-" & HEAD_FORM.DatePicker.Value.Day & " " & "With the " & HEAD_FORM.TRIODIONFeastComboBox.Text
+        Me.Text = MonthName(HEAD_FORM.DatePicker.Value.Month, True) & "-" & HEAD_FORM.DatePicker.Value.Day & " With the " & HEAD_FORM.TRIODIONFeastComboBox.Text
         ' CheckerBoard_Id must hold a number; empty or non-numeric text makes an invalid filter
         ' expression.
         Me.SimilarCodeTankBindingSource.Filter = "[SimilarCode] = " & HEAD_FORM.CheckerBoard_Id.Text
