@@ -4,10 +4,6 @@ Option Strict On
 Partial Public Class HEAD_FORM
     Inherits System.Windows.Forms.Form
 
-#Region "HEADER"
-
-#End Region
-
 #Region "HIRMOS"
 
     ''' <summary>
@@ -188,12 +184,6 @@ Partial Public Class HEAD_FORM
                 GOApolysis.Text = Christ_string & Theotokion_string & "and of His glorious Apostles who are worthy of all praise, and through the intercession of the holy, glorious and triumphant martyrs, and of our God-Bearing Fathers, " & John_string & Church_string & Alternating_Theotokos_string & Last_String
         End Select
 
-    End Sub
-#End Region
-
-#Region "GO TROPARIA"
-
-    Private Sub TROPARIA_INDEXING_1()
     End Sub
 #End Region
 End Class
