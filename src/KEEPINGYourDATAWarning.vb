@@ -3,7 +3,7 @@ Public Class KEEPINGYourDATAWarning
         ' The formatting below counts offsets back from TextLength, so a version string of any
         ' length does not shift them; any edit to the fixed text means redoing all three offsets.
         ' Each line break is one character (vbLf), as the box counts its positions.
-        LOGRichTextBox.Text = ("PRINETEC " & " VERSION" & " " & " " & Application.ProductVersion & vbCrLf & vbCrLf _
+        LOGRichTextBox.Text = ("PRINETEC  VERSION  " & Application.ProductVersion & vbCrLf & vbCrLf _
 & "PRINETEC AUTOMATICALLY RECORDS THE FOLLOWING INFORMATION WHEN YOU USE IT:" & vbCrLf & vbCrLf _
 & "1.  The date and time you connect to the PrineTec database." & vbCrLf _
 & "2.  Your computer name." & vbCrLf _
